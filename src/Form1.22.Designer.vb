@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents Label113 As Label
+    Friend WithEvents Label112 As Label
+    Friend WithEvents Label111 As Label
+    Friend WithEvents Lab_numero_candidat As Label
+    Friend WithEvents Lab_Prenom_candidat As Label
+    Friend WithEvents Lab_postnom_candidat As Label
+    Friend WithEvents lab_nom_candidat As Label
+    Friend WithEvents Label110 As Label
+    Friend WithEvents photo_candidat_choix As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents Guna2GradientButton6 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2ImageButton2 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2GradientButton10 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtnValider_Carte As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents panel_photo_carte As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Guna2GradientButton2 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents photo_A_carte As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents txtnum_Carte As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents CoSexe_Av_Carte As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label118 As Label
+    Friend WithEvents Label119 As Label
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Label121 As Label
+    Friend WithEvents Label122 As Label
+    Friend WithEvents txtid_Av_Carte As Label
+    Friend WithEvents txtPrenom_Av_Carte As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtPostnom_Av_Carte As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtnom_Av_Carte As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2ImageButton3 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Label124 As Label
+    Friend WithEvents Label125 As Label
+    Friend WithEvents txtTelephone_Av_Verif As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtEtat_Av_Verif As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtStatut_A_Verif As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents cosession_Acc As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label126 As Label
+    Friend WithEvents T_Types_Election As TabPage
+    Friend WithEvents Guna2GradientButton24 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2GradientButton19 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2GradientButton18 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Timer5 As Timer
+    Friend WithEvents Pic_QR_ As PictureBox
+    Friend WithEvents Guna2ImageButton7 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2GroupBox16 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Guna2GradientButton52 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents photo As Guna.UI2.WinForms.Guna2PictureBox
+    Friend WithEvents txtnum_ONA_AV As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents btnnew_E As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2GradientButton45 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2GroupBox3 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Guna2ImageButton23 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2ImageButton22 As Guna.UI2.WinForms.Guna2ImageButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RB_Journaliers_User_Inno_treace As RadioButton
+    Friend WithEvents RB_Mensuel_U_inno_Trace As RadioButton
+    Friend WithEvents Guna2GradientPanel4 As Guna.UI2.WinForms.Guna2GradientPanel
+    Friend WithEvents Guna2TabControl7 As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents T_Session As TabPage
+    Friend WithEvents Guna2GradientButton20 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtnValider_session_P As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2ImageButton5 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents List_session As ListBox
+    Friend WithEvents Guna2ImageButton10 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2Separator22 As Guna.UI2.WinForms.Guna2Separator
+    Friend WithEvents Label81 As Label
+    Friend WithEvents Label97 As Label
+    Friend WithEvents txtdenom_session As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2TextBox10 As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtid_session As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents T_Echeance As TabPage
+    Friend WithEvents btnCloturer_session As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2GradientButton48 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtnValider_Echeance As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2ImageButton31 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents List_echeance As ListBox
+    Friend WithEvents Guna2ImageButton32 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2Separator21 As Guna.UI2.WinForms.Guna2Separator
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents txtDenom_echeance As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2TextBox3 As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtid_echance As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents DataGridViewTextBoxColumn34 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As DataGridViewTextBoxColumn
+    Friend WithEvents Guna2GroupBox14 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents RB_Essaie_Ab As RadioButton
+    Friend WithEvents RB_Journalier_Ab As RadioButton
+    Friend WithEvents RB_Annuel_Ab As RadioButton
+    Friend WithEvents RB_Mensuel_Ab As RadioButton
+    Friend WithEvents Guna2ImageButton33 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Label78 As Label
+    Friend WithEvents Label70 As Label
+    Public WithEvents txtType_Ab_EnCours As Guna.UI2.WinForms.Guna2TextBox
+    Public WithEvents txtDurree_Ab_Encours As Guna.UI2.WinForms.Guna2TextBox
+    Public WithEvents txtEmail_Ab As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2GradientButton8 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2ImageButton35 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents txtidbar_Ab As Label
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents Guna2GroupBox17 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Rb_Sortie_F As RadioButton
+    Friend WithEvents Rb_Entree_F As RadioButton
+    Friend WithEvents ReportViewer5 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Guna2GroupBox5 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents GB_Specifier_Caisse As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Guna2GradientButton7 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtbRecerch_rapport As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents date_du As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents date_au As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Date_caisse As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents GB_Choix_Caisse As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Check_Tout As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_periodique As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_Mensuel As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_journalier As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Label82 As Label
+    Friend WithEvents Guna2GroupBox20 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents RB_statut As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Rb_serment As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents ReportViewer6 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents BtnRehcer_Rap As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents coStatut As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Date_Rap As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label41 As Label
+    Friend WithEvents RB_Sortie As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents RB_Entree As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents rb_afficher_tout_Rap As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents ReportViewer7 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents BtnRechercher_Enr As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents CoStatut_Enr As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Date_Enr_Rap As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Label79 As Label
+    Friend WithEvents Guna2GroupBox21 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Rb_Aff_T_Enr As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Rb_statut_Enr As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Rb_serment_Enr As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_bar As Guna.UI2.WinForms.Guna2CheckBox
+    Friend WithEvents Guna2ImageButton20 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Lab_Attest As Label
+    Friend WithEvents Lab_PV As Label
+    Friend WithEvents Lab_cv As Label
+    Friend WithEvents Lab_Diplome As Label
+    Friend WithEvents Label80 As Label
+End Class
