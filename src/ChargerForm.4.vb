@@ -14,7 +14,33 @@ Partial Module ChargerForm
 
 #Region "fonction autocomplete"
 
+    ' Retire tous les accents et diacritiques
+    Private ReadOnly RemoveDiacritics As Func(Of String, String) =
+        Function(input As String) As String
+            ' Null or empty input is returned unchanged.
+            If String.IsNullOrEmpty(input) Then
+                Return input
+            Else
+                ' FormD splits each accented letter into a base letter plus a combining mark.
+                ' Dropping the NonSpacingMark characters and recomposing with FormC turns
+                ' "Équateur" into "Equateur".
+                Dim normalizedString As String = input.Normalize(NormalizationForm.FormD)
+                Dim sb As New StringBuilder()
+
+                For Each ch As Char In normalizedString
+                    If Globalization.CharUnicodeInfo.GetUnicodeCategory(ch) <> Globalization.UnicodeCategory.NonSpacingMark Then
+                        sb.Append(ch)
+                    End If
+                Next
+
+                Return sb.ToString().Normalize(NormalizationForm.FormC)
+            End If
+        End Function
+    ' The text box that AutocompleteCustom_Ecole last set up, read by its named handlers below.
+    Private ecoleTextBox As Guna.UI2.WinForms.Guna2TextBox
+
     Public Sub AutocompleteCustom_Ecole(c As Guna.UI2.WinForms.Guna2TextBox)
+        ecoleTextBox = c
         If c.Parent Is Nothing Then Exit Sub
 
         ' The previous suggestion box is removed first, so repeated calls on the same parent do
@@ -25,28 +51,6 @@ Partial Module ChargerForm
 
         suggestionsBox = New ListBox()
 
-        ' Retire tous les accents et diacritiques
-        Dim RemoveDiacritics As Func(Of String, String) =
-            Function(input As String) As String
-                ' Null or empty input is returned unchanged.
-                If String.IsNullOrEmpty(input) Then
-                    Return input
-                Else
-                    ' FormD splits each accented letter into a base letter plus a combining mark.
-                    ' Dropping the NonSpacingMark characters and recomposing with FormC turns
-                    ' "Équateur" into "Equateur".
-                    Dim normalizedString As String = input.Normalize(NormalizationForm.FormD)
-                    Dim sb As New StringBuilder()
-
-                    For Each ch As Char In normalizedString
-                        If Globalization.CharUnicodeInfo.GetUnicodeCategory(ch) <> Globalization.UnicodeCategory.NonSpacingMark Then
-                            sb.Append(ch)
-                        End If
-                    Next
-
-                    Return sb.ToString().Normalize(NormalizationForm.FormC)
-                End If
-            End Function
 
         ' allNames is not created here and must already be non-null. It is emptied so the list
         ' reflects the current non-deleted associations.
@@ -128,6 +132,76 @@ Partial Module ChargerForm
         AddHandler c.Parent.Click, Sub()
                                        suggestionsBox.Visible = False
                                    End Sub
+    End Sub
+
+    ' Draws a suggestion in white with the typed part in red, found without accents or case.
+    Private Sub listbox_DrawItem(sender As Object, e As DrawItemEventArgs)
+        If e.Index < 0 OrElse e.Index >= suggestionsBox.Items.Count Then Exit Sub
+        e.DrawBackground()
+        Dim itemText = suggestionsBox.Items(e.Index).ToString()
+        Dim inputText = ecoleTextBox.Text
+        Using f As New Font(ecoleTextBox.Font.FontFamily, ecoleTextBox.Font.Size, FontStyle.Regular),
+              brushWhite As New SolidBrush(Color.White), brushRed As New SolidBrush(Color.Red)
+            e.Graphics.DrawString(itemText, f, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
+            Dim startIndex = RemoveDiacritics(itemText).IndexOf(RemoveDiacritics(inputText), StringComparison.OrdinalIgnoreCase)
+            If startIndex >= 0 AndAlso inputText.Length > 0 Then
+                Dim beforeWidth = TextRenderer.MeasureText(e.Graphics, itemText.Substring(0, startIndex), f, New Size(Int32.MaxValue, Int32.MaxValue), TextFormatFlags.NoPadding).Width
+                e.Graphics.DrawString(itemText.Substring(startIndex, inputText.Length), f, brushRed, e.Bounds.X + 4 + beforeWidth, e.Bounds.Y + 2)
+            End If
+        End Using
+        e.DrawFocusRectangle()
+    End Sub
+
+    ' Lists the bars whose name contains the typed text, ignoring accents and case.
+    Private Sub txt_TextChanged(sender As Object, e As EventArgs)
+        Dim input = RemoveDiacritics(ecoleTextBox.Text.ToLower())
+        suggestionsBox.Items.Clear()
+        If Not String.IsNullOrWhiteSpace(input) Then
+            For Each Item In allNames
+                If RemoveDiacritics(Item.ToLower()).Contains(input) Then suggestionsBox.Items.Add(Item)
+            Next
+        End If
+        If suggestionsBox.Items.Count > 0 Then
+            suggestionsBox.Visible = True
+            suggestionsBox.BringToFront()
+            If Not fadeTimer.Enabled Then
+                fadeOpacity = 0
+                suggestionsBox.Invalidate()
+                fadeTimer.Start()
+            End If
+        Else
+            suggestionsBox.Visible = False
+        End If
+    End Sub
+
+    Private Sub txt_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Down AndAlso suggestionsBox.Visible Then
+            suggestionsBox.Focus()
+            suggestionsBox.SelectedIndex = 0
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub sugg_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter AndAlso suggestionsBox.SelectedItem IsNot Nothing Then
+            ChoisirSuggestion_Ecole()
+            e.SuppressKeyPress = True
+        End If
+    End Sub
+
+    Private Sub Sugg_Click(sender As Object, e As EventArgs)
+        If suggestionsBox.SelectedItem IsNot Nothing Then ChoisirSuggestion_Ecole()
+    End Sub
+
+    ' Puts the chosen name in the text box; the list is hidden after setting Text, whose
+    ' TextChanged would show it again.
+    Private Sub ChoisirSuggestion_Ecole()
+        ecoleTextBox.Text = suggestionsBox.SelectedItem.ToString()
+        suggestionsBox.Visible = False
+        ecoleTextBox.Focus()
+        ecoleTextBox.SelectionStart = ecoleTextBox.Text.Length
+        fadeTimer.Stop()
+        suggestionsBox.Invalidate()
     End Sub
 
 #End Region

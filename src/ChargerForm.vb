@@ -2,7 +2,6 @@ Imports System.Globalization
 Imports System.Net.Http.Headers
 Imports System.Text
 Imports Guna.UI2.WinForms
-Imports Mysqlx.Crud.Order.Types
 Imports System.Data.SQLite
 Imports Guna.UI2.AnimatorNS
 Imports Microsoft.Reporting.WinForms

@@ -15,7 +15,7 @@ Partial Public Class Form1
     Friend WithEvents DToolStripMenuItem As ToolStripMenuItem
 
     'Fonction permettant de terminer l'animation de fermeture de form
-    Private Async Sub Timer4_Tick(sender As Object, e As EventArgs)
+    Private Async Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         ' Fades only down to half opacity, so the form stays visible during the close sync; at
         ' 0.05 per tick that takes about ten ticks.
         If fadingOut Then
@@ -47,7 +47,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same fade cycle as Timer4_Tick, but runs the load sync at the low point.
     ''' </summary>
-    Private Async Sub Timer3_Tick(sender As Object, e As EventArgs)
+    Private Async Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         If fadingOut Then
             If Me.Opacity > 0.5 Then
                 Me.Opacity -= 0.05 ' Réduction de l'opacité

@@ -51,4 +51,53 @@ Partial Class Form1
     Friend WithEvents Lab_cv As Label
     Friend WithEvents Lab_Diplome As Label
     Friend WithEvents Label80 As Label
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents dtgv_Ab As Guna.UI2.WinForms.Guna2DataGridView
+    Friend WithEvents Guna2Elipse1 As Guna.UI2.WinForms.Guna2Elipse
+    Friend WithEvents Guna2Elipse2 As Guna.UI2.WinForms.Guna2Elipse
+    Friend WithEvents Guna2GradientButton4 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Guna2GradientPanel2 As Guna.UI2.WinForms.Guna2GradientPanel
+    Friend WithEvents Guna2ImageButton11 As Guna.UI2.WinForms.Guna2ImageButton
+    Friend WithEvents Guna2Panel3 As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents Guna2ResizeForm1 As Guna.UI2.WinForms.Guna2ResizeForm
+    Friend WithEvents Guna2Separator1 As Guna.UI2.WinForms.Guna2Separator
+    Friend WithEvents Guna2Separator11 As Guna.UI2.WinForms.Guna2Separator
+    Friend WithEvents Guna2Separator2 As Guna.UI2.WinForms.Guna2Separator
+    Friend WithEvents Guna2ShadowForm1 As Guna.UI2.WinForms.Guna2ShadowForm
+    Friend WithEvents Guna2TabControl1 As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents Guna2TextBox13 As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2VScrollBar1 As Guna.UI2.WinForms.Guna2VScrollBar
+    Friend WithEvents Guna2VScrollBar4 As Guna.UI2.WinForms.Guna2VScrollBar
+    Friend WithEvents ImageList2 As ImageList
+    Friend WithEvents ImageList3 As ImageList
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label75 As Label
+    Friend WithEvents Menu_Enrol As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents SeConnecterEnTantQueADMINSENIORToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents T_Acces As TabPage
+    Friend WithEvents T_Biometrie As TabPage
+    Friend WithEvents T_Cartes As TabPage
+    Friend WithEvents T_Enregistrement As TabPage
+    Friend WithEvents T_Parametres As TabPage
+    Friend WithEvents T_Rapport_Enreg As TabPage
+    Friend WithEvents T_Verification As TabPage
+    Friend WithEvents tabcontole_ As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents TabPage11 As TabPage
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents txtContact_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtid_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtidabon_Ab As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtLogin_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtNbre_jour_Ab_Rest As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtNom_bar_Ab As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtNom_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtPrenom_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtrech_user As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents txtrecherche_carte As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents T_Reglages_Inno As TabPage
 End Class

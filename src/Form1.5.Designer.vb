@@ -297,103 +297,103 @@ Partial Class Form1
         Me.txtRecherche_A_Verif.SelectedText = ""
         Me.txtRecherche_A_Verif.Size = New System.Drawing.Size(871, 42)
         Me.txtRecherche_A_Verif.TabIndex = 147
-        Me.T_Reglages_Beltarix.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.T_Reglages_Beltarix.Controls.Add(Me.Guna2GradientPanel1)
-        Me.T_Reglages_Beltarix.ImageIndex = 1
-        Me.T_Reglages_Beltarix.Location = New System.Drawing.Point(4, 44)
-        Me.T_Reglages_Beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.T_Reglages_Beltarix.Name = "T_Reglages_Beltarix"
-        Me.T_Reglages_Beltarix.Size = New System.Drawing.Size(1219, 702)
-        Me.T_Reglages_Beltarix.TabIndex = 3
-        Me.T_Reglages_Beltarix.Text = "Réglages"
+        Me.T_Reglages_Inno.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.T_Reglages_Inno.Controls.Add(Me.Guna2GradientPanel1)
+        Me.T_Reglages_Inno.ImageIndex = 1
+        Me.T_Reglages_Inno.Location = New System.Drawing.Point(4, 44)
+        Me.T_Reglages_Inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.T_Reglages_Inno.Name = "T_Reglages_Inno"
+        Me.T_Reglages_Inno.Size = New System.Drawing.Size(1219, 702)
+        Me.T_Reglages_Inno.TabIndex = 3
+        Me.T_Reglages_Inno.Text = "Réglages"
         Me.Guna2GradientPanel1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Guna2GradientPanel1.BorderColor = System.Drawing.Color.Transparent
         Me.Guna2GradientPanel1.BorderRadius = 10
         Me.Guna2GradientPanel1.BorderThickness = 1
-        Me.Guna2GradientPanel1.Controls.Add(Me.Menu_Reglage_beltarix)
+        Me.Guna2GradientPanel1.Controls.Add(Me.Menu_Reglage_inno)
         Me.Guna2GradientPanel1.Location = New System.Drawing.Point(37, 37)
         Me.Guna2GradientPanel1.Margin = New System.Windows.Forms.Padding(2)
         Me.Guna2GradientPanel1.Name = "Guna2GradientPanel1"
         Me.Guna2GradientPanel1.Size = New System.Drawing.Size(1146, 663)
         Me.Guna2GradientPanel1.TabIndex = 3
-        Me.Menu_Reglage_beltarix.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.Menu_Reglage_inno.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Menu_Reglage_beltarix.Controls.Add(Me.T_Utilisateur_beltarix)
-        Me.Menu_Reglage_beltarix.Controls.Add(Me.T_Acces_beltarix)
-        Me.Menu_Reglage_beltarix.Controls.Add(Me.T_historique_beltarix)
-        Me.Menu_Reglage_beltarix.Controls.Add(Me.T_Programmes_beltarix)
-        Me.Menu_Reglage_beltarix.ImageList = Me.ImageList3
-        Me.Menu_Reglage_beltarix.ItemSize = New System.Drawing.Size(180, 40)
-        Me.Menu_Reglage_beltarix.Location = New System.Drawing.Point(WM_SETREDRAW, 2)
-        Me.Menu_Reglage_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.Menu_Reglage_beltarix.Name = "Menu_Reglage_beltarix"
-        Me.Menu_Reglage_beltarix.SelectedIndex = 0
-        Me.Menu_Reglage_beltarix.Size = New System.Drawing.Size(1126, 653)
-        Me.Menu_Reglage_beltarix.TabButtonHoverState.BorderColor = System.Drawing.Color.Empty
-        Me.Menu_Reglage_beltarix.TabButtonHoverState.FillColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(70, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonHoverState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
-        Me.Menu_Reglage_beltarix.TabButtonHoverState.ForeColor = System.Drawing.Color.White
-        Me.Menu_Reglage_beltarix.TabButtonHoverState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(70, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonIdleState.BorderColor = System.Drawing.Color.Empty
-        Me.Menu_Reglage_beltarix.TabButtonIdleState.FillColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonIdleState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
-        Me.Menu_Reglage_beltarix.TabButtonIdleState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(156, Byte), Integer), CType(CType(160, Byte), Integer), CType(CType(167, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonIdleState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonSelectedState.BorderColor = System.Drawing.Color.Empty
-        Me.Menu_Reglage_beltarix.TabButtonSelectedState.FillColor = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(49, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonSelectedState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
-        Me.Menu_Reglage_beltarix.TabButtonSelectedState.ForeColor = System.Drawing.Color.White
-        Me.Menu_Reglage_beltarix.TabButtonSelectedState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(76, Byte), Integer), CType(CType(132, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabButtonSize = New System.Drawing.Size(180, 40)
-        Me.Menu_Reglage_beltarix.TabIndex = 1
-        Me.Menu_Reglage_beltarix.TabMenuBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.Menu_Reglage_beltarix.TabMenuOrientation = Guna.UI2.WinForms.TabMenuOrientation.VerticalLeft
-        Me.T_Utilisateur_beltarix.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2VScrollBar5)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2VScrollBar7)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.btnAjouter_fp_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2GradientButton3)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.btnEnvoyer_mail_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2GroupBox13)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2ImageButton28)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.coprofil_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label69)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.cosexe_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label71)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2GradientButton17)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.CheckBox1)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.dtgv_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.btnValider_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2Separator17)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2Separator18)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label72)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label73)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label74)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label165)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label166)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label167)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Label168)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtConfirlPW_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtPW_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtemial_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtcontact_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtnom_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtprenom_user_beltarix)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.Guna2TextBox9)
-        Me.T_Utilisateur_beltarix.Controls.Add(Me.txtId_user_beltarix)
-        Me.T_Utilisateur_beltarix.ImageIndex = 9
-        Me.T_Utilisateur_beltarix.Location = New System.Drawing.Point(4, 44)
-        Me.T_Utilisateur_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.T_Utilisateur_beltarix.Name = "T_Utilisateur_beltarix"
-        Me.T_Utilisateur_beltarix.Padding = New System.Windows.Forms.Padding(2)
-        Me.T_Utilisateur_beltarix.Size = New System.Drawing.Size(1118, 605)
-        Me.T_Utilisateur_beltarix.TabIndex = 0
-        Me.T_Utilisateur_beltarix.Text = "Utilisateurs"
+        Me.Menu_Reglage_inno.Controls.Add(Me.T_Utilisateur_inno)
+        Me.Menu_Reglage_inno.Controls.Add(Me.T_Acces_inno)
+        Me.Menu_Reglage_inno.Controls.Add(Me.T_historique_inno)
+        Me.Menu_Reglage_inno.Controls.Add(Me.T_Programmes_inno)
+        Me.Menu_Reglage_inno.ImageList = Me.ImageList3
+        Me.Menu_Reglage_inno.ItemSize = New System.Drawing.Size(180, 40)
+        Me.Menu_Reglage_inno.Location = New System.Drawing.Point(WM_SETREDRAW, 2)
+        Me.Menu_Reglage_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.Menu_Reglage_inno.Name = "Menu_Reglage_inno"
+        Me.Menu_Reglage_inno.SelectedIndex = 0
+        Me.Menu_Reglage_inno.Size = New System.Drawing.Size(1126, 653)
+        Me.Menu_Reglage_inno.TabButtonHoverState.BorderColor = System.Drawing.Color.Empty
+        Me.Menu_Reglage_inno.TabButtonHoverState.FillColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonHoverState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
+        Me.Menu_Reglage_inno.TabButtonHoverState.ForeColor = System.Drawing.Color.White
+        Me.Menu_Reglage_inno.TabButtonHoverState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonIdleState.BorderColor = System.Drawing.Color.Empty
+        Me.Menu_Reglage_inno.TabButtonIdleState.FillColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonIdleState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
+        Me.Menu_Reglage_inno.TabButtonIdleState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(156, Byte), Integer), CType(CType(160, Byte), Integer), CType(CType(167, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonIdleState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonSelectedState.BorderColor = System.Drawing.Color.Empty
+        Me.Menu_Reglage_inno.TabButtonSelectedState.FillColor = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonSelectedState.Font = New System.Drawing.Font("Segoe UI Semibold", 10.0!)
+        Me.Menu_Reglage_inno.TabButtonSelectedState.ForeColor = System.Drawing.Color.White
+        Me.Menu_Reglage_inno.TabButtonSelectedState.InnerColor = System.Drawing.Color.FromArgb(CType(CType(76, Byte), Integer), CType(CType(132, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Menu_Reglage_inno.TabButtonSize = New System.Drawing.Size(180, 40)
+        Me.Menu_Reglage_inno.TabIndex = 1
+        Me.Menu_Reglage_inno.TabMenuBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.Menu_Reglage_inno.TabMenuOrientation = Guna.UI2.WinForms.TabMenuOrientation.VerticalLeft
+        Me.T_Utilisateur_inno.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2VScrollBar5)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2VScrollBar7)
+        Me.T_Utilisateur_inno.Controls.Add(Me.btnAjouter_fp_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2GradientButton3)
+        Me.T_Utilisateur_inno.Controls.Add(Me.btnEnvoyer_mail_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2GroupBox13)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2ImageButton28)
+        Me.T_Utilisateur_inno.Controls.Add(Me.coprofil_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label69)
+        Me.T_Utilisateur_inno.Controls.Add(Me.cosexe_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label71)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2GradientButton17)
+        Me.T_Utilisateur_inno.Controls.Add(Me.CheckBox1)
+        Me.T_Utilisateur_inno.Controls.Add(Me.dtgv_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.btnValider_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2Separator17)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2Separator18)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label72)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label73)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label74)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label165)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label166)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label167)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Label168)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtConfirlPW_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtPW_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtemial_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtcontact_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtnom_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtprenom_user_inno)
+        Me.T_Utilisateur_inno.Controls.Add(Me.Guna2TextBox9)
+        Me.T_Utilisateur_inno.Controls.Add(Me.txtId_user_inno)
+        Me.T_Utilisateur_inno.ImageIndex = 9
+        Me.T_Utilisateur_inno.Location = New System.Drawing.Point(4, 44)
+        Me.T_Utilisateur_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.T_Utilisateur_inno.Name = "T_Utilisateur_inno"
+        Me.T_Utilisateur_inno.Padding = New System.Windows.Forms.Padding(2)
+        Me.T_Utilisateur_inno.Size = New System.Drawing.Size(1118, 605)
+        Me.T_Utilisateur_inno.TabIndex = 0
+        Me.T_Utilisateur_inno.Text = "Utilisateurs"
         Me.Guna2VScrollBar5.AutoRoundedCorners = True
-        Me.Guna2VScrollBar5.BindingContainer = Me.dtgv_user_beltarix
+        Me.Guna2VScrollBar5.BindingContainer = Me.dtgv_user_inno
         Me.Guna2VScrollBar5.BorderRadius = 9
         Me.Guna2VScrollBar5.FillColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         Me.Guna2VScrollBar5.InUpdate = False
@@ -407,17 +407,17 @@ Partial Class Form1
         Me.Guna2VScrollBar5.TabIndex = 331
         Me.Guna2VScrollBar5.ThumbStyle = Guna.UI2.WinForms.Enums.ThumbStyle.Slim
         Me.Guna2VScrollBar5.Value = 1
-        Me.dtgv_user_beltarix.AllowUserToAddRows = False
-        Me.dtgv_user_beltarix.AllowUserToDeleteRows = False
+        Me.dtgv_user_inno.AllowUserToAddRows = False
+        Me.dtgv_user_inno.AllowUserToDeleteRows = False
         DataGridViewCellStyle17.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle17.ForeColor = System.Drawing.Color.DarkGray
         DataGridViewCellStyle17.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle17.SelectionForeColor = System.Drawing.Color.LightGray
-        Me.dtgv_user_beltarix.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle17
-        Me.dtgv_user_beltarix.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.dtgv_user_inno.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle17
+        Me.dtgv_user_inno.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dtgv_user_beltarix.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.dtgv_user_inno.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle18.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle18.Font = New System.Drawing.Font("Century Gothic", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -426,9 +426,9 @@ Partial Class Form1
         DataGridViewCellStyle18.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle18.SelectionForeColor = System.Drawing.Color.Gray
         DataGridViewCellStyle18.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dtgv_user_beltarix.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle18
-        Me.dtgv_user_beltarix.ColumnHeadersHeight = 50
-        Me.dtgv_user_beltarix.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
+        Me.dtgv_user_inno.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle18
+        Me.dtgv_user_inno.ColumnHeadersHeight = 50
+        Me.dtgv_user_inno.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
         DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle19.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle19.Font = New System.Drawing.Font("Century Gothic", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -436,50 +436,50 @@ Partial Class Form1
         DataGridViewCellStyle19.SelectionBackColor = System.Drawing.Color.Gray
         DataGridViewCellStyle19.SelectionForeColor = System.Drawing.Color.White
         DataGridViewCellStyle19.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dtgv_user_beltarix.DefaultCellStyle = DataGridViewCellStyle19
-        Me.dtgv_user_beltarix.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_user_beltarix.Location = New System.Drawing.Point(2, 445)
-        Me.dtgv_user_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.dtgv_user_beltarix.Name = "dtgv_user_beltarix"
-        Me.dtgv_user_beltarix.ReadOnly = True
-        Me.dtgv_user_beltarix.RowHeadersVisible = False
-        Me.dtgv_user_beltarix.RowHeadersWidth = 21
+        Me.dtgv_user_inno.DefaultCellStyle = DataGridViewCellStyle19
+        Me.dtgv_user_inno.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_user_inno.Location = New System.Drawing.Point(2, 445)
+        Me.dtgv_user_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.dtgv_user_inno.Name = "dtgv_user_inno"
+        Me.dtgv_user_inno.ReadOnly = True
+        Me.dtgv_user_inno.RowHeadersVisible = False
+        Me.dtgv_user_inno.RowHeadersWidth = 21
         DataGridViewCellStyle20.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle20.ForeColor = System.Drawing.Color.DarkGray
         DataGridViewCellStyle20.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle20.SelectionForeColor = System.Drawing.Color.LightGray
-        Me.dtgv_user_beltarix.RowsDefaultCellStyle = DataGridViewCellStyle20
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Segoe UI Symbol", 9.0!)
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.ForeColor = System.Drawing.Color.Silver
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(15, 0, 0, 0)
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_user_beltarix.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.dtgv_user_beltarix.RowTemplate.Height = 25
-        Me.dtgv_user_beltarix.Size = New System.Drawing.Size(1111, 150)
-        Me.dtgv_user_beltarix.TabIndex = 96
-        Me.dtgv_user_beltarix.ThemeStyle.AlternatingRowsStyle.BackColor = System.Drawing.Color.White
-        Me.dtgv_user_beltarix.ThemeStyle.AlternatingRowsStyle.Font = Nothing
-        Me.dtgv_user_beltarix.ThemeStyle.AlternatingRowsStyle.ForeColor = System.Drawing.Color.Empty
-        Me.dtgv_user_beltarix.ThemeStyle.AlternatingRowsStyle.SelectionBackColor = System.Drawing.Color.Empty
-        Me.dtgv_user_beltarix.ThemeStyle.AlternatingRowsStyle.SelectionForeColor = System.Drawing.Color.Empty
-        Me.dtgv_user_beltarix.ThemeStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.dtgv_user_beltarix.ThemeStyle.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.BorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.ForeColor = System.Drawing.Color.White
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.HeaightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dtgv_user_beltarix.ThemeStyle.HeaderStyle.Height = 50
-        Me.dtgv_user_beltarix.ThemeStyle.ReadOnly = True
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.BackColor = System.Drawing.Color.White
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.BorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.Height = 25
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.dtgv_user_beltarix.ThemeStyle.RowsStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.dtgv_user_inno.RowsDefaultCellStyle = DataGridViewCellStyle20
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Segoe UI Symbol", 9.0!)
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.ForeColor = System.Drawing.Color.Silver
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(15, 0, 0, 0)
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_user_inno.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.dtgv_user_inno.RowTemplate.Height = 25
+        Me.dtgv_user_inno.Size = New System.Drawing.Size(1111, 150)
+        Me.dtgv_user_inno.TabIndex = 96
+        Me.dtgv_user_inno.ThemeStyle.AlternatingRowsStyle.BackColor = System.Drawing.Color.White
+        Me.dtgv_user_inno.ThemeStyle.AlternatingRowsStyle.Font = Nothing
+        Me.dtgv_user_inno.ThemeStyle.AlternatingRowsStyle.ForeColor = System.Drawing.Color.Empty
+        Me.dtgv_user_inno.ThemeStyle.AlternatingRowsStyle.SelectionBackColor = System.Drawing.Color.Empty
+        Me.dtgv_user_inno.ThemeStyle.AlternatingRowsStyle.SelectionForeColor = System.Drawing.Color.Empty
+        Me.dtgv_user_inno.ThemeStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.dtgv_user_inno.ThemeStyle.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.BorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.ForeColor = System.Drawing.Color.White
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.HeaightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.dtgv_user_inno.ThemeStyle.HeaderStyle.Height = 50
+        Me.dtgv_user_inno.ThemeStyle.ReadOnly = True
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.BackColor = System.Drawing.Color.White
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.BorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.Height = 25
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dtgv_user_inno.ThemeStyle.RowsStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
         Me.DataGridViewTextBoxColumn6.HeaderText = "id"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         Me.DataGridViewTextBoxColumn6.ReadOnly = True
@@ -500,7 +500,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         Me.DataGridViewTextBoxColumn10.ReadOnly = True
         Me.Guna2VScrollBar7.AutoRoundedCorners = True
-        Me.Guna2VScrollBar7.BindingContainer = Me.dtgv_user_beltarix
+        Me.Guna2VScrollBar7.BindingContainer = Me.dtgv_user_inno
         Me.Guna2VScrollBar7.BorderRadius = 9
         Me.Guna2VScrollBar7.FillColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         Me.Guna2VScrollBar7.InUpdate = False
@@ -514,28 +514,28 @@ Partial Class Form1
         Me.Guna2VScrollBar7.TabIndex = 105
         Me.Guna2VScrollBar7.ThumbStyle = Guna.UI2.WinForms.Enums.ThumbStyle.Slim
         Me.Guna2VScrollBar7.Value = 1
-        Me.btnAjouter_fp_user_beltarix.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.btnAjouter_fp_user_beltarix.BackColor = System.Drawing.Color.Transparent
-        Me.btnAjouter_fp_user_beltarix.BorderColor = System.Drawing.Color.DimGray
-        Me.btnAjouter_fp_user_beltarix.BorderRadius = 12
-        Me.btnAjouter_fp_user_beltarix.DisabledState.BorderColor = System.Drawing.Color.DarkGray
-        Me.btnAjouter_fp_user_beltarix.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
-        Me.btnAjouter_fp_user_beltarix.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
-        Me.btnAjouter_fp_user_beltarix.DisabledState.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
-        Me.btnAjouter_fp_user_beltarix.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
-        Me.btnAjouter_fp_user_beltarix.Enabled = False
-        Me.btnAjouter_fp_user_beltarix.FillColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(72, Byte), Integer))
-        Me.btnAjouter_fp_user_beltarix.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(190, Byte), Integer))
-        Me.btnAjouter_fp_user_beltarix.Font = New System.Drawing.Font("Century Gothic", 9.0!)
-        Me.btnAjouter_fp_user_beltarix.ForeColor = System.Drawing.Color.White
-        Me.btnAjouter_fp_user_beltarix.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
-        Me.btnAjouter_fp_user_beltarix.Location = New System.Drawing.Point(444, 391)
-        Me.btnAjouter_fp_user_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.btnAjouter_fp_user_beltarix.Name = "btnAjouter_fp_user_beltarix"
-        Me.btnAjouter_fp_user_beltarix.PressedColor = System.Drawing.Color.Peru
-        Me.btnAjouter_fp_user_beltarix.Size = New System.Drawing.Size(295, 41)
-        Me.btnAjouter_fp_user_beltarix.TabIndex = 336
-        Me.btnAjouter_fp_user_beltarix.Text = "Ajouter les empreintes digitales"
+        Me.btnAjouter_fp_user_inno.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.btnAjouter_fp_user_inno.BackColor = System.Drawing.Color.Transparent
+        Me.btnAjouter_fp_user_inno.BorderColor = System.Drawing.Color.DimGray
+        Me.btnAjouter_fp_user_inno.BorderRadius = 12
+        Me.btnAjouter_fp_user_inno.DisabledState.BorderColor = System.Drawing.Color.DarkGray
+        Me.btnAjouter_fp_user_inno.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
+        Me.btnAjouter_fp_user_inno.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
+        Me.btnAjouter_fp_user_inno.DisabledState.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
+        Me.btnAjouter_fp_user_inno.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
+        Me.btnAjouter_fp_user_inno.Enabled = False
+        Me.btnAjouter_fp_user_inno.FillColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.btnAjouter_fp_user_inno.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(190, Byte), Integer))
+        Me.btnAjouter_fp_user_inno.Font = New System.Drawing.Font("Century Gothic", 9.0!)
+        Me.btnAjouter_fp_user_inno.ForeColor = System.Drawing.Color.White
+        Me.btnAjouter_fp_user_inno.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.btnAjouter_fp_user_inno.Location = New System.Drawing.Point(444, 391)
+        Me.btnAjouter_fp_user_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnAjouter_fp_user_inno.Name = "btnAjouter_fp_user_inno"
+        Me.btnAjouter_fp_user_inno.PressedColor = System.Drawing.Color.Peru
+        Me.btnAjouter_fp_user_inno.Size = New System.Drawing.Size(295, 41)
+        Me.btnAjouter_fp_user_inno.TabIndex = 336
+        Me.btnAjouter_fp_user_inno.Text = "Ajouter les empreintes digitales"
         Me.Guna2GradientButton3.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.Guna2GradientButton3.BackColor = System.Drawing.Color.Transparent
         Me.Guna2GradientButton3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(190, Byte), Integer))
@@ -559,34 +559,34 @@ Partial Class Form1
         Me.Guna2GradientButton3.Size = New System.Drawing.Size(128, 41)
         Me.Guna2GradientButton3.TabIndex = 334
         Me.Guna2GradientButton3.Text = "Annuler"
-        Me.btnEnvoyer_mail_user_beltarix.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.btnEnvoyer_mail_user_beltarix.BackColor = System.Drawing.Color.Transparent
-        Me.btnEnvoyer_mail_user_beltarix.BorderColor = System.Drawing.Color.DimGray
-        Me.btnEnvoyer_mail_user_beltarix.BorderRadius = 12
-        Me.btnEnvoyer_mail_user_beltarix.DisabledState.BorderColor = System.Drawing.Color.DarkGray
-        Me.btnEnvoyer_mail_user_beltarix.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
-        Me.btnEnvoyer_mail_user_beltarix.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
-        Me.btnEnvoyer_mail_user_beltarix.DisabledState.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
-        Me.btnEnvoyer_mail_user_beltarix.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
-        Me.btnEnvoyer_mail_user_beltarix.Enabled = False
-        Me.btnEnvoyer_mail_user_beltarix.FillColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(72, Byte), Integer))
-        Me.btnEnvoyer_mail_user_beltarix.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(190, Byte), Integer))
-        Me.btnEnvoyer_mail_user_beltarix.Font = New System.Drawing.Font("Century Gothic", 9.0!)
-        Me.btnEnvoyer_mail_user_beltarix.ForeColor = System.Drawing.Color.White
-        Me.btnEnvoyer_mail_user_beltarix.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
-        Me.btnEnvoyer_mail_user_beltarix.Location = New System.Drawing.Point(983, 110)
-        Me.btnEnvoyer_mail_user_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.btnEnvoyer_mail_user_beltarix.Name = "btnEnvoyer_mail_user_beltarix"
-        Me.btnEnvoyer_mail_user_beltarix.PressedColor = System.Drawing.Color.Peru
-        Me.btnEnvoyer_mail_user_beltarix.Size = New System.Drawing.Size(90, 41)
-        Me.btnEnvoyer_mail_user_beltarix.TabIndex = 333
-        Me.btnEnvoyer_mail_user_beltarix.Text = "Envoyer"
+        Me.btnEnvoyer_mail_user_inno.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.btnEnvoyer_mail_user_inno.BackColor = System.Drawing.Color.Transparent
+        Me.btnEnvoyer_mail_user_inno.BorderColor = System.Drawing.Color.DimGray
+        Me.btnEnvoyer_mail_user_inno.BorderRadius = 12
+        Me.btnEnvoyer_mail_user_inno.DisabledState.BorderColor = System.Drawing.Color.DarkGray
+        Me.btnEnvoyer_mail_user_inno.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
+        Me.btnEnvoyer_mail_user_inno.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
+        Me.btnEnvoyer_mail_user_inno.DisabledState.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
+        Me.btnEnvoyer_mail_user_inno.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
+        Me.btnEnvoyer_mail_user_inno.Enabled = False
+        Me.btnEnvoyer_mail_user_inno.FillColor = System.Drawing.Color.FromArgb(CType(CType(23, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.btnEnvoyer_mail_user_inno.FillColor2 = System.Drawing.Color.FromArgb(CType(CType(90, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(190, Byte), Integer))
+        Me.btnEnvoyer_mail_user_inno.Font = New System.Drawing.Font("Century Gothic", 9.0!)
+        Me.btnEnvoyer_mail_user_inno.ForeColor = System.Drawing.Color.White
+        Me.btnEnvoyer_mail_user_inno.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.btnEnvoyer_mail_user_inno.Location = New System.Drawing.Point(983, 110)
+        Me.btnEnvoyer_mail_user_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnEnvoyer_mail_user_inno.Name = "btnEnvoyer_mail_user_inno"
+        Me.btnEnvoyer_mail_user_inno.PressedColor = System.Drawing.Color.Peru
+        Me.btnEnvoyer_mail_user_inno.Size = New System.Drawing.Size(90, 41)
+        Me.btnEnvoyer_mail_user_inno.TabIndex = 333
+        Me.btnEnvoyer_mail_user_inno.Text = "Envoyer"
         Me.Guna2GroupBox13.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Guna2GroupBox13.BorderColor = System.Drawing.Color.SteelBlue
         Me.Guna2GroupBox13.BorderRadius = 12
         Me.Guna2GroupBox13.Controls.Add(Me.Guna2ImageButton27)
         Me.Guna2GroupBox13.Controls.Add(Me.Guna2GradientButton16)
-        Me.Guna2GroupBox13.Controls.Add(Me.photo_user_beltarix)
+        Me.Guna2GroupBox13.Controls.Add(Me.photo_user_inno)
         Me.Guna2GroupBox13.CustomBorderColor = System.Drawing.Color.SteelBlue
         Me.Guna2GroupBox13.CustomBorderThickness = New System.Windows.Forms.Padding(0)
         Me.Guna2GroupBox13.FillColor = System.Drawing.Color.Transparent
@@ -635,19 +635,19 @@ Partial Class Form1
         Me.Guna2GradientButton16.Size = New System.Drawing.Size(349, 46)
         Me.Guna2GradientButton16.TabIndex = 254
         Me.Guna2GradientButton16.Text = "Quitter"
-        Me.photo_user_beltarix.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.photo_user_beltarix.BorderRadius = 6
-        Me.photo_user_beltarix.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.photo_user_beltarix.FillColor = System.Drawing.Color.Transparent
-        Me.photo_user_beltarix.Image = My.Resources.Resources.man
-        Me.photo_user_beltarix.ImageRotate = 0!
-        Me.photo_user_beltarix.Location = New System.Drawing.Point(25, 33)
-        Me.photo_user_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.photo_user_beltarix.Name = "photo_user_beltarix"
-        Me.photo_user_beltarix.Size = New System.Drawing.Size(133, 138)
-        Me.photo_user_beltarix.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.photo_user_beltarix.TabIndex = 51
-        Me.photo_user_beltarix.TabStop = False
+        Me.photo_user_inno.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.photo_user_inno.BorderRadius = 6
+        Me.photo_user_inno.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.photo_user_inno.FillColor = System.Drawing.Color.Transparent
+        Me.photo_user_inno.Image = My.Resources.Resources.man
+        Me.photo_user_inno.ImageRotate = 0!
+        Me.photo_user_inno.Location = New System.Drawing.Point(25, 33)
+        Me.photo_user_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.photo_user_inno.Name = "photo_user_inno"
+        Me.photo_user_inno.Size = New System.Drawing.Size(133, 138)
+        Me.photo_user_inno.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.photo_user_inno.TabIndex = 51
+        Me.photo_user_inno.TabStop = False
         Me.Guna2ImageButton28.CheckedState.ImageSize = New System.Drawing.Size(64, 64)
         Me.Guna2ImageButton28.HoverState.ImageSize = New System.Drawing.Size(30, 30)
         Me.Guna2ImageButton28.Image = My.Resources.Resources.sync

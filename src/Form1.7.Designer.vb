@@ -84,51 +84,51 @@ Partial Class Form1
         Me.Label172.TabIndex = 98
         Me.Label172.Text = "Liste d'utilisateurs"
         '
-        'txtNom_user_p_beltarix
+        'txtNom_user_p_inno
         '
-        Me.txtNom_user_p_beltarix.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.txtNom_user_p_beltarix.BorderColor = System.Drawing.Color.SlateGray
-        Me.txtNom_user_p_beltarix.BorderRadius = 6
-        Me.txtNom_user_p_beltarix.BorderStyle = System.Drawing.Drawing2D.DashStyle.Dot
-        Me.txtNom_user_p_beltarix.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.txtNom_user_p_beltarix.DefaultText = ""
-        Me.txtNom_user_p_beltarix.DisabledState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(208, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(208, Byte), Integer))
-        Me.txtNom_user_p_beltarix.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(226, Byte), Integer), CType(CType(226, Byte), Integer))
-        Me.txtNom_user_p_beltarix.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer))
-        Me.txtNom_user_p_beltarix.DisabledState.PlaceholderForeColor = System.Drawing.Color.FromArgb(CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer))
-        Me.txtNom_user_p_beltarix.FillColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.txtNom_user_p_beltarix.FocusedState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtNom_user_p_beltarix.Font = New System.Drawing.Font("Segoe UI", 13.0!)
-        Me.txtNom_user_p_beltarix.ForeColor = System.Drawing.Color.Gainsboro
-        Me.txtNom_user_p_beltarix.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtNom_user_p_beltarix.Location = New System.Drawing.Point(5, 557)
-        Me.txtNom_user_p_beltarix.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
-        Me.txtNom_user_p_beltarix.Name = "txtNom_user_p_beltarix"
-        Me.txtNom_user_p_beltarix.PlaceholderText = ""
-        Me.txtNom_user_p_beltarix.ReadOnly = True
-        Me.txtNom_user_p_beltarix.SelectedText = ""
-        Me.txtNom_user_p_beltarix.Size = New System.Drawing.Size(321, 38)
-        Me.txtNom_user_p_beltarix.TabIndex = 93
+        Me.txtNom_user_p_inno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.txtNom_user_p_inno.BorderColor = System.Drawing.Color.SlateGray
+        Me.txtNom_user_p_inno.BorderRadius = 6
+        Me.txtNom_user_p_inno.BorderStyle = System.Drawing.Drawing2D.DashStyle.Dot
+        Me.txtNom_user_p_inno.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtNom_user_p_inno.DefaultText = ""
+        Me.txtNom_user_p_inno.DisabledState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(208, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(208, Byte), Integer))
+        Me.txtNom_user_p_inno.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(226, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.txtNom_user_p_inno.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.txtNom_user_p_inno.DisabledState.PlaceholderForeColor = System.Drawing.Color.FromArgb(CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.txtNom_user_p_inno.FillColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.txtNom_user_p_inno.FocusedState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtNom_user_p_inno.Font = New System.Drawing.Font("Segoe UI", 13.0!)
+        Me.txtNom_user_p_inno.ForeColor = System.Drawing.Color.Gainsboro
+        Me.txtNom_user_p_inno.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtNom_user_p_inno.Location = New System.Drawing.Point(5, 557)
+        Me.txtNom_user_p_inno.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.txtNom_user_p_inno.Name = "txtNom_user_p_inno"
+        Me.txtNom_user_p_inno.PlaceholderText = ""
+        Me.txtNom_user_p_inno.ReadOnly = True
+        Me.txtNom_user_p_inno.SelectedText = ""
+        Me.txtNom_user_p_inno.Size = New System.Drawing.Size(321, 38)
+        Me.txtNom_user_p_inno.TabIndex = 93
         '
-        'T_historique_beltarix
+        'T_historique_inno
         '
-        Me.T_historique_beltarix.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.T_historique_beltarix.Controls.Add(Me.Guna2ImageButton35)
-        Me.T_historique_beltarix.Controls.Add(Me.RB_Journaliers_User_Beltarix_treace)
-        Me.T_historique_beltarix.Controls.Add(Me.RB_Mensuel_U_beltarix_Trace)
-        Me.T_historique_beltarix.Controls.Add(Me.Guna2VScrollBar11)
-        Me.T_historique_beltarix.Controls.Add(Me.Date_trace_beltarix)
-        Me.T_historique_beltarix.Controls.Add(Me.Guna2Separator20)
-        Me.T_historique_beltarix.Controls.Add(Me.dtgv_users_beltarix)
-        Me.T_historique_beltarix.Controls.Add(Me.Guna2TextBox19)
-        Me.T_historique_beltarix.Controls.Add(Me.Guna2ImageButton30)
-        Me.T_historique_beltarix.ImageIndex = 2
-        Me.T_historique_beltarix.Location = New System.Drawing.Point(4, 44)
-        Me.T_historique_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.T_historique_beltarix.Name = "T_historique_beltarix"
-        Me.T_historique_beltarix.Size = New System.Drawing.Size(1118, 605)
-        Me.T_historique_beltarix.TabIndex = 2
-        Me.T_historique_beltarix.Text = "Users story"
+        Me.T_historique_inno.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.T_historique_inno.Controls.Add(Me.Guna2ImageButton35)
+        Me.T_historique_inno.Controls.Add(Me.RB_Journaliers_User_Inno_treace)
+        Me.T_historique_inno.Controls.Add(Me.RB_Mensuel_U_inno_Trace)
+        Me.T_historique_inno.Controls.Add(Me.Guna2VScrollBar11)
+        Me.T_historique_inno.Controls.Add(Me.Date_trace_inno)
+        Me.T_historique_inno.Controls.Add(Me.Guna2Separator20)
+        Me.T_historique_inno.Controls.Add(Me.dtgv_users_inno)
+        Me.T_historique_inno.Controls.Add(Me.Guna2TextBox19)
+        Me.T_historique_inno.Controls.Add(Me.Guna2ImageButton30)
+        Me.T_historique_inno.ImageIndex = 2
+        Me.T_historique_inno.Location = New System.Drawing.Point(4, 44)
+        Me.T_historique_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.T_historique_inno.Name = "T_historique_inno"
+        Me.T_historique_inno.Size = New System.Drawing.Size(1118, 605)
+        Me.T_historique_inno.TabIndex = 2
+        Me.T_historique_inno.Text = "Users story"
         '
         'Guna2ImageButton35
         '
@@ -145,38 +145,38 @@ Partial Class Form1
         Me.Guna2ImageButton35.Size = New System.Drawing.Size(62, 47)
         Me.Guna2ImageButton35.TabIndex = 120
         '
-        'RB_Journaliers_User_Beltarix_treace
+        'RB_Journaliers_User_Inno_treace
         '
-        Me.RB_Journaliers_User_Beltarix_treace.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RB_Journaliers_User_Beltarix_treace.AutoSize = True
-        Me.RB_Journaliers_User_Beltarix_treace.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RB_Journaliers_User_Beltarix_treace.ForeColor = System.Drawing.Color.LightGray
-        Me.RB_Journaliers_User_Beltarix_treace.Location = New System.Drawing.Point(567, 34)
-        Me.RB_Journaliers_User_Beltarix_treace.Name = "RB_Journaliers_User_Beltarix_treace"
-        Me.RB_Journaliers_User_Beltarix_treace.Size = New System.Drawing.Size(114, 28)
-        Me.RB_Journaliers_User_Beltarix_treace.TabIndex = 118
-        Me.RB_Journaliers_User_Beltarix_treace.TabStop = True
-        Me.RB_Journaliers_User_Beltarix_treace.Text = "Journalier"
-        Me.RB_Journaliers_User_Beltarix_treace.UseVisualStyleBackColor = True
+        Me.RB_Journaliers_User_Inno_treace.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RB_Journaliers_User_Inno_treace.AutoSize = True
+        Me.RB_Journaliers_User_Inno_treace.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RB_Journaliers_User_Inno_treace.ForeColor = System.Drawing.Color.LightGray
+        Me.RB_Journaliers_User_Inno_treace.Location = New System.Drawing.Point(567, 34)
+        Me.RB_Journaliers_User_Inno_treace.Name = "RB_Journaliers_User_Inno_treace"
+        Me.RB_Journaliers_User_Inno_treace.Size = New System.Drawing.Size(114, 28)
+        Me.RB_Journaliers_User_Inno_treace.TabIndex = 118
+        Me.RB_Journaliers_User_Inno_treace.TabStop = True
+        Me.RB_Journaliers_User_Inno_treace.Text = "Journalier"
+        Me.RB_Journaliers_User_Inno_treace.UseVisualStyleBackColor = True
         '
-        'RB_Mensuel_U_beltarix_Trace
+        'RB_Mensuel_U_inno_Trace
         '
-        Me.RB_Mensuel_U_beltarix_Trace.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RB_Mensuel_U_beltarix_Trace.AutoSize = True
-        Me.RB_Mensuel_U_beltarix_Trace.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RB_Mensuel_U_beltarix_Trace.ForeColor = System.Drawing.Color.LightGray
-        Me.RB_Mensuel_U_beltarix_Trace.Location = New System.Drawing.Point(731, 35)
-        Me.RB_Mensuel_U_beltarix_Trace.Name = "RB_Mensuel_U_beltarix_Trace"
-        Me.RB_Mensuel_U_beltarix_Trace.Size = New System.Drawing.Size(104, 28)
-        Me.RB_Mensuel_U_beltarix_Trace.TabIndex = 119
-        Me.RB_Mensuel_U_beltarix_Trace.TabStop = True
-        Me.RB_Mensuel_U_beltarix_Trace.Text = "Mensuel"
-        Me.RB_Mensuel_U_beltarix_Trace.UseVisualStyleBackColor = True
+        Me.RB_Mensuel_U_inno_Trace.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RB_Mensuel_U_inno_Trace.AutoSize = True
+        Me.RB_Mensuel_U_inno_Trace.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RB_Mensuel_U_inno_Trace.ForeColor = System.Drawing.Color.LightGray
+        Me.RB_Mensuel_U_inno_Trace.Location = New System.Drawing.Point(731, 35)
+        Me.RB_Mensuel_U_inno_Trace.Name = "RB_Mensuel_U_inno_Trace"
+        Me.RB_Mensuel_U_inno_Trace.Size = New System.Drawing.Size(104, 28)
+        Me.RB_Mensuel_U_inno_Trace.TabIndex = 119
+        Me.RB_Mensuel_U_inno_Trace.TabStop = True
+        Me.RB_Mensuel_U_inno_Trace.Text = "Mensuel"
+        Me.RB_Mensuel_U_inno_Trace.UseVisualStyleBackColor = True
         '
         'Guna2VScrollBar11
         '
         Me.Guna2VScrollBar11.AutoRoundedCorners = True
-        Me.Guna2VScrollBar11.BindingContainer = Me.dtgv_users_beltarix
+        Me.Guna2VScrollBar11.BindingContainer = Me.dtgv_users_inno
         Me.Guna2VScrollBar11.BorderRadius = 9
         Me.Guna2VScrollBar11.FillColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         Me.Guna2VScrollBar11.InUpdate = False
@@ -191,19 +191,19 @@ Partial Class Form1
         Me.Guna2VScrollBar11.ThumbStyle = Guna.UI2.WinForms.Enums.ThumbStyle.None
         Me.Guna2VScrollBar11.Value = 1
         '
-        'dtgv_users_beltarix
+        'dtgv_users_inno
         '
-        Me.dtgv_users_beltarix.AllowUserToAddRows = False
-        Me.dtgv_users_beltarix.AllowUserToDeleteRows = False
+        Me.dtgv_users_inno.AllowUserToAddRows = False
+        Me.dtgv_users_inno.AllowUserToDeleteRows = False
         DataGridViewCellStyle17.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle17.ForeColor = System.Drawing.Color.DarkGray
         DataGridViewCellStyle17.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle17.SelectionForeColor = System.Drawing.Color.LightGray
-        Me.dtgv_users_beltarix.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle17
-        Me.dtgv_users_beltarix.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.dtgv_users_inno.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle17
+        Me.dtgv_users_inno.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dtgv_users_beltarix.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.dtgv_users_inno.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle18.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle18.Font = New System.Drawing.Font("Century Gothic", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -212,9 +212,9 @@ Partial Class Form1
         DataGridViewCellStyle18.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle18.SelectionForeColor = System.Drawing.Color.Gray
         DataGridViewCellStyle18.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dtgv_users_beltarix.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle18
-        Me.dtgv_users_beltarix.ColumnHeadersHeight = 50
-        Me.dtgv_users_beltarix.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
+        Me.dtgv_users_inno.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle18
+        Me.dtgv_users_inno.ColumnHeadersHeight = 50
+        Me.dtgv_users_inno.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
         DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle19.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle19.Font = New System.Drawing.Font("Century Gothic", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -222,51 +222,51 @@ Partial Class Form1
         DataGridViewCellStyle19.SelectionBackColor = System.Drawing.Color.Gray
         DataGridViewCellStyle19.SelectionForeColor = System.Drawing.Color.White
         DataGridViewCellStyle19.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dtgv_users_beltarix.DefaultCellStyle = DataGridViewCellStyle19
-        Me.dtgv_users_beltarix.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_users_beltarix.Location = New System.Drawing.Point(2, 106)
-        Me.dtgv_users_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.dtgv_users_beltarix.Name = "dtgv_users_beltarix"
-        Me.dtgv_users_beltarix.ReadOnly = True
-        Me.dtgv_users_beltarix.RowHeadersVisible = False
-        Me.dtgv_users_beltarix.RowHeadersWidth = 21
+        Me.dtgv_users_inno.DefaultCellStyle = DataGridViewCellStyle19
+        Me.dtgv_users_inno.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_users_inno.Location = New System.Drawing.Point(2, 106)
+        Me.dtgv_users_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.dtgv_users_inno.Name = "dtgv_users_inno"
+        Me.dtgv_users_inno.ReadOnly = True
+        Me.dtgv_users_inno.RowHeadersVisible = False
+        Me.dtgv_users_inno.RowHeadersWidth = 21
         DataGridViewCellStyle20.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
         DataGridViewCellStyle20.ForeColor = System.Drawing.Color.DarkGray
         DataGridViewCellStyle20.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
         DataGridViewCellStyle20.SelectionForeColor = System.Drawing.Color.LightGray
-        Me.dtgv_users_beltarix.RowsDefaultCellStyle = DataGridViewCellStyle20
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Segoe UI Symbol", 9.0!)
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.ForeColor = System.Drawing.Color.Silver
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(15, 0, 0, 0)
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_users_beltarix.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.dtgv_users_beltarix.RowTemplate.Height = 40
-        Me.dtgv_users_beltarix.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.dtgv_users_beltarix.Size = New System.Drawing.Size(1097, 509)
-        Me.dtgv_users_beltarix.TabIndex = 97
-        Me.dtgv_users_beltarix.ThemeStyle.AlternatingRowsStyle.BackColor = System.Drawing.Color.White
-        Me.dtgv_users_beltarix.ThemeStyle.AlternatingRowsStyle.Font = Nothing
-        Me.dtgv_users_beltarix.ThemeStyle.AlternatingRowsStyle.ForeColor = System.Drawing.Color.Empty
-        Me.dtgv_users_beltarix.ThemeStyle.AlternatingRowsStyle.SelectionBackColor = System.Drawing.Color.Empty
-        Me.dtgv_users_beltarix.ThemeStyle.AlternatingRowsStyle.SelectionForeColor = System.Drawing.Color.Empty
-        Me.dtgv_users_beltarix.ThemeStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.dtgv_users_beltarix.ThemeStyle.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.BorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.ForeColor = System.Drawing.Color.White
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.HeaightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dtgv_users_beltarix.ThemeStyle.HeaderStyle.Height = 50
-        Me.dtgv_users_beltarix.ThemeStyle.ReadOnly = True
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.BackColor = System.Drawing.Color.White
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.BorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.Height = 40
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.dtgv_users_beltarix.ThemeStyle.RowsStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.dtgv_users_inno.RowsDefaultCellStyle = DataGridViewCellStyle20
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(27, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(43, Byte), Integer))
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Segoe UI Symbol", 9.0!)
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.ForeColor = System.Drawing.Color.Silver
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(15, 0, 0, 0)
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_users_inno.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.dtgv_users_inno.RowTemplate.Height = 40
+        Me.dtgv_users_inno.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.dtgv_users_inno.Size = New System.Drawing.Size(1097, 509)
+        Me.dtgv_users_inno.TabIndex = 97
+        Me.dtgv_users_inno.ThemeStyle.AlternatingRowsStyle.BackColor = System.Drawing.Color.White
+        Me.dtgv_users_inno.ThemeStyle.AlternatingRowsStyle.Font = Nothing
+        Me.dtgv_users_inno.ThemeStyle.AlternatingRowsStyle.ForeColor = System.Drawing.Color.Empty
+        Me.dtgv_users_inno.ThemeStyle.AlternatingRowsStyle.SelectionBackColor = System.Drawing.Color.Empty
+        Me.dtgv_users_inno.ThemeStyle.AlternatingRowsStyle.SelectionForeColor = System.Drawing.Color.Empty
+        Me.dtgv_users_inno.ThemeStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.dtgv_users_inno.ThemeStyle.GridColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(57, Byte), Integer))
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(100, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.BorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.ForeColor = System.Drawing.Color.White
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.HeaightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.dtgv_users_inno.ThemeStyle.HeaderStyle.Height = 50
+        Me.dtgv_users_inno.ThemeStyle.ReadOnly = True
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.BackColor = System.Drawing.Color.White
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.BorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.Height = 40
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(229, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.dtgv_users_inno.ThemeStyle.RowsStyle.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(71, Byte), Integer), CType(CType(69, Byte), Integer), CType(CType(94, Byte), Integer))
         '
         'DataGridViewTextBoxColumn11
         '
@@ -295,21 +295,21 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         Me.DataGridViewTextBoxColumn14.ReadOnly = True
         '
-        'Date_trace_beltarix
+        'Date_trace_inno
         '
-        Me.Date_trace_beltarix.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Date_trace_beltarix.BorderRadius = 7
-        Me.Date_trace_beltarix.Checked = True
-        Me.Date_trace_beltarix.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.Date_trace_beltarix.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.Date_trace_beltarix.Location = New System.Drawing.Point(878, 34)
-        Me.Date_trace_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.Date_trace_beltarix.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
-        Me.Date_trace_beltarix.MinDate = New Date(1753, 1, 1, 0, 0, 0, 0)
-        Me.Date_trace_beltarix.Name = "Date_trace_beltarix"
-        Me.Date_trace_beltarix.Size = New System.Drawing.Size(138, 36)
-        Me.Date_trace_beltarix.TabIndex = 110
-        Me.Date_trace_beltarix.Value = New Date(2025, 6, 19, 5, 34, 42, 380)
+        Me.Date_trace_inno.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Date_trace_inno.BorderRadius = 7
+        Me.Date_trace_inno.Checked = True
+        Me.Date_trace_inno.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Date_trace_inno.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Date_trace_inno.Location = New System.Drawing.Point(878, 34)
+        Me.Date_trace_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.Date_trace_inno.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.Date_trace_inno.MinDate = New Date(1753, 1, 1, 0, 0, 0, 0)
+        Me.Date_trace_inno.Name = "Date_trace_inno"
+        Me.Date_trace_inno.Size = New System.Drawing.Size(138, 36)
+        Me.Date_trace_inno.TabIndex = 110
+        Me.Date_trace_inno.Value = New Date(2025, 6, 19, 5, 34, 42, 380)
         '
         'Guna2Separator20
         '
@@ -367,16 +367,16 @@ Partial Class Form1
         Me.Guna2ImageButton30.Size = New System.Drawing.Size(68, 44)
         Me.Guna2ImageButton30.TabIndex = 112
         '
-        'T_Programmes_beltarix
+        'T_Programmes_inno
         '
-        Me.T_Programmes_beltarix.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
-        Me.T_Programmes_beltarix.ImageIndex = 8
-        Me.T_Programmes_beltarix.Location = New System.Drawing.Point(4, 44)
-        Me.T_Programmes_beltarix.Margin = New System.Windows.Forms.Padding(2)
-        Me.T_Programmes_beltarix.Name = "T_Programmes_beltarix"
-        Me.T_Programmes_beltarix.Size = New System.Drawing.Size(1118, 605)
-        Me.T_Programmes_beltarix.TabIndex = 3
-        Me.T_Programmes_beltarix.Text = " Orgnisattion"
+        Me.T_Programmes_inno.BackColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(23, Byte), Integer), CType(CType(28, Byte), Integer))
+        Me.T_Programmes_inno.ImageIndex = 8
+        Me.T_Programmes_inno.Location = New System.Drawing.Point(4, 44)
+        Me.T_Programmes_inno.Margin = New System.Windows.Forms.Padding(2)
+        Me.T_Programmes_inno.Name = "T_Programmes_inno"
+        Me.T_Programmes_inno.Size = New System.Drawing.Size(1118, 605)
+        Me.T_Programmes_inno.TabIndex = 3
+        Me.T_Programmes_inno.Text = " Orgnisattion"
         '
         'Guna2Elipse1
         '

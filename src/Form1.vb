@@ -31,6 +31,19 @@ Partial Public Class Form1
     ''' </summary>
     Dim wordPattern As String = "[\p{L}\p{M}'-]+"
     Dim contextMenu As New ContextMenuStrip()
+    Dim hunspell As Hunspell
+    Const WM_SETREDRAW As Integer = &HB
+
+    ' SendMessage for the one message this form sends, WM_SETREDRAW, done with the control's own
+    ' members so that it also runs where no user32 exists: 0 suspends the control's layout while
+    ' the words are recoloured, 1 resumes it.
+    Private Function SendMessage(hWnd As IntPtr, msg As Integer, wParam As IntPtr, lParam As IntPtr) As IntPtr
+        Dim c As Control = Control.FromHandle(hWnd)
+        If msg = WM_SETREDRAW AndAlso c IsNot Nothing Then
+            If wParam = IntPtr.Zero Then c.SuspendLayout() Else c.ResumeLayout()
+        End If
+        Return IntPtr.Zero
+    End Function
 
     Public Sub New()
         InitializeComponent()
@@ -68,11 +81,11 @@ Partial Public Class Form1
         'STATISTIQUE SEXE DES USERS///////////////////////////
         AfficherStatSexeUtilisateurs_(lab_idbar.Text, lblHUtil, lblFUtil, lblTUtil)
 
-        afficher_User_beltarix(dtgv_user_beltarix)
+        afficher_User_inno(dtgv_user_inno)
         afficher_Userconfig(dtgv_User_conf)
         afficher_Barreau_configure(dtgv_Bar)
         afficher_Barreau_pour_Reabonnement(dtgv_Ab)
-        afficher_User_beltarix_listview(ListView2)
+        afficher_User_inno_listview(ListView2)
         'sessions
         ChargerSessionsParBarreau_(cosesion_candidat, lab_idbar.Text)
         ChargerSessionsParBarreau_(cosession_Acc, lab_idbar.Text)
@@ -382,10 +395,10 @@ Partial Public Class Form1
         cc.Connect()
         Dim Conn = cc.GetSQLiteConnection()
         ' Récupérer toutes les tables synchronisables
-        Dim tables = ObtenirListeTables(Conn)
+        Dim tables = SynchronisationManager.ObtenirListeTables(Conn)
         ' Ajouter la colonne Synced aux tables qui ne l'ont pas encore
         For Each tableName In tables
-            AjouterColonneSynced(Conn, tableName)
+            SyncHelper.AjouterColonneSynced(Conn, tableName)
         Next
         ' Fade-in une seule fois à l'ouverture
         fadingOut = True
