@@ -56,7 +56,7 @@ Public Class FrmConnexion_Admin
             Using r = cmd.ExecuteReader()
                 If r.Read() Then
                     For i = 0 To r.FieldCount - 1
-                        droit(r.GetName(i).ToLower()) = Not IsDBNull(r(i)) AndAlso Convert.ToInt32(r(i)) = 1
+                        droit(r.GetName(i).ToLower()) = {"1", "True"}.Contains($"{r(i)}")
                     Next
                 End If
             End Using

@@ -5,4 +5,4 @@ cd "$(dirname "$0")/.."
 dotnet build tests/QUAREVAN.Tests/QUAREVAN.Tests.vbproj -nologo -v q -clp:ErrorsOnly
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export HOME="$(mktemp -d)" MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1920x1080x24" mono "$runner" tests/QUAREVAN.Tests/bin/Debug/net48/QUAREVAN.Tests.dll -noappdomain -parallel none "$@"
+xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" tests/QUAREVAN.Tests/bin/Debug/net48/QUAREVAN.Tests.dll -noappdomain -parallel none "$@"

@@ -13,8 +13,12 @@ Public Module App
     Public ReadOnly Reponses As New Queue(Of DialogResult)
     Private WithEvents Surveillance As System.Windows.Forms.Timer
 
+    ''' <summary>Starts the program once; later calls put the login form back if a test left another.</summary>
     Public Sub Demarrer()
-        If Fenetre IsNot Nothing Then Return
+        If Fenetre IsNot Nothing Then
+            If Connexion() Is Nothing Then Ui(Sub() Fenetre.Openchildreform(New QUAREVAN.FrmConnexion()))
+            Return
+        End If
         Dim pret As New ManualResetEventSlim()
         Dim t As New Thread(Sub()
                                 ' The first Idle of the program's thread comes once Form1 is shown

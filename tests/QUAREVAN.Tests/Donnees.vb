@@ -57,13 +57,22 @@ Public Module Donnees
                  idbar, "AB" & idbar, jours, Date.Now.AddDays(-depuis), Date.Now.AddDays(jours - depuis), If(active, 1, 0))
     End Sub
 
+    ''' <summary>The login form hosted in Form1's panel, if one is shown.</summary>
+    Public Function Connexion() As QUAREVAN.FrmConnexion
+        Return Ui(Function() Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmConnexion)().FirstOrDefault(Function(f) Not f.IsDisposed AndAlso f.Visible))
+    End Function
+
     ''' <summary>Logs in through the login form the program shows, as a person would.</summary>
     Public Sub Connecter(email As String, pw As String)
         Ui(Sub()
-               Dim f = Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmConnexion)().First()
+               Dim f = Connexion()
                f.txtEmail.Text = email
                f.txtPassword.Text = pw
                f.btnConnexion.PerformClick()
            End Sub)
+    End Sub
+    ''' <summary>Logs out through the dashboard's button, answering Yes, back to the login form.</summary>
+    Public Sub Deconnecter()
+        Ui(Sub() Fenetre.Guna2GradientButton14.PerformClick())
     End Sub
 End Module
