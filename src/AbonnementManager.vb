@@ -262,7 +262,7 @@ Public Class AbonnementManager
             }
 
             Using client As HttpClient = CreateClient()
-                Dim url As String = $"{"https://portail.example/barreau/"}api_v3.php"
+                Dim url As String = $"{My.Settings.PortailUrl}api_v3.php"
 
                 Dim jsonReq As String = Newtonsoft.Json.JsonConvert.SerializeObject(payload)
                 Dim content As New StringContent(jsonReq, Encoding.UTF8, "application/json")
@@ -603,7 +603,7 @@ Veuillez renouveler pour continuer.",
         }
 
             Using client As HttpClient = CreateClient()
-                Dim url As String = $"{"https://portail.example/barreau/"}sync_activation.php"
+                Dim url As String = $"{My.Settings.PortailUrl}sync_activation.php"
                 Dim jsonReq As String = Newtonsoft.Json.JsonConvert.SerializeObject(payload)
                 Dim content As New StringContent(jsonReq, Encoding.UTF8, "application/json")
 

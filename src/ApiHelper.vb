@@ -11,7 +11,7 @@ Imports System.Net
 ''' </summary>
 Public Class ApiHelper
     ' 🔐 Configuration serveur
-    Public Const BaseUrl As String = "https://sync-server.example/barreau/"
+    Public Shared ReadOnly BaseUrl As String = My.Settings.SyncServerUrl
     Public Shared ReadOnly ApiKey As String = "YOUR_API_KEY"
 
     ' 🎯 Fabrique un HttpClient avec timeout de 5 minutes

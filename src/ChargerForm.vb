@@ -25,7 +25,7 @@ Partial Module ChargerForm
         ' Failures include no network, a DNS error, a non-success status or a timeout. The request
         ' blocks the calling thread until it gets a response or times out.
         Dim request As System.Net.WebRequest
-        request = System.Net.WebRequest.Create(New Uri("https://www.google.com/"))
+        request = System.Net.WebRequest.Create(New Uri(My.Settings.InternetCheckUrl))
         Try
             ' Only reachability matters, so the response is closed at once to free the connection.
             request.GetResponse().Close()

@@ -945,7 +945,7 @@ Public Class CommandClass_
             cmd.ExecuteNonQuery()
 
             ' --- QR du vote ---
-            Dim qrUrl As String = $"https://sync.example/barreau/qrvote_get.php?idvote={idvote}"
+            Dim qrUrl As String = $"{My.Settings.SyncUrl}qrvote_get.php?idvote={idvote}"
 
             Form1.Pic_Qr.Image = Nothing
             ChargerForm.cc.GenererQRCode(qrUrl, Form1.Pic_Qr)
@@ -2308,7 +2308,7 @@ Public Class CommandClass_
 
             Using client = CreateClient()
 
-                Dim url = "https://sync.example/barreau/sync_push.php?table=notification"
+                Dim url = My.Settings.SyncUrl & "sync_push.php?table=notification"
 
                 Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(n)
                 Dim content = New StringContent(json, System.Text.Encoding.UTF8, "application/json")
@@ -2358,7 +2358,7 @@ Public Class CommandClass_
 
             Using client = CreateClient()
 
-                Dim url = "https://sync.example/barreau/sync_push.php?table=vote"
+                Dim url = My.Settings.SyncUrl & "sync_push.php?table=vote"
 
                 Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(v)
                 Dim content = New StringContent(json, System.Text.Encoding.UTF8, "application/json")

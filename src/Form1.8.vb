@@ -517,7 +517,7 @@ Partial Public Class Form1
 
                 ' Encodage des valeurs pour l'URL
                 Dim ht As String = String.Join("&", parametres.AllKeys.Select(Function(k) k & "=" & WebUtility.UrlEncode(parametres(k))))
-                Dim link As String = "https://votes.example/barreau/stat_vote.php?" & ht
+                Dim link As String = My.Settings.VotesUrl & "stat_vote.php?" & ht
 
                 Dim response As String = MsgBox("Voulez-vous generer un QR code pour partager le direct ?", vbQuestion + vbYesNo, "Fermeture")
 

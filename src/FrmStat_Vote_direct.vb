@@ -4,7 +4,7 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
 Public Class FrmStat_Vote_direct
-    Private ReadOnly apiUrl As String = "https://votes.example/barreau/stat_vote_client.php"
+    Private ReadOnly apiUrl As String = My.Settings.VotesUrl & "stat_vote_client.php"
     Public Property Type_elec As String
     Private ReadOnly photoCache As New Dictionary(Of Integer, Image)
     Private WithEvents RefreshTimer As New Timer With {.Interval = 20000}

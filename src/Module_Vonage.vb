@@ -11,26 +11,26 @@ Module VonageMultiChannelVB
     Private apiKey As String = "YOUR_VONAGE_API_KEY"
     Private apiSecret As String = "YOUR_VONAGE_API_SECRET"
     Private vonageNumber As String = "+15555550100"
-    Private emailFrom As String = "contact@mail.example"
+    Private emailFrom As String = My.Settings.EmailFrom
     Private emailFromName As String = "Mon BarreauApp"
-    Private smtpHost As String = "smtp.mail.example"
-    Private smtpPort As Integer = 587
-    Private smtpUser As String = "contact@mail.example"
-    Private smtpPass As String = "YOUR_SMTP_PASSWORD"
+    Private smtpHost As String = My.Settings.SmtpHost
+    Private smtpPort As Integer = My.Settings.SmtpPort
+    Private smtpUser As String = My.Settings.SmtpUser
+    Private smtpPass As String = My.Settings.SmtpPass
 
     ' --- ENVOI EMAIL ---
     Public Sub EnvoyerEmail(toEmail As String, subject As String, body As String)
         ' Any failure is shown in a message box and not rethrown, so callers get no exception.
         Try
             ' With EnableSsl on port 587, SmtpClient upgrades the connection through STARTTLS.
-            Dim smtpClient As New SmtpClient("smtp.mail.example") With {
-            .Port = 587,
+            Dim smtpClient As New SmtpClient(smtpHost) With {
+            .Port = smtpPort,
             .EnableSsl = True,
-            .Credentials = New NetworkCredential("no-reply@mail.example", "YOUR_SMTP_PASSWORD")
+            .Credentials = New NetworkCredential(smtpUser, smtpPass)
         }
 
             Dim mail As New MailMessage() With {
-            .From = New MailAddress("no-reply@mail.example", "Barreau"),
+            .From = New MailAddress(emailFrom, emailFromName),
             .Subject = subject,
             .Body = body,
             .IsBodyHtml = False
@@ -47,14 +47,14 @@ Module VonageMultiChannelVB
 
     Public Sub EnvoyerEmail_Abonnement(toEmail As String, subject As String, body As String)
         Try
-            Dim smtpClient As New SmtpClient("smtp.mail.example") With {
-            .Port = 587,
+            Dim smtpClient As New SmtpClient(smtpHost) With {
+            .Port = smtpPort,
             .EnableSsl = True,
-            .Credentials = New NetworkCredential("no-reply@mail.example", "YOUR_SMTP_PASSWORD")
+            .Credentials = New NetworkCredential(smtpUser, smtpPass)
         }
 
             Dim mail As New MailMessage() With {
-            .From = New MailAddress("no-reply@mail.example", "Barreau"),
+            .From = New MailAddress(emailFrom, emailFromName),
             .Subject = subject,
             .Body = body,
             .IsBodyHtml = False

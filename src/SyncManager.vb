@@ -59,7 +59,7 @@ Public Class SyncManager
         Try
             Task.Run(Sub()
                          Try
-                             Dim url As String = "https://sync-server.example/barreau/nettoyeur_images.php?token=YOUR_CLEANUP_TOKEN"
+                             Dim url As String = My.Settings.SyncServerUrl & "nettoyeur_images.php?token=YOUR_CLEANUP_TOKEN"
                              Using client As New System.Net.WebClient()
                                  client.DownloadString(url)
                              End Using

@@ -19,6 +19,7 @@ Public Module App
             If Connexion() Is Nothing Then Ui(Sub() Fenetre.Openchildreform(New QUAREVAN.FrmConnexion()))
             Return
         End If
+        Serveur.Demarrer()
         Dim pret As New ManualResetEventSlim()
         Dim t As New Thread(Sub()
                                 ' The first Idle of the program's thread comes once Form1 is shown
@@ -57,6 +58,21 @@ Public Module App
             Lus = String.Join(vbLf, Messages)
             Messages.Clear()
         End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' Waits (up to 30 s) until a message holding texte has been shown, for work that goes on after
+    ''' the handler returns; gives the messages shown and forgets them.
+    ''' </summary>
+    Public Function Attendre(texte As String) As String
+        Dim limite = Date.Now.AddSeconds(30)
+        Do
+            SyncLock Messages
+                If Messages.Any(Function(m) m.Contains(texte)) Then Return Lus()
+            End SyncLock
+            Thread.Sleep(100)
+        Loop While Date.Now < limite
+        Return Lus()
     End Function
 
     Private Sub Surveillance_Tick(sender As Object, e As EventArgs) Handles Surveillance.Tick

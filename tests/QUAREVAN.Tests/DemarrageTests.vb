@@ -60,16 +60,32 @@ Public Class DemarrageTests
     End Sub
 
     <Fact>
-    Public Sub J03_un_code_de_reabonnement_faux_est_refuse()
+    Public Sub J03_un_code_de_reabonnement_est_refuse_en_ligne_et_hors_ligne()
         Barreau("B03", "j03@barreau.example", "secret", active:=False)
+        Dim reabonner = Sub()
+                            Dim f = Connexion()
+                            f.txtEmail.Text = "j03@barreau.example"
+                            f.txtPassword.Text = "secret"
+                            f.txtCode.Text = "ABB03"
+                            f.btnReabonner.PerformClick()
+                        End Sub
         Lus()
-        Ui(Sub()
-               Dim f = Connexion()
-               f.txtEmail.Text = "j03@barreau.example"
-               f.txtPassword.Text = "secret"
-               f.txtCode.Text = "CODE-FAUX"
-               f.btnReabonner.PerformClick()
-           End Sub)
+        ' Online the licence server (its stand-in always refuses) decides.
+        Ui(reabonner)
+        Assert.Contains("Échec de l'activation", Attendre("Échec de l'activation"))
+        ' Offline the code is checked against the subscription stored here: a wrong one is refused.
+        Dim enLigne = QUAREVAN.My.Settings.InternetCheckUrl
+        QUAREVAN.My.MySettings.Default("InternetCheckUrl") = "http://127.0.0.1:1/"
+        Try
+            Ui(Sub()
+                   Connexion().txtEmail.Text = "j03@barreau.example"
+                   Connexion().txtPassword.Text = "secret"
+                   Connexion().txtCode.Text = "CODE-FAUX"
+                   Connexion().btnReabonner.PerformClick()
+               End Sub)
+        Finally
+            QUAREVAN.My.MySettings.Default("InternetCheckUrl") = enLigne
+        End Try
         Assert.Contains("n'est pas valide", Lus())
         Assert.Equal(0L, Lire("SELECT abonnement_active FROM abonnement WHERE idbar='B03'")(0)(0))
     End Sub
