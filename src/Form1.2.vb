@@ -497,6 +497,7 @@ WHERE entity_type='avocat'
             ' The card is cleared first, so a failed match never shows the previous lawyer's data.
             cc.annuler(T_Cartes)
             CoSexe_Av_Carte.Text = Nothing
+            txtid_Av_Carte.Text = ""
             photo_A_carte.Image = My.Resources.add_user
 
             Dim verific As New DPFP.Verification.Verification

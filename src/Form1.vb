@@ -222,8 +222,8 @@ Partial Public Class Form1
 
             End Using
             ' The photo path follows a fixed layout. For idbar 3 and lawyer AV001 it is
-            ' imagesFolder\barreau_3\avocat_AV001_photo.png.
-            imgPath = Path.Combine(imagesFolder, $"barreau_{lab_idbar.Text}\avocat_{txtid_A_Biom.Text}_photo.png")
+            ' imagesFolder\barreau_3\avocat_AV001_photo.jpg.
+            imgPath = Path.Combine(imagesFolder, $"barreau_{lab_idbar.Text}\avocat_{txtid_A_Biom.Text}_photo.jpg")
             If File.Exists(imgPath) Then
                 Using fs As New Bitmap(imgPath)
 

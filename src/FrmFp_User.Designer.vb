@@ -44,7 +44,6 @@ Partial Class FrmFp_User
         Me.EnrollmentControl1.AutoSize = True
         Me.EnrollmentControl1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.EnrollmentControl1.BackColor = System.Drawing.Color.FromArgb(CType(CType(125, Byte), Integer), CType(CType(137, Byte), Integer), CType(CType(149, Byte), Integer))
-        Me.EnrollmentControl1.Enabled = False
         Me.EnrollmentControl1.EnrolledFingerMask = 0
         Me.EnrollmentControl1.Location = New System.Drawing.Point(17, 13)
         Me.EnrollmentControl1.Margin = New System.Windows.Forms.Padding(3568, 4361, 3568, 4361)

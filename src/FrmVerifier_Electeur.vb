@@ -44,9 +44,7 @@ Public Class FrmVerifier_Electeur
                         template.DeSerialize(CType(Reader("FTemp"), Byte()))
                         LoadedTemplates(Form1.Lab_idavocat.Text) = template
                         ' The check-mark animation is started once for every template row read.
-                        Task.Run(Sub()
-                                     AnimateTransition(PictureBox2, My.Resources.mark)
-                                 End Sub)
+                        AnimateTransition(PictureBox2, My.Resources.mark)
                     End While
                 End Using
             End Using
