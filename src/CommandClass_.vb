@@ -449,7 +449,7 @@ Public Class CommandClass_
 
         Try
             Connect()
-            Dim avoueDateVal As String = If(statut = "à la liste", date_serment2, Nothing)
+            Dim avoueDateVal As String = If(statut = "au tableau", date_serment2, Nothing)
 
             Using trans As SQLite.SQLiteTransaction = con.BeginTransaction()
                 Try

@@ -288,12 +288,13 @@ WHERE entity_type='avocat'
             End If
 
             ' Encodes a fresh copy, so the output never goes through the source image's own file.
-            ' A Nothing source throws here and ends in the False branch.
-            Using bmp As New Bitmap(sourceImage)
+            ' A Nothing source throws here and ends in the False branch. The file is written through
+            ' a FileStream: under Mono, GDI+ takes a path as given, so a "\" in it names no folder.
+            Using bmp As New Bitmap(sourceImage), fs As New FileStream(fullPath, FileMode.Create)
                 Dim jpgEncoder As ImageCodecInfo = ObtenirEncodeur(ImageFormat.Jpeg)
                 Dim encoderParams As New EncoderParameters(1)
                 encoderParams.Param(0) = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, qualite)
-                bmp.Save(fullPath, jpgEncoder, encoderParams)
+                bmp.Save(fs, jpgEncoder, encoderParams)
             End Using
 
             Return True
@@ -466,7 +467,7 @@ WHERE entity_type='avocat'
         v.BackColor = SystemColors.Control
     End Sub
 
-    Private Sub ResetControlBackColor(sender As Object, e As EventArgs)
+    Private Sub ResetControlBackColor(sender As Object, e As EventArgs) Handles resetTimer.Tick
         setcolor(VerificationControl1)
         ' One-shot: the timer stops after restoring the colour once.
         resetTimer.Stop()

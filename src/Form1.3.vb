@@ -337,7 +337,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub txtrecherche_carte_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtrecherche_carte_KeyDown(sender As Object, e As KeyEventArgs) Handles txtrecherche_carte.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True ' Empêche le beep
             importerAvocat_Pour_carte(txtrecherche_carte.Text)
@@ -352,7 +352,7 @@ Partial Public Class Form1
         SetupAutocompleteCustom_Enregistrement(txtRecherce_Av_Enr)
     End Sub
 
-    Private Sub txtrecherche_carte_Enter(sender As Object, e As EventArgs)
+    Private Sub txtrecherche_carte_Enter(sender As Object, e As EventArgs) Handles txtrecherche_carte.Enter
         SetupAutocompleteCustom_Carte(txtrecherche_carte)
     End Sub
 

@@ -97,8 +97,9 @@ Partial Public Class Form1
             ' Saving a fresh Bitmap copy instead of sourceImage avoids writing through an image
             ' that GDI+ may still tie to its source file or stream.
             Using bitmap As New Bitmap(sourceImage)
-                Using copy As New Bitmap(bitmap)
-                    copy.Save(fullPath, System.Drawing.Imaging.ImageFormat.Png)
+                ' Through a FileStream, as in SaveImageCompressedSafe (Mono's GDI+ keeps a "\" as it is).
+                Using copy As New Bitmap(bitmap), fs As New System.IO.FileStream(fullPath, System.IO.FileMode.Create)
+                    copy.Save(fs, System.Drawing.Imaging.ImageFormat.Png)
                 End Using
             End Using
 

@@ -511,7 +511,7 @@ Partial Public Class Form1
     Dim fadingOut As Boolean = False
     Dim fadingIn As Boolean = False
     Dim myToolTip As New ToolTip()
-    Dim resetTimer As New System.Windows.Forms.Timer()
+    Dim WithEvents resetTimer As New System.Windows.Forms.Timer()
 
     Private Sub btnmax_Click_1(sender As Object, e As EventArgs) Handles btnmax.Click
         If Not isMaximized Then

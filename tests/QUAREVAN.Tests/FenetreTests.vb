@@ -1,0 +1,70 @@
+''' <summary>J07 the main window, J44 the dashboard.</summary>
+Public Class FenetreTests
+
+    Public Sub New()
+        App.Demarrer()
+    End Sub
+
+    <Fact>
+    Public Sub J07_barre_laterale_agrandir_reduire_et_titre_de_la_page()
+        Barreau("B07", "j07@barreau.example", "secret")
+        Connecter("j07@barreau.example", "secret")
+        Ui(Sub()
+               Dim largeur = Fenetre.Menu_.TabButtonSize.Width
+               Fenetre.Guna2ImageButton19.PerformClick()
+               Assert.Equal(280 - largeur, Fenetre.Menu_.TabButtonSize.Width)
+               Fenetre.Guna2ImageButton19.PerformClick()
+               Assert.Equal(largeur, Fenetre.Menu_.TabButtonSize.Width)
+
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Finance
+               Assert.Equal("FINANCE", Fenetre.Lab_titre.Text)
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Parametres
+               Fenetre.tabcontole_.SelectedTab = Fenetre.TabPage14
+               Fenetre.Guna2TabControl7.SelectedTab = Fenetre.T_Echeance
+               Assert.Equal("CRÉATION ECHÉANCE", Fenetre.Lab_titre.Text)
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Dashboard
+           End Sub)
+
+        ' Maximise, then restore. (Minimising can't be seen under Xvfb, which has no window manager.)
+        Dim avant = Ui(Function() Fenetre.Bounds)
+        Ui(Sub() Fenetre.btnmax.PerformClick())
+        Dim agrandie = Ui(Function() Fenetre.Bounds)
+        Ui(Sub() Fenetre.btnmax.PerformClick())
+        Assert.Equal(Ui(Function() Screen.FromControl(Fenetre).WorkingArea), agrandie)
+        Assert.Equal(avant, Ui(Function() Fenetre.Bounds))
+    End Sub
+
+    <Fact>
+    Public Sub J44_le_tableau_de_bord_compte_les_avocats_et_les_utilisateurs_puis_se_rafraichit()
+        Barreau("B44", "j44@barreau.example", "secret")
+        Barreau("B44x", "j44x@barreau.example", "secret")
+        AvocatsTests.Avocat("AV44A", "MUTOMBO", "ILUNGA", "Marc", "M", "à la liste", "B44")
+        AvocatsTests.Avocat("AV44B", "TSHIBANDA", "MBALA", "Eric", "M", "à la liste", "B44")
+        AvocatsTests.Avocat("AV44C", "MAKAYA", "NGOMA", "Julie", "F", "au tableau", "B44")
+        AvocatsTests.Avocat("AV44X", "BOKETSHU", "ELONGA", "Paul", "M", "au tableau", "B44x")
+        Executer("INSERT INTO utilisateur (idutilisateur, Prenom, Nom, Sexe, email_, Password_, Profil, idbar, Etat, is_deleted)
+                  VALUES ('UB44m', 'Jean', 'Lukusa', 'M', 'lukusa@barreau.example', 'pw', 'Agent', 'B44', 'actif', 0)")
+        Executer("INSERT INTO session (idsession, session, Idbar, is_deleted) VALUES ('S44', 'Session 2026', 'B44', 0)")
+        Executer("INSERT INTO echeance (idecheance, echeance, Idbar, is_deleted) VALUES ('E44', 'Janvier 2026', 'B44', 0)")
+        Connecter("j44@barreau.example", "secret")
+        Dim chiffres = Function() Ui(Function() String.Join(" ", From l In {Fenetre.lblHListe, Fenetre.lblFListe, Fenetre.lblTListe, Fenetre.lblHTableau,
+                                                                             Fenetre.lblFTableau, Fenetre.lblTTableau, Fenetre.lblHGlobal, Fenetre.lblFGlobal,
+                                                                             Fenetre.lblTavocats, Fenetre.lblHUtil, Fenetre.lblFUtil, Fenetre.lblTUtil} Select l.Text))
+        Assert.Equal("2 0 2 0 1 1 2 1 3 1 1 2", chiffres())
+        Assert.Equal({2.0, 1.0}, Ui(Function() Fenetre.Chart_Avocats_Acc.Series(0).Points.Select(Function(p) p.YValues(0)).ToArray()))
+        Assert.Equal("Session 2026", Ui(Function() Fenetre.cosesion_candidat.GetItemText(Fenetre.cosesion_candidat.Items.Cast(Of Object)().Single())))
+        Assert.Equal("Janvier 2026", Ui(Function() Fenetre.coEcheance_Entr_fin.GetItemText(Fenetre.coEcheance_Entr_fin.Items.Cast(Of Object)().Single())))
+        Assert.True(Ui(Function() Fenetre.dtgv_User_conf.Rows.Cast(Of DataGridViewRow)().Any(Function(r) $"{r.Cells(0).Value}" = "UB44m")))
+
+        ' Meanwhile another station adds a lawyer and the finance right is taken away: the refresh
+        ' button shows both.
+        AvocatsTests.Avocat("AV44D", "NKULU", "KASONGO", "Grace", "F", "à la liste", "B44")
+        Executer("UPDATE previlege SET finance=0 WHERE iduser='UB44'")
+        Ui(Sub()
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Dashboard
+               Fenetre.Guna2ImageButton20.PerformClick()
+           End Sub)
+        Assert.Equal("2 1 3 0 1 1 2 2 4 1 1 2", chiffres())
+        Assert.False(Ui(Function() Fenetre.Menu_.TabPages.Contains(Fenetre.T_Finance)))
+    End Sub
+End Class
