@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J10 register or edit a lawyer, J13 verify a lawyer by name or code, J14 card by name.</summary>
+''' <summary>J10 register or edit a lawyer, J13 verify a lawyer by name or code, J14 card by name; the readers' reset timer.</summary>
 Public Class AvocatsTests
 
     Public Sub New()
@@ -21,7 +21,7 @@ Public Class AvocatsTests
     End Sub
 
     Private Shared Function Fichier(nom As String, contenu As String) As String
-        Dim f = Path.Combine(Path.GetTempPath(), nom)
+        Dim f = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), nom)
         File.WriteAllText(f, contenu)
         Return f
     End Function
@@ -30,7 +30,7 @@ Public Class AvocatsTests
     Public Sub J10_un_avocat_enregistre_avec_photo_QR_et_PDF_se_retrouve_par_son_nom()
         Barreau("B10", "j10@barreau.example", "secret")
         Connecter("j10@barreau.example", "secret")
-        Dim image = Path.Combine(Path.GetTempPath(), "j10_photo.png")
+        Dim image = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "j10_photo.png")
         Using b As New Bitmap(60, 80)
             b.Save(image, Imaging.ImageFormat.Png)
         End Using
@@ -127,7 +127,7 @@ Public Class AvocatsTests
            End Sub)
 
         Assert.Contains("Avocat enregistré", Lus())
-        Assert.Equal("0815550000", Lire("SELECT Telephone FROM avocat WHERE idavocat='AV10B'").Single()(0))
+        Assert.Equal({"0815550000", "F", "à la liste"}, Lire("SELECT Telephone, Sexe, statut FROM avocat WHERE idavocat='AV10B'").Single())
         Assert.Equal(6, Lire("SELECT 1 FROM images_ WHERE entity_id='AV10B'").Count)
         Assert.Equal("%PDF-1.4 cv ancien", File.ReadAllText(Path.Combine(pdfBar, "avocat_AV10B_cv.pdf")))
     End Sub
@@ -200,7 +200,7 @@ Public Class AvocatsTests
     End Sub
 
     <Fact>
-    Public Sub Apres_une_lecture_d_empreinte_le_minuteur_remet_la_couleur_une_seule_fois()
+    Public Sub Apres_une_lecture_d_empreinte_le_minuteur_remet_la_couleur_du_lecteur()
         Barreau("B13r", "j13r@barreau.example", "secret")
         Connecter("j13r@barreau.example", "secret")
         Ui(Sub()
