@@ -1,5 +1,6 @@
 ' Stand-in for the Guna.UI2 WinForms control library: a plain stand-in written for this project.
-' The enumerations the project's forms use, and the namespaces it imports without using them.
+' The enumerations the project's forms use, the corner settings CustomizableEdges, and the
+' namespaces the project imports without using them.
 
 Namespace Guna.UI2.WinForms.Enums
 
