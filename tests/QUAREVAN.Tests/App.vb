@@ -41,6 +41,13 @@ Public Module App
                            Surveillance = New System.Windows.Forms.Timer With {.Interval = 50}
                            Surveillance.Start()
                        End Sub)
+        ' The startup sync (Timer3: fade out, sync, fade in) shares the program's connection: the
+        ' tests begin once it is over, when Timer3 has stopped at full opacity.
+        Dim limite = Date.Now.AddSeconds(60)
+        While Not Ui(Function() Not Fenetre.Timer3.Enabled AndAlso Fenetre.Opacity >= 1)
+            If Date.Now > limite Then Throw New TimeoutException("la synchronisation du démarrage ne finit pas")
+            Thread.Sleep(200)
+        End While
     End Sub
 
     ''' <summary>Runs a piece of a test on the program's thread.</summary>
