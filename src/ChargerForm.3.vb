@@ -630,12 +630,7 @@ ORDER BY f.Date_, a.idavocat;
     f.devise         AS devise
     
     
-FROM avocat a 
-
-JOIN finance f
-ON a.idbar = f.idbar
-    AND IFNULL(a.is_deleted,0) = 0
-    AND a.idbar=@idbar
+FROM finance f
 JOIN barreau b 
     ON f.idbar = b.idbar
     AND IFNULL(f.is_deleted,0) = 0

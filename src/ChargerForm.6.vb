@@ -573,6 +573,13 @@ LEFT JOIN images_ img_logo
                 Return
             End If
 
+            ' The logo path is made a file URI here too, as in the other cash reports.
+            For Each RowRapport_caisse As DataRow In DS.Tables("Rapport_caisse").Rows
+                If Not IsDBNull(RowRapport_caisse("logo")) Then
+                    Dim filePath As String = Path.Combine(CommandClass_.imagesFolder, RowRapport_caisse("logo").ToString())
+                    RowRapport_caisse("logo") = If(File.Exists(filePath), New Uri(filePath).AbsoluteUri, Nothing)
+                End If
+            Next
             Dim reportDataSource1 = New ReportDataSource("DataSet1", DS.Tables("Rapport_caisse"))
             Rep.LocalReport.DataSources.Add(reportDataSource1)
             Rep.SetDisplayMode(DisplayMode.PrintLayout)

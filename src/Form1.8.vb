@@ -102,6 +102,7 @@ Partial Public Class Form1
     ''' and the search waits for a date to be picked.
     ''' </summary>
     Private Sub Check_journalier_CheckedChanged(sender As Object, e As EventArgs) Handles Check_journalier.CheckedChanged
+        GB_Specifier_Caisse.Enabled = True
         Date_caisse.Enabled = True
         date_du.Enabled = False
         date_au.Enabled = False
@@ -110,6 +111,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Check_Mensuel_CheckedChanged(sender As Object, e As EventArgs) Handles Check_Mensuel.CheckedChanged
+        GB_Specifier_Caisse.Enabled = True
         Date_caisse.Enabled = True
         date_du.Enabled = False
         date_au.Enabled = False
@@ -117,6 +119,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Check_periodique_CheckedChanged(sender As Object, e As EventArgs) Handles Check_periodique.CheckedChanged
+        GB_Specifier_Caisse.Enabled = True
         Date_caisse.Enabled = False
         date_du.Enabled = True
         date_au.Enabled = True
