@@ -16,7 +16,7 @@ Public Class RapportsTests
         Barreau("B14", "j14@barreau.example", "secret")
         Executer("UPDATE barreau SET batonnier='Me Tshibanda', Ville='Lubumbashi' WHERE idbar='B14'")
         Avocat("A14", "B14", "Mukendi", "Wa", "Paul", "au tableau", "", "")
-        ImageDe("avocat", "A14", "photo", "B14", "barreau_B14/avocat_A14_photo.jpg")
+        ImageDe("avocat", "A14", "photo", "B14", "barreau_B14/ancienne_photo.png")
         ImageDe("barreau", "B14", "signature", "B14", "barreau_B14/signature.png")
         Lus()
         Connecter("j14@barreau.example", "secret")
@@ -29,13 +29,14 @@ Public Class RapportsTests
            End Sub)
         Assert.Contains("Mise à jour effectuée", Lus())
         Assert.Equal("C14-0001", Lire("SELECT code_vote FROM avocat WHERE idavocat='A14'")(0)(0))
+        ' The photo shown becomes the lawyer's recorded photo.
+        Assert.Equal("barreau_B14\avocat_A14_photo.jpg", Lire("SELECT image_url FROM images_ WHERE entity_id='A14' AND image_type='photo'").Single()(0))
         Dim carte = Vue(Fenetre.ReportViewer1, "carte_avocat").Rows.Cast(Of DataRow)().Single()
         Assert.Equal("Paul Mukendi Wa", carte("nom"))
         Assert.Equal("C14-0001", carte("code_vote"))
         Assert.Equal("ONA-A14", carte("ONA"))
         Assert.Equal("Lubumbashi", carte("ville"))
         Assert.Equal("Me Tshibanda", carte("batonnier"))
-        Assert.StartsWith("file://", carte("photo").ToString())
         Assert.StartsWith("file://", carte("signature").ToString())
 
         ' A card number nobody holds gives no card.
