@@ -499,6 +499,7 @@ WHERE entity_type='avocat'
             cc.annuler(T_Cartes)
             CoSexe_Av_Carte.Text = Nothing
             txtid_Av_Carte.Text = ""
+            check_photo_.Checked = False
             photo_A_carte.Image = My.Resources.add_user
 
             Dim verific As New DPFP.Verification.Verification

@@ -225,7 +225,8 @@ Partial Public Class Form1
             ' imagesFolder\barreau_3\avocat_AV001_photo.jpg.
             imgPath = Path.Combine(imagesFolder, $"barreau_{lab_idbar.Text}\avocat_{txtid_A_Biom.Text}_photo.jpg")
             If File.Exists(imgPath) Then
-                Using fs As New Bitmap(imgPath)
+                ' Read through a FileStream, as the photo is written (Mono's GDI+ keeps a "\" as it is).
+                Using s As New FileStream(imgPath, FileMode.Open, FileAccess.Read), fs As New Bitmap(s)
 
                     ' The file-backed bitmap is disposed when the Using block ends, so only the
                     ' clone is kept on the control.

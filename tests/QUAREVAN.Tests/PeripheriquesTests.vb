@@ -6,15 +6,24 @@ Imports System.Threading
 ''' finger), the webcam (J11) and the voice, through the program's own screens.
 ''' </summary>
 Public Class PeripheriquesTests
+    Implements IDisposable
 
     Public Sub New()
         App.Demarrer()
     End Sub
 
+    ''' <summary>
+    ''' The fingerprint boxes choose the one reader of the main window that listens: this leaves it
+    ''' on the verification tab's, for the tests that lay a finger there.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub() Cliquer(Fenetre.Check_fp2))
+    End Sub
+
     <Fact>
     Public Sub J12_une_empreinte_enrolee_a_la_biometrie_est_gardee_pour_l_avocat()
-        Ouvrir("B12")
-        Avocat("B12", "AV12", "Mbala", "Ngoy", "Jean")
+        Ouvrir("P12")
+        Avocat("P12", "AVP12", "Mbala", "Ngoy", "Jean")
         Reponses.Enqueue(DialogResult.OK)
         Reponses.Enqueue(DialogResult.Yes)
         Ui(Sub()
@@ -24,52 +33,56 @@ Public Class PeripheriquesTests
                Fenetre.EnrollmentControl1.LayFinger("jean-index-droit")
            End Sub)
         ' "Yes" to another finger keeps the lawyer on the screen for the next one.
-        Assert.Equal("AV12", Ui(Function() Fenetre.txtid_A_Biom.Text))
+        Assert.Equal("AVP12", Ui(Function() Fenetre.txtid_A_Biom.Text))
         Reponses.Enqueue(DialogResult.OK)
         Reponses.Enqueue(DialogResult.No)
         Ui(Sub() Fenetre.EnrollmentControl1.LayFinger("jean-pouce-droit"))
         Assert.Contains("Fingerprint Template saved", Lus())
         Assert.Equal("", Ui(Function() Fenetre.txtid_A_Biom.Text))
         Assert.Equal(0, Ui(Function() Fenetre.EnrollmentControl1.EnrolledFingerMask))
-        Dim lignes = Lire("SELECT FingerMask, idbar, IdUtilisateur, length(FTemp) FROM fp_avocat WHERE Idavocat='AV12' ORDER BY FingerMask")
+        Dim lignes = Lire("SELECT FingerMask, idbar, IdUtilisateur FROM fp_avocat WHERE Idavocat='AVP12' ORDER BY FingerMask")
         Assert.Equal(2, lignes.Count)
         Assert.Equal({1L, 2L}, lignes.Select(Function(l) CLng(l(0))).ToArray())
-        Assert.All(lignes, Sub(l) Assert.Equal(New Object() {"B12", "UB12"}, {l(1), l(2)}))
-
-        ' Each stored template names its own finger: the index finds the lawyer, a third finger doesn't.
-        Ui(Sub() Cliquer(Fenetre.Check_fp2))
-        Assert.Equal("AV12", Verifier(Fenetre.VerificationControl2, "jean-index-droit", Function() Fenetre.txtid_Av_verif.Text))
-        Assert.Equal("", Verifier(Fenetre.VerificationControl2, "jean-majeur-droit", Function() Fenetre.txtid_Av_verif.Text))
+        Assert.All(lignes, Sub(l) Assert.Equal(New Object() {"P12", "UP12"}, {l(1), l(2)}))
     End Sub
 
     <Fact>
     Public Sub J13_le_doigt_pose_retrouve_l_avocat_de_tout_barreau()
-        Ouvrir("B13b")
-        Avocat("B13b", "AV13b", "Tshala", "Mwamba", "Rose")
+        Ouvrir("P13b")
+        Avocat("P13b", "AVP13b", "Tshala", "Mwamba", "Rose")
         Enroler("Tshala Mwamba Rose", "rose-index-gauche")
-        Ouvrir("B13")
-        Avocat("B13", "AV13", "Ilunga", "Kasongo", "Marie")
+        Ouvrir("P13")
+        Avocat("P13", "AVP13", "Ilunga", "Kasongo", "Marie")
         Enroler("Ilunga Kasongo Marie", "marie-index-droit")
         Ui(Sub() Cliquer(Fenetre.Check_fp2))
 
+        Assert.Equal("AVP13", Verifier(Fenetre.VerificationControl2, "marie-index-droit", Function() Fenetre.txtid_Av_verif.Text))
+        Assert.Equal({"Ilunga", "Kasongo", "Marie", "Barreau P13"}, Ui(Function() {Fenetre.txtNom_Av_Verif.Text, Fenetre.txtpostnom_Av_Verif.Text, Fenetre.txtPrenom_Av_Verif.Text, Fenetre.txtbareau_verif.Text}))
         Assert.Equal("", Verifier(Fenetre.VerificationControl2, "inconnu-pouce", Function() Fenetre.txtid_Av_verif.Text))
-        Assert.Equal("AV13", Verifier(Fenetre.VerificationControl2, "marie-index-droit", Function() Fenetre.txtid_Av_verif.Text))
-        Assert.Equal({"Ilunga", "Kasongo", "Marie", "Barreau B13"}, Ui(Function() {Fenetre.txtNom_Av_Verif.Text, Fenetre.txtpostnom_Av_Verif.Text, Fenetre.txtPrenom_Av_Verif.Text, Fenetre.txtbareau_verif.Text}))
         ' The verification tab looks in every bar.
-        Assert.Equal("AV13b", Verifier(Fenetre.VerificationControl2, "rose-index-gauche", Function() Fenetre.txtid_Av_verif.Text))
-        Assert.Equal("Barreau B13b", Ui(Function() Fenetre.txtbareau_verif.Text))
+        Assert.Equal("AVP13b", Verifier(Fenetre.VerificationControl2, "rose-index-gauche", Function() Fenetre.txtid_Av_verif.Text))
+        Assert.Equal("Barreau P13b", Ui(Function() Fenetre.txtbareau_verif.Text))
     End Sub
 
     <Fact>
     Public Sub J14_J11_la_carte_d_un_avocat_reconnu_par_le_doigt_garde_la_photo_de_la_webcam()
-        Ouvrir("B14")
-        Avocat("B14", "AV14", "Kabongo", "Lukusa", "Paul")
+        Ouvrir("P14")
+        Avocat("P14", "AVP14", "Kabongo", "Lukusa", "Paul")
         Enroler("Kabongo Lukusa Paul", "paul-index-droit")
-        Ui(Sub() Cliquer(Fenetre.Check_fp1))
-        Assert.Equal("AV14", Verifier(Fenetre.VerificationControl1, "paul-index-droit", Function() Fenetre.txtid_Av_Carte.Text))
-        ' A finger not enrolled empties the card, so no card can be made for the lawyer shown before.
+        ' A photo file chosen before, for another lawyer, as the file dialog leaves it.
+        Dim ancienne = Path.Combine(Dossier, "ancienne_photo.png")
+        Using b As New Bitmap(60, 80)
+            b.Save(ancienne)
+        End Using
+        Ui(Sub()
+               Fenetre.OpenFileDialog1.FileName = ancienne
+               Fenetre.check_photo_.Checked = True
+               Cliquer(Fenetre.Check_fp1)
+           End Sub)
+        Assert.Equal("AVP14", Verifier(Fenetre.VerificationControl1, "paul-index-droit", Function() Fenetre.txtid_Av_Carte.Text))
+        ' A finger not enrolled empties the card, so no card is made for the lawyer shown before.
         Assert.Equal("", Verifier(Fenetre.VerificationControl1, "paul-auriculaire", Function() Fenetre.txtid_Av_Carte.Text))
-        Assert.Equal("AV14", Verifier(Fenetre.VerificationControl1, "paul-index-droit", Function() Fenetre.txtid_Av_Carte.Text))
+        Assert.Equal("AVP14", Verifier(Fenetre.VerificationControl1, "paul-index-droit", Function() Fenetre.txtid_Av_Carte.Text))
         Assert.Equal({"Kabongo", "Lukusa", "Paul"}, Ui(Function() {Fenetre.txtnom_Av_Carte.Text, Fenetre.txtPostnom_Av_Carte.Text, Fenetre.txtPrenom_Av_Carte.Text}))
 
         Ui(Sub() Cliquer(Fenetre.Guna2ImageButton3))
@@ -78,21 +91,21 @@ Public Class PeripheriquesTests
                Fenetre.txtnum_Carte.Text = "C-1400"
                Cliquer(Fenetre.BtnValider_Carte)
            End Sub)
-        Assert.Equal("C-1400", Lire("SELECT code_vote FROM avocat WHERE idavocat='AV14'")(0)(0))
-        MemeImage(prise, Enregistree("avocat", "AV14"))
+        Assert.Equal("C-1400", Lire("SELECT code_vote FROM avocat WHERE idavocat='AVP14'")(0)(0))
+        MemeImage(prise, Enregistree("avocat", "AVP14"))
     End Sub
 
     <Fact>
     Public Sub J20_le_payeur_est_reconnu_par_le_doigt_dans_son_barreau()
-        Ouvrir("B20b")
-        Avocat("B20b", "AV20b", "Banza", "Kalala", "Eric")
+        Ouvrir("P20b")
+        Avocat("P20b", "AVP20b", "Banza", "Kalala", "Eric")
         Enroler("Banza Kalala Eric", "eric-pouce")
-        Ouvrir("B20")
-        Avocat("B20", "AV20", "Mutombo", "Kitenge", "Anne")
+        Ouvrir("P20")
+        Avocat("P20", "AVP20", "Mutombo", "Kitenge", "Anne")
         Enroler("Mutombo Kitenge Anne", "anne-majeur")
         Ui(Sub() Cliquer(Fenetre.Check_fp3))
 
-        Assert.Equal("AV20", Verifier(Fenetre.VerificationControl3, "anne-majeur", Function() Fenetre.txtidavocat_Av_Fin.Text))
+        Assert.Equal("AVP20", Verifier(Fenetre.VerificationControl3, "anne-majeur", Function() Fenetre.txtidavocat_Av_Fin.Text))
         Assert.Equal("Mutombo Kitenge Anne", Ui(Function() Fenetre.txtnomcomplet_Av_F.Text))
         Assert.True(Ui(Function() Fenetre.BtnValider_Enrt_Fin.Enabled))
         ' A lawyer of another bar is recognised but not taken as payer.
@@ -102,13 +115,14 @@ Public Class PeripheriquesTests
 
     <Fact>
     Public Sub J31_J11_le_candidat_reconnu_par_le_doigt_est_inscrit_avec_sa_photo()
-        Executer("INSERT INTO session (idsession, session, Date_, Idbar, is_deleted) VALUES ('S31', '2026-2027', '2026-01-01', 'B31', 0)")
-        Ouvrir("B31")
-        Avocat("B31", "AV31", "Lumbala", "Kazadi", "Luc")
+        Executer("INSERT INTO session (idsession, session, Date_, Idbar, is_deleted) VALUES ('SP31', '2026-2027', '2026-01-01', 'P31', 0)")
+        Ouvrir("P31")
+        Avocat("P31", "AVP31", "Lumbala", "Kazadi", "Luc")
         Enroler("Lumbala Kazadi Luc", "luc-annulaire")
         Ui(Sub() Cliquer(Fenetre.Check_fp4))
+        Assert.Equal("AVP31", Verifier(Fenetre.VerificationControl4, "luc-annulaire", Function() Fenetre.txtid_candidat.Text))
         Assert.Equal("", Verifier(Fenetre.VerificationControl4, "luc-pouce", Function() Fenetre.txtid_candidat.Text))
-        Assert.Equal("AV31", Verifier(Fenetre.VerificationControl4, "luc-annulaire", Function() Fenetre.txtid_candidat.Text))
+        Assert.Equal("AVP31", Verifier(Fenetre.VerificationControl4, "luc-annulaire", Function() Fenetre.txtid_candidat.Text))
         Assert.Equal({"Lumbala", "Kazadi", "Luc"}, Ui(Function() {Fenetre.txtnom_candidat.Text, Fenetre.txtpostnom_candidat.Text, Fenetre.txtprenom_candidat.Text}))
 
         Ui(Sub() Cliquer(Fenetre.Guna2ImageButton13))
@@ -120,17 +134,17 @@ Public Class PeripheriquesTests
                Cliquer(Fenetre.btnValider_candidature)
            End Sub)
         Assert.Contains("Candidature enregistrée", Lus())
-        Dim c = Lire("SELECT idcandidature, Numero_candidat FROM candidature WHERE idcandidat='AV31' AND session='2026-2027' AND Type_elec='Batonnier'").Single()
+        Dim c = Lire("SELECT idcandidature, Numero_candidat FROM candidature WHERE idcandidat='AVP31' AND session='2026-2027' AND Type_elec='Batonnier'").Single()
         Assert.Equal("01", c(1))
         MemeImage(prise, Enregistree("candidature", c(0).ToString()))
     End Sub
 
     <Fact>
     Public Sub J34_seul_le_doigt_enrole_de_l_electeur_depose_son_vote()
-        Ouvrir("B34")
-        Avocat("B34", "AV34", "Kalonji", "Mpoyi", "Sarah")
+        Ouvrir("P34")
+        Avocat("P34", "AVP34", "Kalonji", "Mpoyi", "Sarah")
         Enroler("Kalonji Mpoyi Sarah", "sarah-index")
-        Executer("UPDATE avocat SET code_vote='V-3400' WHERE idavocat='AV34'")
+        Executer("UPDATE avocat SET code_vote='V-3400' WHERE idavocat='AVP34'")
         ' Where the election flow leaves the main window: a Batonnier vote for oneself, candidate 01.
         Ui(Sub()
                Fenetre.Lab_type_election.Text = "Batonnier"
@@ -138,7 +152,7 @@ Public Class PeripheriquesTests
                Fenetre.Check_vote_moi.Checked = True
                Fenetre.Lab_idcandidature.Text = "CAND34"
                Fenetre.Lab_numero_candidat.Text = "01"
-               QUAREVAN.ChargerForm.Verifier_id_Electeur_valider("V-3400", Fenetre.Lab_idavocat, "B34")
+               QUAREVAN.ChargerForm.Verifier_id_Electeur_valider("V-3400", Fenetre.Lab_idavocat, "P34")
            End Sub)
         Dim verif = Ui(Function() Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmVerifier_Electeur)().Single())
         Dim voix = Path.Combine(Path.GetTempPath(), "voice.log")
@@ -147,13 +161,13 @@ Public Class PeripheriquesTests
         ' A finger that is not hers: nothing is recorded (a vote would be written within 1.5 s).
         Ui(Sub() verif.VerificationControl1.LayFinger("sarah-majeur"))
         Thread.Sleep(2500)
-        Assert.Empty(Lire("SELECT 1 FROM vote WHERE idavocat='AV34'"))
+        Assert.Empty(Lire("SELECT 1 FROM vote WHERE idavocat='AVP34'"))
         Assert.False(Ui(Function() verif.IsDisposed))
 
         Ui(Sub() verif.VerificationControl1.LayFinger("sarah-index"))
-        Attendu(Function() Lire("SELECT 1 FROM vote WHERE idavocat='AV34'").Any(), 30)
-        Dim v = Lire("SELECT Type_elec, Numero_candidat, idcandidature, Session, Idbar FROM vote WHERE idavocat='AV34'").Single()
-        Assert.Equal(New Object() {"Batonnier", "01", "CAND34", "2026-2027", "B34"}, v)
+        Attendu(Function() Lire("SELECT 1 FROM vote WHERE idavocat='AVP34'").Any(), 30)
+        Dim v = Lire("SELECT Type_elec, Numero_candidat, idcandidature, Session, Idbar FROM vote WHERE idavocat='AVP34'").Single()
+        Assert.Equal(New Object() {"Batonnier", "01", "CAND34", "2026-2027", "P34"}, v)
         Using f As New FileStream(voix, FileMode.Open, FileAccess.Read, FileShare.ReadWrite), r As New StreamReader(f)
             f.Seek(dit, SeekOrigin.Begin)
             Assert.Contains("[voix] Vous avez voté", r.ReadToEnd())
@@ -162,7 +176,7 @@ Public Class PeripheriquesTests
 
     <Fact>
     Public Sub J53_l_empreinte_d_un_nouvel_utilisateur_du_fournisseur_est_enregistree()
-        Administrateur("AD53", "admin53")
+        Administrateur("ADP53", "adminp53")
         Ui(Sub() Cliquer(Fenetre.Guna2GradientButton17))
         Dim id = Ui(Function() Fenetre.txtId_user_inno.Text)
         Ui(Sub() Cliquer(Fenetre.btnAjouter_fp_user_inno))
@@ -178,17 +192,17 @@ Public Class PeripheriquesTests
 
     <Fact>
     Public Sub J05_l_administrateur_enrole_son_doigt_puis_se_connecte_avec()
-        Administrateur("AD05", "admin05")
+        Administrateur("ADP05", "adminp05")
         Ui(Sub()
                Cliquer(Fenetre.Guna2ImageButton28)
                Dim g = Fenetre.dtgv_user_inno
-               Dim ligne = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) $"{r.Cells(0).Value}" = "AD05")
+               Dim ligne = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) $"{r.Cells(0).Value}" = "ADP05")
                g.CurrentCell = ligne.Cells(0)
                Lever(g, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(0, ligne.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
                Cliquer(Fenetre.btnAjouter_fp_user_inno)
                Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmFp_User)().Single().EnrollmentControl1.LayFinger("marc-pouce")
            End Sub)
-        Assert.NotNull(Lire("SELECT fp_User FROM Users WHERE IdUser='AD05'").Single()(0))
+        Assert.NotNull(Lire("SELECT fp_User FROM Users WHERE IdUser='ADP05'").Single()(0))
         Ui(Sub() Lever(Fenetre.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
         Lus()
 
@@ -201,34 +215,39 @@ Public Class PeripheriquesTests
         Assert.Contains("Empreinte non reconnue", Lus())
         Assert.False(Ui(Function() Fenetre.LinkLabel1.Visible))
         Ui(Sub() lecteur.LayFinger("marc-pouce"))
-        Assert.Equal("AD05", Ui(Function() Fenetre.Lab_idUtilisateur_inno.Text))
+        Assert.Equal("ADP05", Ui(Function() Fenetre.Lab_idUtilisateur_inno.Text))
         Assert.True(Ui(Function() Fenetre.Menu_Reglage_inno.TabPages.Contains(Fenetre.T_Utilisateur_inno)))
-        Assert.Equal(2, Lire("SELECT 1 FROM trace_users WHERE IdUser='AD05' AND action='CONNEXION'").Count)
+        Assert.Equal(2, Lire("SELECT 1 FROM trace_users WHERE IdUser='ADP05' AND action='CONNEXION'").Count)
         Ui(Sub() Lever(Fenetre.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
     End Sub
 
     <Fact>
     Public Sub J11_la_photo_de_la_webcam_va_dans_la_case_de_chaque_ecran()
-        Ouvrir("B11")
-        ' Enrolment: the picture is saved with the lawyer and comes back on the biometric tab.
+        Ouvrir("P11")
+        ' Enrolment: the picture is saved with the lawyer and comes back on the biometric tab (the
+        ' card's and the candidacy's are saved in J14 and J31).
         Dim prise = Photographier(Fenetre.btnWebcam, Function() Fenetre.photo)
         Ui(Sub()
-               Fenetre.txtId_Av.Text = "AV11"
+               Fenetre.txtId_Av.Text = "AVP11"
                Fenetre.txtnom_AV_Enr.Text = "Nkulu"
                Fenetre.txtPostnom_Av_Enr.Text = "Mbuyi"
                Fenetre.txtPrenom_Av_Enr.Text = "David"
                Fenetre.txtEtat_Av_Enr.Text = "actif"
                Cliquer(Fenetre.btnEnreg_A)
            End Sub)
-        MemeImage(prise, Enregistree("avocat", "AV11"))
+        MemeImage(prise, Enregistree("avocat", "AVP11"))
+        Ui(Sub()
+               Cliquer(Fenetre.Guna2ImageButton2)
+               Fenetre.txtrech_Av_biom.Text = "Nkulu Mbuyi David"
+               Touche(Fenetre.txtrech_Av_biom, Keys.Enter)
+           End Sub)
+        MemeImage(prise, Ui(Function() Fenetre.Photo_A_Biom.Image))
 
-        ' The bar user's photo, and one's own photo (the password screen).
+        ' The users' screens: a bar user's, one's own (the password screen), the vendor's.
         Photographier(Fenetre.Guna2ImageButton24, Function() Fenetre.Photo_user)
         Ui(Sub() Cliquer(Fenetre.Photo_profil_user))
         Photographier(Ui(Function() QUAREVAN.My.MyProject.Forms.FrmModifier_PassWord.Guna2ImageButton27), Function() QUAREVAN.My.MyProject.Forms.FrmModifier_PassWord.Photo_user_edit)
-
-        ' The vendor's screens.
-        Administrateur("AD11", "admin11")
+        Administrateur("ADP11", "adminp11")
         Photographier(Fenetre.Guna2ImageButton9, Function() Fenetre.Photo_first_user)
         Photographier(Fenetre.Guna2ImageButton27, Function() Fenetre.photo_user_inno)
         Ui(Sub() Lever(Fenetre.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
@@ -312,10 +331,7 @@ Public Class PeripheriquesTests
         Return prise
     End Function
 
-    ''' <summary>
-    ''' The photo file that images_ records for the entity, opened as the program's own readers
-    ''' open it (GDI+, with the path as recorded).
-    ''' </summary>
+    ''' <summary>The photo file that images_ records for the entity.</summary>
     Private Shared Function Enregistree(entite As String, id As String) As String
         Dim url = Lire("SELECT image_url FROM images_ WHERE entity_type=@p0 AND entity_id=@p1 AND image_type='photo' AND is_deleted=0", entite, id).Single()(0)
         Return Path.Combine(QUAREVAN.CommandClass_.imagesFolder, url.ToString())
@@ -323,7 +339,14 @@ Public Class PeripheriquesTests
 
     ''' <summary>The same picture, within what JPEG compression changes.</summary>
     Private Shared Sub MemeImage(attendu As Bitmap, img As Object)
-        Dim b As Bitmap = If(TypeOf img Is String, New Bitmap(CStr(img)), New Bitmap(CType(img, Image)))
+        Dim b As Bitmap
+        If TypeOf img Is String Then
+            Using f = File.OpenRead(CStr(img)), lu As New Bitmap(f)
+                b = New Bitmap(lu)
+            End Using
+        Else
+            b = New Bitmap(CType(img, Image))
+        End If
         Using b
             Assert.Equal(attendu.Size, b.Size)
             For Each p In {New Point(b.Width \ 4, b.Height \ 4), New Point(b.Width \ 2, b.Height \ 2), New Point(3 * b.Width \ 4, 3 * b.Height \ 4)}
