@@ -90,6 +90,7 @@ Partial Public Class Form1
         ChargerSessionsParBarreau_(cosesion_candidat, lab_idbar.Text)
         ChargerSessionsParBarreau_(cosession_Acc, lab_idbar.Text)
         ChargerSessionsParBarreau_(cosession_resultat, lab_idbar.Text)
+        ChargerSessionsParBarreau_(cosession_stat, lab_idbar.Text)
         ChargerSessionsParBarreau_(CoSession_procuration, lab_idbar.Text)
         ChargerSessionsParBarreau_(coSession_Quorum, lab_idbar.Text)
         Charger_Echeance_Par_Barreau_(coEcheance_Entr_fin, lab_idbar.Text)

@@ -94,6 +94,7 @@ Partial Public Class Form1
             e.SuppressKeyPress = True ' Empêche le bip
 
             ChargerForm.Select_Votant_Procuration(txtcarte_pro.Text, txtid_Pro_P, txtnm_ONA_Pro, txtnoms_Pro, txtStatut_Pro, txtEtat_Pro, Photo_procurant)
+            txtcarte_pro.Clear()
         End If
     End Sub
 
@@ -102,6 +103,7 @@ Partial Public Class Form1
             e.SuppressKeyPress = True ' Empêche le bip
 
             ChargerForm.Select_Votant_Procuration(txtcode_carte_Votant.Text, txtid_votant_p, txtnum_ONA_Votant, txtNoms_Votant, txtStatut_Votant, txtEtat_votant, Photo_votant)
+            txtcode_carte_Votant.Clear()
         End If
     End Sub
 

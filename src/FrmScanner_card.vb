@@ -304,6 +304,7 @@ Public Class FrmScanner_card
             If procCount = 0 Then
                 Lab_Message.Text = "Cet avocat n'a aucune procuration pour cette session." & vbCr & "Veuillez recommencer l'opération"
                 Await AnimateTransition(PictureBox2, My.Resources.warning)
+                txtrechercher.Clear()
                 Exit Sub
             End If
 
@@ -325,6 +326,7 @@ Public Class FrmScanner_card
             ' again as the grantor for the same holder.
             Lab_Message.Text = "Carte non reconnue comme avocat procurant." & vbCr & "Veuillez recommencer l'opération"
             Await AnimateTransition(PictureBox2, My.Resources.warning)
+            txtrechercher.Clear()
             Exit Sub
         End If
 

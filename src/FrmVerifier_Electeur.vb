@@ -43,10 +43,9 @@ Public Class FrmVerifier_Electeur
                         Dim template As New DPFP.Template()
                         template.DeSerialize(CType(Reader("FTemp"), Byte()))
                         LoadedTemplates(Form1.Lab_idavocat.Text) = template
-                        ' The check-mark animation is started once for every template row read.
-                        Task.Run(Sub()
-                                     AnimateTransition(PictureBox2, My.Resources.mark)
-                                 End Sub)
+                        ' The check-mark animation is started once for every template row read, on
+                        ' the form's thread that owns PictureBox2.
+                        AnimateTransition(PictureBox2, My.Resources.mark)
                     End While
                 End Using
             End Using
@@ -299,9 +298,9 @@ Public Class FrmVerifier_Electeur
 
                     ' 4) Insérer le vote principal 1 seul fois directement
                     With Form1
-                        ' On this branch (row already present) the vote is recorded under
-                        ' idavocat_procurer.
-                        ChargerForm.cc.Voter(idavocat_procurer,
+                        ' On this branch too (row already present) the vote is the grantor's,
+                        ' recorded under idavocat.
+                        ChargerForm.cc.Voter(idavocat,
                              .Lab_type_election.Text,
                              .Lab_numero_candidat.Text,
                              .Lab_idcandidature.Text,
@@ -433,8 +432,8 @@ Public Class FrmVerifier_Electeur
 
             For Each candidat In FrmConfirm_MultiCandidat_Choice.candidatsSelectionnes
                 With Form1
-                    ' Writes one vote row per selected candidate, always under idavocat_electeur.
-                    ChargerForm.cc.Voter(idavocat_electeur, .Lab_type_election.Text, candidat.Numero, candidat.Id, .lab_Session.Text, DateAndTime.Now.ToString("yyyy-MM-dd"), .lab_idbar.Text)
+                    ' Writes one vote row per selected candidate, under the grantor idavocat.
+                    ChargerForm.cc.Voter(idavocat, .Lab_type_election.Text, candidat.Numero, candidat.Id, .lab_Session.Text, DateAndTime.Now.ToString("yyyy-MM-dd"), .lab_idbar.Text)
                 End With
             Next
 
@@ -502,7 +501,10 @@ Public Class FrmVerifier_Electeur
 
             ' 3. Fermeture différée du formulaire
             If Not Me.IsDisposed Then
-                ' BeginInvoke defers Close until the current handler has returned.
+                ' BeginInvoke defers Close until the current handler has returned. The form,
+                ' disabled during the vote, is enabled again first: Mono does not close a
+                ' disabled form.
+                Me.Enabled = True
                 Me.BeginInvoke(Sub() Me.Close())
             End If
 
