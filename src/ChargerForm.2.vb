@@ -608,6 +608,7 @@ Partial Module ChargerForm
 
         ' The LEFT JOIN on vote keeps candidates with no votes, and COUNT(v.idvote) gives them 0
         ' because it counts only matched rows. total_votants is the same subquery on every row.
+        ' Candidates and votes are those of the bar shown in Form1.lab_idbar.
         Dim sql As String = "SELECT 
             c.idcandidature,
             c.idcandidat,
@@ -621,7 +622,8 @@ Partial Module ChargerForm
              FROM vote 
              WHERE is_deleted = 0 
              AND Type_elec = @typeElect 
-             AND Session = @session) AS total_votants
+             AND Session = @session
+             AND Idbar = @idbar) AS total_votants
          FROM candidature c
          LEFT JOIN vote v 
             ON c.idcandidature = v.idcandidature 
@@ -631,12 +633,14 @@ Partial Module ChargerForm
          WHERE c.is_deleted = 0
          AND c.Session = @session
          AND c.Type_elec = @typeElect
+         AND c.Idbar = @idbar
          GROUP BY c.idcandidature
          ORDER BY total_voix DESC;"
 
         Using cmd As New SQLiteCommand(sql, CommandClass_.con)
             cmd.Parameters.AddWithValue("@session", session)
             cmd.Parameters.AddWithValue("@typeElect", typeElect)
+            cmd.Parameters.AddWithValue("@idbar", Form1.lab_idbar.Text)
             Using reader As SQLiteDataReader = cmd.ExecuteReader()
 
                 Dim index As Integer = 0
