@@ -2271,7 +2271,7 @@ Public Class CommandClass_
                 While reader.Read()
                     Dim dbDate As Date = reader("date_")
 
-                    Dim delay As Integer = DateDiff(DateInterval.Minute, dbDate, DateTime.Now)
+                    Dim delay As Integer = DateDiff(DateInterval.Minute, dbDate, DateTime.UtcNow)
 
                     If delay <= 10 Then
                         exists = True

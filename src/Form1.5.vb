@@ -29,9 +29,7 @@ Partial Public Class Form1
             ' --- Vérification existant dans la BDD ---
             If cc.check_pw(txtid_user.Text, txtLogin_user.Text, txtpasswod_user.Text) Then
                 ' Vérifie le délai d’expiration
-                If Not cc.check_pw_Time(txtid_user.Text, txtLogin_user.Text, txtpasswod_user.Text) = False Then
-                    ' = binds tighter than Not, so this reads Not (check_pw_Time(...) = False) and
-                    ' the message shows when check_pw_Time returns True.
+                If Not cc.check_pw_Time(txtid_user.Text, txtLogin_user.Text, txtpasswod_user.Text) Then
                     MsgBox("Le délai d'attente du mot de passe a expiré, veuillez renvoyer un nouveau mot de passe", MsgBoxStyle.Critical, "Avertissement")
                     Exit Sub
                 End If
@@ -110,7 +108,7 @@ Partial Public Class Form1
         End Try
     End Function
 
-    Private Sub txtrech_user_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtrech_user_TextChanged(sender As Object, e As EventArgs) Handles txtrech_user.TextChanged
         ' An empty search clears the grid instead of listing every user.
         If txtrech_user.Text = "" Then
             dtgv_User.Rows.Clear()
@@ -341,9 +339,9 @@ Partial Public Class Form1
             ' The caption set from Lab_Etat_ decides the new state: Bloquer stores inactif and
             ' Débloquer stores actif.
             If btnBloquer_Acces.Text = "Bloquer" Then
-                cc.Change_statut_user("Etat", "inactif", "idutilisateur", Lab_id_user_acces.Text, lab_idbar.Text)
+                cc.Change_statut_user("Etat", "inactif", "idutilisateur", Lab_idUt.Text, lab_idbar.Text)
             ElseIf btnBloquer_Acces.Text = "Débloquer" Then
-                cc.Change_statut_user("Etat", "actif", "idutilisateur", Lab_id_user_acces.Text, lab_idbar.Text)
+                cc.Change_statut_user("Etat", "actif", "idutilisateur", Lab_idUt.Text, lab_idbar.Text)
             End If
         Catch ex As Exception
             MsgBox(ex.Message(), MsgBoxStyle.Critical, "Erreur")

@@ -218,9 +218,7 @@ Partial Public Class Form1
             Else
                 If cc.check_pw(txtid_f_User.Text, txtEmail_f_User.Text, txtPW_F_User.Text) Then
 
-                    ' VB reads this as Not (result = False), so the expiry message shows exactly
-                    ' when check_pw_Time returns True.
-                    If Not cc.check_pw_Time(txtid_f_User.Text, txtEmail_f_User.Text, txtPW_F_User.Text) = False Then
+                    If Not cc.check_pw_Time(txtid_f_User.Text, txtEmail_f_User.Text, txtPW_F_User.Text) Then
                         MsgBox("Le délai d'attente du mot de passe a expiré, veuillez renvoyer un nouveau mot de passe", MsgBoxStyle.Critical, "Avertissement")
                         Exit Sub
                     Else

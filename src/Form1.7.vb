@@ -142,7 +142,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub tabcontole__SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub tabcontole__SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabcontole_.SelectedIndexChanged
         If tabcontole_.SelectedTab IsNot Nothing Then
             Lab_titre.Text = tabcontole_.SelectedTab.Text.ToUpper()
         End If
@@ -331,7 +331,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub BtnValider_abonnement_Click(sender As Object, e As EventArgs)
+    Private Sub BtnValider_abonnement_Click(sender As Object, e As EventArgs) Handles BtnValider_abonnement.Click
 
         If txtEmail_Ab.Text = "" Or txtidabon_Ab.Text = "" Or txtduree_Ab.Text = "" Then
             MsgBox("Veuilles renseigner les champs vides S.V.P", vbCritical, "Avertissement")
@@ -382,7 +382,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Guna2ImageButton11_Click(sender As Object, e As EventArgs)
+    Private Sub Guna2ImageButton11_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton11.Click
         ChargerForm.afficher_Barreau_pour_Reabonnement(dtgv_Ab)
     End Sub
 
@@ -395,7 +395,7 @@ Partial Public Class Form1
         ChargerForm.rechecher_Userconfig(txtRech_F_User.Text, dtgv_User_conf)
     End Sub
 
-    Private Sub Guna2TextBox13_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Guna2TextBox13_TextChanged(sender As Object, e As EventArgs) Handles Guna2TextBox13.TextChanged
         If Guna2TextBox13.Text <> "" Then
             ChargerForm.afficher_Barreau_pour_Reabonnement_par_nom(Guna2TextBox13.Text, dtgv_Ab)
         End If
@@ -452,7 +452,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub dtgv_Ab_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub dtgv_Ab_SelectionChanged(sender As Object, e As EventArgs) Handles dtgv_Ab.SelectionChanged
 
     End Sub
 
@@ -474,7 +474,7 @@ Partial Public Class Form1
         BtnValider_abonnement.Enabled = True
     End Sub
 
-    Private Sub dtgv_Ab_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub dtgv_Ab_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dtgv_Ab.CellMouseClick
         ChargerAbonnementDepuisDataGridView()
     End Sub
 

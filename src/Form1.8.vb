@@ -416,7 +416,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub txtLogin_user_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtLogin_user_TextChanged(sender As Object, e As EventArgs) Handles txtLogin_user.TextChanged
         If txtLogin_user.Text = "" Then
             btnEnvoyer_mail_user.Enabled = False
         Else

@@ -6,7 +6,7 @@ Partial Public Class Form1
     Public WithEvents txtduree_Ab As Guna.UI2.WinForms.Guna2TextBox
     Friend WithEvents BtnValider_abonnement As Guna.UI2.WinForms.Guna2GradientButton
 
-    Private Sub txtduree_Ab_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtduree_Ab_TextChanged(sender As Object, e As EventArgs) Handles txtduree_Ab.TextChanged
         ' Only a completely empty box disables the button; spaces alone still enable it.
         If (txtduree_Ab.Text = "") Then
             BtnValider_abonnement.Enabled = False
@@ -21,7 +21,7 @@ Partial Public Class Form1
         BtnValider_abonnement.Enabled = False
     End Sub
 
-    Private Sub Guna2GradientButton4_Click(sender As Object, e As EventArgs)
+    Private Sub Guna2GradientButton4_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton4.Click
         Try
             cc.Connect()
             'le requette sql 

@@ -239,7 +239,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 If cc.check_pw(txtId_user_inno.Text, txtemial_user_inno.Text, txtPW_user_inno.Text) Then
-                    If Not cc.check_pw_Time(txtId_user_inno.Text, txtemial_user_inno.Text, txtPW_user_inno.Text) = False Then
+                    If Not cc.check_pw_Time(txtId_user_inno.Text, txtemial_user_inno.Text, txtPW_user_inno.Text) Then
                         MsgBox("Le délai d'attente du mot de passe a expiré, veuillez renvoyer un nouveau mot de passe", MsgBoxStyle.Critical, "Avertissement")
                         Exit Sub
                     End If
