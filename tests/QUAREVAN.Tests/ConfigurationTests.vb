@@ -3,14 +3,7 @@
 ''' J52 subscriptions, J53 vendor users.
 ''' </summary>
 Public Class ConfigurationTests
-
-    Public Sub New()
-        App.Demarrer()
-    End Sub
-
-    Private Shared Function Lignes(grille As DataGridView, colonne As Integer) As List(Of String)
-        Return grille.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) $"{r.Cells(colonne).Value}").ToList()
-    End Function
+    Inherits TestsUtilisateurs
 
     <Fact>
     Public Sub J50_un_barreau_est_enregistre_avec_logo_et_signature_puis_modifie()
