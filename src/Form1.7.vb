@@ -331,7 +331,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub BtnValider_abonnement_Click(sender As Object, e As EventArgs)
+    Private Sub BtnValider_abonnement_Click(sender As Object, e As EventArgs) Handles BtnValider_abonnement.Click
 
         If txtEmail_Ab.Text = "" Or txtidabon_Ab.Text = "" Or txtduree_Ab.Text = "" Then
             MsgBox("Veuilles renseigner les champs vides S.V.P", vbCritical, "Avertissement")

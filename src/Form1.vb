@@ -452,7 +452,7 @@ Partial Public Class Form1
     Private Sub Guna2ImageButton19_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton19.Click
         ToggleSidebar()
     End Sub
-    Private Sub BtnSync_manager_Click(sender As Object, e As EventArgs) Handles BtnSync_manager.Click
+    Private Async Sub BtnSync_manager_Click(sender As Object, e As EventArgs) Handles BtnSync_manager.Click
         Try
 
 
@@ -461,7 +461,7 @@ Partial Public Class Form1
             If CheckInternet_() Then
 
 
-                SyncManager.SyncManuelle()
+                Await SyncManager.SyncManuelle()
 
             Else
                 MessageBox.Show("Impossible de démarrer la synchronisation." & vbCrLf &

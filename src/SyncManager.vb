@@ -34,11 +34,11 @@ Public Class SyncManager
     ' ================================
     ' 🔄 SYNCHRONISATION MANUELLE
     ' ================================
-    Public Shared Sub SyncManuelle()
-        Task.Run(Async Function()
+    Public Shared Function SyncManuelle() As Task
+        Return Task.Run(Async Function()
                      Await SyncManager.InitSync(True)
                  End Function)
-    End Sub
+    End Function
 
     ' ================================
     ' 🔄 SYNCHRONISATION MANUELLE ET FERMER LE FORM APRÈS

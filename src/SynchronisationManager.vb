@@ -225,7 +225,7 @@ Public Class SynchronisationManager
 
         Using cmd As New SQLiteCommand(sql, conn)
             For Each kv In row
-                If blobCols.Contains(kv.Key) AndAlso Not IsDBNull(kv.Value) Then
+                If blobCols.Contains(kv.Key) AndAlso kv.Value IsNot Nothing Then
                     cmd.Parameters.AddWithValue("@" & kv.Key, Convert.FromBase64String(kv.Value.ToString()))
                 Else
                     cmd.Parameters.AddWithValue("@" & kv.Key, kv.Value)

@@ -1,0 +1,170 @@
+Imports System.Net
+Imports System.Text
+
+''' <summary>
+''' J34 the vote pushed at once, J36 live results and QR, J60 messages and push notifications, the
+''' e-mailed one-time password (J40, J51, J53) and subscription, J52 refused by the licence server.
+''' </summary>
+Public Class EchangesTests
+    Inherits AvecServeur
+
+    <Fact>
+    Public Sub J34_J36_le_vote_part_aussitot_et_la_page_en_direct_le_compte()
+        Barreau("BQ34", "q34@barreau.example", "secret")
+        Executer("INSERT INTO avocat (idavocat, Nom, Postnom, Prenom, Idbar, is_deleted) VALUES ('AQ34C', 'Ilunga', 'Kasongo', 'Paul', 'BQ34', 0), ('AQ34V', 'Tshala', 'Mbuyi', 'Rose', 'BQ34', 0)")
+        Executer("INSERT INTO candidature (idcandidature, idcandidat, session, Type_elec, Numero_candidat, Idbar, is_deleted) VALUES ('CQ34', 'AQ34C', 'SQ34', 'Batonnier', '7', 'BQ34', 0)")
+        Connecter("q34@barreau.example", "secret")
+
+        ' The vote as FrmVerifier_Electeur casts it: the row goes to the server before any sync.
+        Ui(Sub() QUAREVAN.ChargerForm.cc.Voter("AQ34V", "Batonnier", "7", "CQ34", "SQ34", Date.Now.ToString("yyyy-MM-dd"), "BQ34"))
+        Dim idvote = Lire("SELECT idvote FROM vote WHERE idavocat='AQ34V'").Single()(0).ToString()
+        Assert.Contains($"""{idvote}""", Distant("vote"))
+
+        ' The candidacy reaches the server with the next sync; "Voir en direct" shows the QR of the page.
+        Assert.Contains("Synchronisation terminée avec succès", SynchroniserManuellement())
+        Lus()
+        Ui(Sub()
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Votes
+               Fenetre.Menu_vote.SelectedTab = Fenetre.T_Resultat
+               Fenetre.coType_elec_resultat.SelectedItem = "Batonnier"
+               Fenetre.Guna2GradientButton5.PerformClick()
+           End Sub)
+        Assert.Contains("generer un QR code", Lus())
+        Dim lien = QUAREVAN.My.Settings.VotesUrl & "stat_vote.php?Type_elec=Batonnier&idbar=BQ34"
+        Dim qr = Ui(Function() Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmQr_Direct)().Single(Function(f) f.Visible))
+        Assert.Equal(lien, qr.url)
+        Assert.Equal(lien, Ui(Function() qr.Lab_url.Text))
+        Assert.NotNull(Ui(Function() qr.PictureBox1.Image))
+        Using c As New WebClient With {.Encoding = Encoding.UTF8}
+            Assert.Contains("<td>7</td><td>Ilunga Kasongo Paul</td><td>1</td>", c.DownloadString(lien))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J60_le_message_part_par_courriel_et_notification_a_un_avocat_puis_a_tous()
+        Barreau("BQ60", "q60@barreau.example", "secret")
+        Executer("INSERT INTO avocat (idavocat, Nom, Postnom, Prenom, Email, Idbar, is_deleted) VALUES
+                  ('AQ60A', 'Kabongo', 'Mwamba', 'Luc', 'q60aa@avocat.example', 'BQ60', 0), ('AQ60B', 'Ngoy', 'Kalala', 'Anne', 'q60ba@avocat.example', 'BQ60', 0)")
+        Connecter("q60@barreau.example", "secret")
+        Dim envoyer = Sub(objet As String, texte As String)
+                          Fenetre.Tg_Email.Checked = True
+                          Fenetre.txtObjet_.Text = objet
+                          Fenetre.txtMessage.Text = texte
+                          Fenetre.btnenvoyer_msg.PerformClick()
+                      End Sub
+        Dim a = Function(texte As String) Courriers().Where(Function(m) m.Contains(texte)).ToList()
+        Lus()
+        Ui(Sub()
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Communication
+               Fenetre.RB_Individuel.Checked = True
+               Fenetre.txtrecherche_Comm.Text = "Kabongo Mwamba Luc"
+               GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetre.txtrecherche_Comm, {New KeyEventArgs(Keys.Enter)})
+               envoyer("Convocation BQ60", "Assemblee generale lundi a 9 heures")
+           End Sub)
+        Dim vus = Lus()
+        Assert.Contains("E-mail envoyé avec succès", vus)
+        Assert.Contains("notification envoyé avec succès", vus)
+        Dim mails = a("Assemblee generale lundi")
+        Assert.Single(mails)
+        Assert.Contains("q60aa@avocat.example", mails(0))
+        Assert.Contains("""idavocat"":""AQ60A"",""titre"":""Convocation BQ60""", Distant("notification"))
+
+        Ui(Sub()
+               Fenetre.RB_Tous.Checked = True
+               envoyer("Cotisation BQ60", "Rappel de la cotisation annuelle")
+           End Sub)
+        vus = Lus()
+        Assert.Contains("E-mail envoyé avec succès", vus)
+        Assert.Contains("notification envoyé avec succès", vus)
+        mails = a("Rappel de la cotisation annuelle")
+        Assert.Equal(2, mails.Count)
+        Assert.Contains(mails, Function(m) m.Contains("q60aa@avocat.example"))
+        Assert.Contains(mails, Function(m) m.Contains("q60ba@avocat.example"))
+        Assert.Contains("""idavocat"":"""",""titre"":""Cotisation BQ60""", Distant("notification"))
+    End Sub
+
+    <Fact>
+    Public Sub Hors_ligne_ni_synchro_ni_message_et_le_vote_reste_sur_le_poste()
+        Barreau("BQ35", "q35@barreau.example", "secret")
+        Executer("INSERT INTO avocat (idavocat, Nom, Postnom, Prenom, Email, Idbar, is_deleted) VALUES ('AQ35', 'Kanku', 'Mulumba', 'Marc', 'q35a@avocat.example', 'BQ35', 0)")
+        Connecter("q35@barreau.example", "secret")
+        Dim enLigne = QUAREVAN.My.Settings.InternetCheckUrl
+        QUAREVAN.My.MySettings.Default("InternetCheckUrl") = "http://127.0.0.1:1/"
+        Try
+            Lus()
+            Ui(Sub() Fenetre.BtnSync_manager.PerformClick())
+            Assert.Contains("vous n'etes pas connecter à Internet", Lus())
+            Ui(Sub()
+                   Fenetre.Menu_.SelectedTab = Fenetre.T_Communication
+                   Fenetre.RB_Tous.Checked = True
+                   Fenetre.Tg_Email.Checked = True
+                   Fenetre.txtMessage.Text = "Message hors ligne BQ35"
+                   Fenetre.btnenvoyer_msg.PerformClick()
+                   Fenetre.Guna2GradientButton46.PerformClick()
+               End Sub)
+            Assert.Contains("vous n'étès pas connecté à Internet", Lus())
+            Ui(Sub() QUAREVAN.ChargerForm.cc.Voter("AQ35", "Batonnier", "1", "CQ35", "SQ35", Date.Now.ToString("yyyy-MM-dd"), "BQ35"))
+        Finally
+            QUAREVAN.My.MySettings.Default("InternetCheckUrl") = enLigne
+        End Try
+        Assert.DoesNotContain(Courriers(), Function(m) m.Contains("Message hors ligne BQ35"))
+        Dim idvote = Lire("SELECT idvote FROM vote WHERE idavocat='AQ35' AND synced=0").Single()(0).ToString()
+        Assert.DoesNotContain(idvote, Distant("vote"))
+    End Sub
+
+    <Fact>
+    Public Sub J40_J51_J53_le_mot_de_passe_a_usage_unique_et_l_abonnement_partent_par_courriel()
+        Dim cc As New QUAREVAN.CommandClass_()
+        Lus()
+        ' What btnEnvoyer_mail_user (J40), its twins of J51 and J53 do with the password they draw.
+        Ui(Sub()
+               cc.Connect()
+               cc.SendPassWord("UQ40", "q40u@barreau.example", "a1b2c3d4e5f6a7b")
+           End Sub)
+        Assert.Contains("Opération effectuée", Lus())
+        Assert.Equal("a1b2c3d4e5f6a7b", Lire("SELECT pw FROM check_pw WHERE idutilisateur='UQ40'").Single()(0))
+        Dim mail = Courriers().Single(Function(m) m.Contains("q40u@barreau.example"))
+        Assert.Contains("a1b2c3d4e5f6a7b", mail)
+        Assert.Contains(QUAREVAN.My.Settings.EmailFrom, mail)
+
+        ' The mail that a sold subscription sends (AbonnementDirect, once the licence server agrees).
+        Ui(Sub() QUAREVAN.VonageMultiChannelVB.EnvoyerEmail_Abonnement("q40b@barreau.example", "REABONNEMENT", "Voici votre code pour le reactiver : ABQ40X"))
+        Assert.Contains("Abonnement envoyé à l'adresse E-mail : q40b@barreau.example", Lus())
+        Assert.Contains("ABQ40X", Courriers().Single(Function(m) m.Contains("q40b@barreau.example")))
+    End Sub
+
+    <Fact>
+    Public Sub J52_le_serveur_de_licences_refuse_l_abonnement_vendu()
+        Barreau("BQ52", "q52@barreau.example", "secret", active:=False)
+        Executer("INSERT OR REPLACE INTO Users (IdUser, Prenom, Nom, Login_, Password_, Etat, is_deleted) VALUES ('ADQ52', 'Paul', 'Mutombo', 'adminq52', 'pw', 'actif', 0)")
+        Executer("INSERT OR REPLACE INTO previlege_user (IdUser, Recensement, F_User, Reabonnement, Reglage, Utilisateur, Acces, Historique, Programme, is_deleted)
+                  VALUES ('ADQ52', 0, 0, 1, 0, 0, 0, 0, 0, 0)")
+        Ui(Sub()
+               Dim onKeyDown = GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+               onKeyDown.Invoke(Fenetre, {New KeyEventArgs(Keys.Alt Or Keys.S)})
+               Dim f = Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmConnexion_Admin)().Single(Function(x) x.Visible)
+               f.txtLogin.Text = "adminq52"
+               f.txtPassword.Text = "pw"
+               f.btnConnexion.PerformClick()
+           End Sub)
+        Lus()
+        Try
+            Ui(Sub()
+                   Fenetre.Menu_.SelectedTab = Fenetre.T_Configuration
+                   Fenetre.Menu_Config_inno.SelectedTab = Fenetre.T_Reab
+                   Fenetre.txtidbar_Ab.Text = "BQ52"
+                   Fenetre.txtEmail_Ab.Text = "q52@barreau.example"
+                   Fenetre.txtduree_Ab.Text = "1"
+                   Fenetre.RB_Annuel_Ab.Checked = True
+                   Fenetre.Guna2ImageButton33.PerformClick()
+                   Fenetre.BtnValider_abonnement.PerformClick()
+               End Sub)
+            Assert.Contains("Erreur de synchronisation d'abonnement au serveur.", Lus())
+        Finally
+            Ui(Sub() Fenetre.LinkLabel1.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetre.LinkLabel1, {New LinkLabelLinkClickedEventArgs(Nothing)}))
+        End Try
+        Dim abonnement = Lire("SELECT idabon, abonnement_active FROM abonnement WHERE idbar='BQ52'").Single()
+        Assert.Equal({"ABBQ52", CObj(0L)}, abonnement)
+        Assert.DoesNotContain(Courriers(), Function(m) m.Contains("q52@barreau.example"))
+    End Sub
+End Class
