@@ -10,4 +10,6 @@ tools="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')x
 runner=tests/QUAREVAN.Tests/bin/Debug/net48/xunit.console.exe
 cp "$tools"/xunit.console.exe* "$tools"/xunit.runner.*.dll "$(dirname "$runner")"/
 export HOME="$(mktemp -d)" MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" tests/QUAREVAN.Tests/bin/Debug/net48/QUAREVAN.Tests.dll -noappdomain -parallel none "$@"
+# The server stand-in that the tests start keeps its data under this HOME: stop it whatever happens.
+trap 'pkill -f -- "--data $HOME/serveur" || true' EXIT
+timeout 3600 xvfb-run -a -s "-screen 0 1920x1080x24" mono --debug "$runner" tests/QUAREVAN.Tests/bin/Debug/net48/QUAREVAN.Tests.dll -noappdomain -parallel none "$@"

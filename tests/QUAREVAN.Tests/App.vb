@@ -82,7 +82,15 @@ Public Module App
         Return Lus()
     End Function
 
+    ' The boxes answered, disposed once closed: Mono's message box is never disposed, and its
+    ' finalizer fails at the end of the run.
+    Private ReadOnly Repondues As New List(Of Form)
+
     Private Sub Surveillance_Tick(sender As Object, e As EventArgs) Handles Surveillance.Tick
+        For Each f In Repondues.Where(Function(b) Not Application.OpenForms.Cast(Of Form)().Contains(b) AndAlso Not b.InvokeRequired).ToList()
+            f.Dispose()
+            Repondues.Remove(f)
+        Next
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name <> "MessageBoxForm" OrElse f.DialogResult <> DialogResult.None Then Continue For
             Dim texte = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
@@ -90,6 +98,7 @@ Public Module App
             SyncLock Messages
                 Messages.Add(f.Text & ": " & texte)
             End SyncLock
+            Repondues.Add(f)
             If Reponses.Count > 0 Then
                 f.DialogResult = Reponses.Dequeue()
             ElseIf boutons = MessageBoxButtons.YesNo OrElse boutons = MessageBoxButtons.YesNoCancel Then

@@ -54,7 +54,9 @@ Public Class ResultatsPdfTests
                              End Function)
             If repondu IsNot Nothing Then Return repondu
         Loop While Date.Now < limite
-        Throw New TimeoutException("pas de boîte d'enregistrement")
+        Throw New TimeoutException("pas de boîte d'enregistrement; fenêtres : " &
+                                   Ui(Function() String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Visible, "", "(cachée)")))) &
+                                   "; messages : " & Lus())
     End Function
 
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)

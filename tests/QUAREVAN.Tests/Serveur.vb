@@ -8,7 +8,7 @@ Imports System.Net.Sockets
 Public Module Serveur
 
     Public Racine As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Serveur).Assembly.Location), "..", "..", "..", "..", ".."))
-    Public Donnees As String = Path.Combine(Path.GetTempPath(), "quarevan-serveur-" & Guid.NewGuid().ToString("N"))
+    Public Donnees As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "serveur")
     Public PortHttp, PortSmtp As Integer
     Private processus As Process
 
