@@ -118,6 +118,7 @@ Public Class ConfigurationTests
            End Sub)
         Assert.Contains("Erreur de synchronisation d'abonnement au serveur", Lus())
         Assert.Equal({"ABB52"}, Lire("SELECT idabon FROM abonnement WHERE idbar='B52'").Select(Function(l) l(0)))
+        Assert.DoesNotContain(Serveur.Courriers(), Function(m) m.Contains("b52@barreau.example"))
 
         Ui(Sub()
                CliquerLigne(Fenetre.dtgv_Ab, "B52")

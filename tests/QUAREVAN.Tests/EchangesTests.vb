@@ -3,7 +3,7 @@ Imports System.Text
 
 ''' <summary>
 ''' J34 the vote pushed at once, J36 live results and QR, J60 messages and push notifications, the
-''' e-mailed one-time password (J40, J51, J53) and subscription, J52 refused by the licence server.
+''' e-mailed one-time password (J40, J51, J53) and subscription.
 ''' </summary>
 Public Class EchangesTests
     Inherits AvecServeur
@@ -26,6 +26,7 @@ Public Class EchangesTests
         Ui(Sub()
                Fenetre.Menu_.SelectedTab = Fenetre.T_Votes
                Fenetre.Menu_vote.SelectedTab = Fenetre.T_Resultat
+               Fenetre.Guna2TabControl6.SelectedTab = Fenetre.TabPage8
                Fenetre.coType_elec_resultat.SelectedItem = "Batonnier"
                Fenetre.Guna2GradientButton5.PerformClick()
            End Sub)
@@ -131,40 +132,5 @@ Public Class EchangesTests
         Ui(Sub() QUAREVAN.VonageMultiChannelVB.EnvoyerEmail_Abonnement("q40b@barreau.example", "REABONNEMENT", "Voici votre code pour le reactiver : ABQ40X"))
         Assert.Contains("Abonnement envoyé à l'adresse E-mail : q40b@barreau.example", Lus())
         Assert.Contains("ABQ40X", Courriers().Single(Function(m) m.Contains("q40b@barreau.example")))
-    End Sub
-
-    <Fact>
-    Public Sub J52_le_serveur_de_licences_refuse_l_abonnement_vendu()
-        Barreau("BQ52", "q52@barreau.example", "secret", active:=False)
-        Executer("INSERT OR REPLACE INTO Users (IdUser, Prenom, Nom, Login_, Password_, Etat, is_deleted) VALUES ('ADQ52', 'Paul', 'Mutombo', 'adminq52', 'pw', 'actif', 0)")
-        Executer("INSERT OR REPLACE INTO previlege_user (IdUser, Recensement, F_User, Reabonnement, Reglage, Utilisateur, Acces, Historique, Programme, is_deleted)
-                  VALUES ('ADQ52', 0, 0, 1, 0, 0, 0, 0, 0, 0)")
-        Ui(Sub()
-               Dim onKeyDown = GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-               onKeyDown.Invoke(Fenetre, {New KeyEventArgs(Keys.Alt Or Keys.S)})
-               Dim f = Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmConnexion_Admin)().Single(Function(x) x.Visible)
-               f.txtLogin.Text = "adminq52"
-               f.txtPassword.Text = "pw"
-               f.btnConnexion.PerformClick()
-           End Sub)
-        Lus()
-        Try
-            Ui(Sub()
-                   Fenetre.Menu_.SelectedTab = Fenetre.T_Configuration
-                   Fenetre.Menu_Config_inno.SelectedTab = Fenetre.T_Reab
-                   Fenetre.txtidbar_Ab.Text = "BQ52"
-                   Fenetre.txtEmail_Ab.Text = "q52@barreau.example"
-                   Fenetre.txtduree_Ab.Text = "1"
-                   Fenetre.RB_Annuel_Ab.Checked = True
-                   Fenetre.Guna2ImageButton33.PerformClick()
-                   Fenetre.BtnValider_abonnement.PerformClick()
-               End Sub)
-            Assert.Contains("Erreur de synchronisation d'abonnement au serveur.", Lus())
-        Finally
-            Ui(Sub() Fenetre.LinkLabel1.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetre.LinkLabel1, {New LinkLabelLinkClickedEventArgs(Nothing)}))
-        End Try
-        Dim abonnement = Lire("SELECT idabon, abonnement_active FROM abonnement WHERE idbar='BQ52'").Single()
-        Assert.Equal({"ABBQ52", CObj(0L)}, abonnement)
-        Assert.DoesNotContain(Courriers(), Function(m) m.Contains("q52@barreau.example"))
     End Sub
 End Class

@@ -77,6 +77,7 @@ Public Class ResultatsPdfTests
         Ui(Sub()
                Fenetre.Menu_.SelectedTab = Fenetre.T_Votes
                Fenetre.Menu_vote.SelectedTab = Fenetre.T_Resultat
+               Fenetre.Guna2TabControl6.SelectedTab = Fenetre.TabPage8
                Fenetre.cosession_resultat.SelectedIndex = Fenetre.cosession_resultat.FindStringExact("Session B35")
                Fenetre.coType_elec_resultat.SelectedItem = "Batonnier"
                Fenetre.Guna2GradientButton27.PerformClick()
