@@ -140,7 +140,7 @@ Partial Module ChargerForm
 
                         If IO.File.Exists(imgPath) Then
                             ' On verrouille le fichier uniquement pendant le chargement dans la memoire
-                            Using bmp As New Bitmap(imgPath)
+                            Using bmp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imgPath)))
                                 ' Image complètement chargée en mémoire => on peut laisser le verrou se relâcher
                                 image_list.Images.Add(New Bitmap(bmp))
                             End Using
@@ -290,7 +290,7 @@ Partial Module ChargerForm
                 If IO.File.Exists(imgPath) Then
                     ' Copying into a new Bitmap lets the Using block release the file lock at
                     ' once, so the photo file can be replaced while it is shown.
-                    Using bm As New Bitmap(imgPath)
+                    Using bm As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imgPath)))
                         pic.Image = New Bitmap(bm)
                     End Using
                 Else
@@ -364,7 +364,7 @@ Partial Module ChargerForm
             If Not String.IsNullOrEmpty(imgFile) Then
                 Dim imgPath As String = IO.Path.Combine(CommandClass_.imagesFolder, imgFile)
                 If IO.File.Exists(imgPath) Then
-                    Using bm As New Bitmap(imgPath)
+                    Using bm As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imgPath)))
                         pic.Image = New Bitmap(bm)
                     End Using
                 Else

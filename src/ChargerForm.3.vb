@@ -276,7 +276,7 @@ Partial Module ChargerForm
                 If File.Exists(imagePath) Then
                     ' The pixels are copied into a second Bitmap and the file-backed one is
                     ' disposed, so the image file is not left locked while it is shown.
-                    Using bmpTemp As New Bitmap(imagePath)
+                    Using bmpTemp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                         pic.Image = New Bitmap(bmpTemp)
                     End Using
                 Else

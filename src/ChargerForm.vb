@@ -998,9 +998,9 @@ Partial Module ChargerForm
                     Dim imagePath As String = data_table.Rows(i)(column_Pic).ToString()
 
                     If Not String.IsNullOrEmpty(imagePath) AndAlso IO.File.Exists(imagePath) Then
-                        ' Image.FromFile keeps the file locked until the image is disposed. The
-                        ' Using releases it right after the Add.
-                        Using imgOriginal As Image = Image.FromFile(imagePath)
+                        ' The image is read from the file's bytes, and the Using releases it right
+                        ' after the Add.
+                        Using imgOriginal As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                             image_list.Images.Add(imgOriginal)
                         End Using
                     Else

@@ -323,7 +323,7 @@ Partial Public Class Form1
                     ' A Bitmap built from a file keeps that file locked while it lives, so the
                     ' image is copied and the temporary one is disposed, which leaves the photo
                     ' file free to be replaced.
-                    Using bmpTemp As New Bitmap(fullPath)
+                    Using bmpTemp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(fullPath)))
                         Photo_user.Image = New Bitmap(bmpTemp)
                     End Using
                 Else

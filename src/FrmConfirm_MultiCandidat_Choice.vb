@@ -151,7 +151,7 @@ Public Class FrmConfirm_MultiCandidat_Choice
                                 If System.IO.File.Exists(fullpath) Then
                                     ' The decoded bitmap is copied so the file is released when
                                     ' the original is disposed.
-                                    Using bmp As New Bitmap(fullpath)
+                                    Using bmp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(fullpath)))
                                         ImageList1.Images.Add(New Bitmap(bmp))
                                     End Using
                                     ' For example, the third candidate shown gets image index 2.
@@ -209,7 +209,7 @@ Public Class FrmConfirm_MultiCandidat_Choice
                     If Not String.IsNullOrEmpty(chemin_relatif) Then
                         imagePath = System.IO.Path.Combine(imagesFolder, chemin_relatif)
                         If System.IO.File.Exists(imagePath) Then
-                            Using bmp As New Bitmap(imagePath)
+                            Using bmp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                                 image_list.Images.Add(New Bitmap(bmp))
                             End Using
                         Else

@@ -111,7 +111,7 @@ Etês-vous sûr de vouloir continuer ", vbQuestion + vbYesNo, "Closing") = vbYes
                 If Not String.IsNullOrEmpty(relPath) Then
                     Dim fullPath As String = IO.Path.Combine(CommandClass_.imagesFolder, relPath)
                     If IO.File.Exists(fullPath) Then
-                        Using bmp As New Bitmap(fullPath)
+                        Using bmp As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(fullPath)))
                             Photo_user_edit.Image = New Bitmap(bmp)
                         End Using
                     Else
