@@ -83,22 +83,15 @@ Public Class FrmConnexion
     ''' in the designer's order; the vendor's configuration page is never a bar user's.
     ''' </summary>
     Public Sub trouverPrevileger(idUtilisateur As String, idbar As String)
-        Dim droit As New Dictionary(Of String, Boolean)
+        Dim permis As Func(Of String, Boolean)
         cc.Connect()
         Using cmd As New SQLiteCommand("SELECT * FROM previlege WHERE iduser=@iduser AND idbar=@idbar AND is_deleted=0", CommandClass_.con)
             cmd.Parameters.AddWithValue("@iduser", idUtilisateur)
             cmd.Parameters.AddWithValue("@idbar", idbar)
-            Using r = cmd.ExecuteReader()
-                If r.Read() Then
-                    For i = 0 To r.FieldCount - 1
-                        droit(r.GetName(i).ToLower()) = {"1", "True"}.Contains($"{r(i)}")
-                    Next
-                End If
-            End Using
+            permis = Droits(cmd)
         End Using
         CommandClass_.con.Close()
 
-        Dim permis = Function(flag As String) droit.ContainsKey(flag) AndAlso droit(flag)
         With Form1
             AfficherPages(.Menu_, { .T_Dashboard, .T_enrollement, .T_BIOMETRIE_, .T_Votes, .T_Finance, .T_Communication, .T_Rapport, .T_Parametres, .T_Configuration},
                           {True, permis("enrollement"), permis("biometrie"), permis("vote"), permis("finance"), permis("communication"), permis("rapport"), permis("parametres"), False})
@@ -110,6 +103,20 @@ Public Class FrmConnexion
                           {permis("election"), permis("candidature"), permis("resultat_stat"), permis("quorum"), permis("procuration")})
         End With
     End Sub
+
+    ' The rights of the first row the command reads: a flag (column name in lower case) is held when
+    ' its value is 1; no row holds none.
+    Friend Shared Function Droits(cmd As SQLiteCommand) As Func(Of String, Boolean)
+        Dim droit As New Dictionary(Of String, Boolean)
+        Using r = cmd.ExecuteReader()
+            If r.Read() Then
+                For i = 0 To r.FieldCount - 1
+                    droit(r.GetName(i).ToLower()) = {"1", "True"}.Contains($"{r(i)}")
+                Next
+            End If
+        End Using
+        Return Function(flag As String) droit.ContainsKey(flag) AndAlso droit(flag)
+    End Function
 
     ' Removes the pages from the menu, then adds back, in order, those that are allowed.
     Friend Shared Sub AfficherPages(menu As TabControl, pages As TabPage(), permis As Boolean())

@@ -40,7 +40,6 @@ Public Class FrmConnexion_Admin
         Dim cc As New CommandClass_
         Dim nom As String = ""
         Dim etat As String = ""
-        Dim droit As New Dictionary(Of String, Boolean)
         cc.Connect()
         Using cmd As New SQLiteCommand("SELECT Prenom, Nom, Etat FROM Users WHERE IdUser=@iduser AND is_deleted=0", CommandClass_.con)
             cmd.Parameters.AddWithValue("@iduser", iduser)
@@ -51,15 +50,10 @@ Public Class FrmConnexion_Admin
                 End If
             End Using
         End Using
+        Dim permis As Func(Of String, Boolean)
         Using cmd As New SQLiteCommand("SELECT * FROM previlege_user WHERE IdUser=@iduser AND is_deleted=0", CommandClass_.con)
             cmd.Parameters.AddWithValue("@iduser", iduser)
-            Using r = cmd.ExecuteReader()
-                If r.Read() Then
-                    For i = 0 To r.FieldCount - 1
-                        droit(r.GetName(i).ToLower()) = {"1", "True"}.Contains($"{r(i)}")
-                    Next
-                End If
-            End Using
+            permis = FrmConnexion.Droits(cmd)
         End Using
         CommandClass_.con.Close()
         ' Change_statut_user_ino writes "inactif" when the user is blocked.
@@ -68,7 +62,6 @@ Public Class FrmConnexion_Admin
             Exit Sub
         End If
 
-        Dim permis = Function(flag As String) droit.ContainsKey(flag) AndAlso droit(flag)
         With Form1
             .Lab_idUtilisateur_inno.Text = iduser
             .Lab_nom_user_inno.Text = nom
