@@ -287,7 +287,7 @@ Partial Class Form1
         Me.txtid_votant_p.Name = "txtid_votant_p"
         Me.txtid_votant_p.Size = New System.Drawing.Size(28, 20)
         Me.txtid_votant_p.TabIndex = 269
-        Me.txtid_votant_p.Text = "Id "
+        Me.txtid_votant_p.Text = ""
         Me.txtid_votant_p.Visible = False
         Me.Btnvalider_procuration.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Btnvalider_procuration.BackColor = System.Drawing.Color.Transparent
@@ -481,7 +481,7 @@ Partial Class Form1
         Me.txtid_Pro_P.Name = "txtid_Pro_P"
         Me.txtid_Pro_P.Size = New System.Drawing.Size(28, 20)
         Me.txtid_Pro_P.TabIndex = 269
-        Me.txtid_Pro_P.Text = "Id "
+        Me.txtid_Pro_P.Text = ""
         Me.txtid_Pro_P.Visible = False
         Me.txtcode_carte_Votant.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.txtcode_carte_Votant.AutoRoundedCorners = True

@@ -424,6 +424,7 @@ Partial Public Class Form1
             cc.SaveImage("avocat", txtid_Av_Carte.Text, "photo", relativePhotoPath, lab_idbar.Text)
             Imprimer_carte_Avocat(lab_idbar.Text, txtnum_Carte.Text, ReportViewer1)
             cc.annuler(T_Cartes)
+            txtid_Av_Carte.Text = ""
             cc.Annuler_checked(Me)
             photo_A_carte.Image = My.Resources.add_user
             ' The button stays disabled until a card number is typed again.

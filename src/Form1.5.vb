@@ -423,6 +423,8 @@ Partial Public Class Form1
         Me.ActiveControl = txtid_Pro_P
         txtid_Pro_P.Focus()
         cc.annuler(T_Procuration)
+        txtid_Pro_P.Text = ""
+        txtid_votant_p.Text = ""
         Me.Photo_votant.Image = Nothing
         Me.Photo_procurant.Image = Nothing
         FocusManager.StopKeepFocus()
@@ -462,6 +464,8 @@ Partial Public Class Form1
         Me.ActiveControl = txtid_Pro_P
         txtid_Pro_P.Focus()
         cc.annuler(T_Procuration)
+        txtid_Pro_P.Text = ""
+        txtid_votant_p.Text = ""
         Me.Photo_votant.Image = Nothing
         Me.Photo_procurant.Image = Nothing
         Me.Btnvalider_procuration.Enabled = False

@@ -41,6 +41,7 @@ Partial Public Class Form1
     Private Sub Guna2GradientButton10_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton10.Click
         panel_photo_carte.Enabled = False
         cc.annuler(T_Cartes)
+        txtid_Av_Carte.Text = ""
         cc.Annuler_checked(Me)
         photo_A_carte.Image = My.Resources.add_user
         cc.Annuler_checked(T_Cartes)

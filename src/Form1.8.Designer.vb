@@ -149,7 +149,7 @@ Partial Class Form1
         Me.txtid_Av_Carte.Name = "txtid_Av_Carte"
         Me.txtid_Av_Carte.Size = New System.Drawing.Size(28, 20)
         Me.txtid_Av_Carte.TabIndex = 259
-        Me.txtid_Av_Carte.Text = "Id "
+        Me.txtid_Av_Carte.Text = ""
         Me.txtid_Av_Carte.Visible = False
         '
         'BtnValider_Carte

@@ -308,6 +308,7 @@ Partial Public Class Form1
                         ' Informations de l'avocat
                         txtnum_Carte.Text = reader("code_vote").ToString()
                         txtid_Av_Carte.Text = reader("idavocat").ToString()
+                        check_photo_.Checked = False
                         txtnom_Av_Carte.Text = reader("Nom").ToString()
                         txtPostnom_Av_Carte.Text = reader("Postnom").ToString()
                         txtPrenom_Av_Carte.Text = reader("Prenom").ToString()

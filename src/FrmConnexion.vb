@@ -59,6 +59,11 @@ Public Class FrmConnexion
             .Lab_nom_user.Text = nom
             .Lab_Nom_barreau.Text = NomBarreau(idbar)
             .Lab_profil.Text = profil
+            .Lab_nom_user2.Text = nom
+            .Lab_profil2.Text = profil
+            cc.Connect()
+            Dim photo = IO.Path.Combine(CommandClass_.imagesFolder, $"{ .Get_Image_Path("utilisateur", idutilisateur, "photo", idbar)}")
+            .Photo_profil_user.Image = If(IO.File.Exists(photo), New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(photo))), My.Resources.man)
             trouverPrevileger(idutilisateur, idbar)
             .chargement()
             AM.MettreAJourProgressBar(.Progress_Abonnement, idbar)

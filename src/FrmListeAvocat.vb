@@ -90,7 +90,8 @@ Public Class FrmListeAvocat
             parentForm.ChargerAvocat(nom)
             Form1.btnEnreg_A.Enabled = True
 
-            Me.Close()
+            ' Closed once the click is over: the grid still reads its handle after this handler.
+            BeginInvoke(New MethodInvoker(AddressOf Close))
 
         End If
 

@@ -178,6 +178,7 @@ Etês-vous sûr de vouloir continuer ", vbQuestion + vbYesNo, "Closing") = vbYes
     Private Sub Guna2ImageButton27_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton27.Click
         Form1.camera_state = ""
         Form1.camera_state = "User_edit"
-        Form1.Openchildreform(New FrmWebcam)
+        ' Shown over this screen, which stays open to receive the picture.
+        Call New FrmWebcam().ShowDialog()
     End Sub
 End Class

@@ -108,18 +108,17 @@ Public Class AvocatsTests
         Connecter("j10b@barreau.example", "secret")
         Lus()
 
+        ' The double-click runs to its end (Mono's grid reads its handle after the handler), then the list closes.
+        Dim liste = Ui(Function()
+                           Fenetre.Menu_.SelectedTab = Fenetre.T_enrollement
+                           Fenetre.Menu_Enrol.SelectedTab = Fenetre.T_Enregistrement
+                           Fenetre.Guna2ImageButton7.PerformClick()
+                           Dim l = Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmListeAvocat)().Single(Function(f) f.Visible)
+                           l.dtgv_liste_avocat.CurrentCell = l.dtgv_liste_avocat.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = "AV10B").Cells(1)
+                           Lever(l.dtgv_liste_avocat, "DoubleClick", EventArgs.Empty)
+                           Return l
+                       End Function)
         Ui(Sub()
-               Fenetre.Menu_.SelectedTab = Fenetre.T_enrollement
-               Fenetre.Menu_Enrol.SelectedTab = Fenetre.T_Enregistrement
-               Fenetre.Guna2ImageButton7.PerformClick()
-               Dim liste = Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmListeAvocat)().Single(Function(f) f.Visible)
-               Dim grille = liste.dtgv_liste_avocat
-               grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = "AV10B").Cells(1)
-               Try
-                   Lever(grille, "DoubleClick", EventArgs.Empty)
-               Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
-                   ' Mono's grid looks for the clicked cell after the handler has closed the list.
-               End Try
                Assert.True(liste.IsDisposed)
                Assert.Equal("LUMBU", Fenetre.txtnom_AV_Enr.Text)
                Fenetre.txtTelephone_Av_Enr.Text = "0815550000"

@@ -128,6 +128,14 @@ Public Class ElectionsTests
            End Sub)
         Assert.Contains("Opération effectuée avec succès", Lus())
         Assert.Single(Lire("SELECT 1 FROM procuration WHERE idavocat='G132' AND idavocat_procurer='H32' AND Session='Session EL32' AND Idbar='EL32'"))
+        ' After the save, the voter's card alone gives no proxy.
+        Ui(Sub() Cliquer(Fenetre.Guna2ImageButton36))
+        Taper(Ui(Function() Fenetre.txtcode_carte_Votant), "C-G232")
+        Ui(Sub()
+               Choisir(Fenetre.CoSession_procuration, "Session EL32")
+               Cliquer(Fenetre.Btnvalider_procuration)
+           End Sub)
+        Assert.Contains("Veuillez remplir les champs vides", Lus())
 
         Procurer("C-G232", "C-G232", "Session EL32")
         Assert.Contains("Impossible de faire procurer un votant par lui-même", Lus())

@@ -243,10 +243,8 @@ Public Class PeripheriquesTests
            End Sub)
         MemeImage(prise, Ui(Function() Fenetre.Photo_A_Biom.Image))
 
-        ' The users' screens: a bar user's, one's own (the password screen), the vendor's.
+        ' The users' screens: a bar user's, the vendor's (one's own, over the password screen: J42).
         Photographier(Fenetre.Guna2ImageButton24, Function() Fenetre.Photo_user)
-        Ui(Sub() Cliquer(Fenetre.Photo_profil_user))
-        Photographier(Ui(Function() QUAREVAN.My.MyProject.Forms.FrmModifier_PassWord.Guna2ImageButton27), Function() QUAREVAN.My.MyProject.Forms.FrmModifier_PassWord.Photo_user_edit)
         Administrateur("ADP11", "adminp11")
         Photographier(Fenetre.Guna2ImageButton9, Function() Fenetre.Photo_first_user)
         Photographier(Fenetre.Guna2ImageButton27, Function() Fenetre.photo_user_inno)

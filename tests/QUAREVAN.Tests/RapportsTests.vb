@@ -18,9 +18,17 @@ Public Class RapportsTests
         Avocat("A14", "B14", "Mukendi", "Wa", "Paul", "au tableau", "", "")
         ImageDe("avocat", "A14", "photo", "B14", "barreau_B14/ancienne_photo.png")
         ImageDe("barreau", "B14", "signature", "B14", "barreau_B14/signature.png")
+        Dim autre = Path.Combine(Path.GetTempPath(), "j14_autre.png")
+        Using b As New Bitmap(40, 40), g = Graphics.FromImage(b)
+            g.Clear(Color.Orange)
+            b.Save(autre, Imaging.ImageFormat.Png)
+        End Using
         Lus()
         Connecter("j14@barreau.example", "secret")
         Ui(Sub()
+               ' As another lawyer's enrolment with a picked photo leaves them.
+               Fenetre.OpenFileDialog1.FileName = autre
+               Fenetre.check_photo_.Checked = True
                Ouvrir(Fenetre.T_Cartes)
                Fenetre.importerAvocat_Pour_carte("Mukendi Wa Paul")
                Cliquer(Fenetre.Guna2ImageButton3)
@@ -31,6 +39,9 @@ Public Class RapportsTests
         Assert.Equal("C14-0001", Lire("SELECT code_vote FROM avocat WHERE idavocat='A14'")(0)(0))
         ' The photo shown becomes the lawyer's recorded photo.
         Assert.Equal("barreau_B14\avocat_A14_photo.jpg", Lire("SELECT image_url FROM images_ WHERE entity_id='A14' AND image_type='photo'").Single()(0))
+        Using f = File.OpenRead(Path.Combine(QUAREVAN.CommandClass_.imagesFolder, "barreau_B14", "avocat_A14_photo.jpg")), photo As New Bitmap(f)
+            Assert.True(photo.GetPixel(20, 20).B > 150, photo.GetPixel(20, 20).ToString())
+        End Using
         Dim carte = Vue(Fenetre.ReportViewer1, "carte_avocat").Rows.Cast(Of DataRow)().Single()
         Assert.Equal("Paul Mukendi Wa", carte("nom"))
         Assert.Equal("C14-0001", carte("code_vote"))
@@ -38,6 +49,15 @@ Public Class RapportsTests
         Assert.Equal("Lubumbashi", carte("ville"))
         Assert.Equal("Me Tshibanda", carte("batonnier"))
         Assert.StartsWith("file://", carte("signature").ToString())
+
+        ' Once the card is issued nobody is identified: a new number is refused.
+        Ui(Sub()
+               Cliquer(Fenetre.Guna2ImageButton3)
+               Fenetre.txtnum_Carte.Text = "C14-0002"
+               Cliquer(Fenetre.BtnValider_Carte)
+           End Sub)
+        Assert.Contains("Veuillez saisir un numéro de carte", Lus())
+        Assert.Equal({"Mukendi", "C14-0001"}, Lire("SELECT Nom, code_vote FROM avocat WHERE idavocat='A14'").Single())
 
         ' A card number nobody holds gives no card.
         Ui(Sub() QUAREVAN.ChargerForm.Imprimer_carte_Avocat("B14", "C14-9999", Fenetre.ReportViewer1))
