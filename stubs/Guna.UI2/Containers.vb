@@ -178,6 +178,20 @@ Namespace Guna.UI2.WinForms
             End Set
         End Property
 
+        ''' <summary>
+        ''' Mono's TabControl fits its pages to its display rectangle on a change of font even
+        ''' before its handle exists; WinForms waits for the handle, so the pages keep their bounds
+        ''' until then (their anchored controls are placed against them).
+        ''' </summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            Dim bornes = TabPages.Cast(Of TabPage)().Select(Function(p) p.Bounds).ToList()
+            MyBase.OnFontChanged(e)
+            If IsHandleCreated Then Return
+            For i = 0 To bornes.Count - 1
+                TabPages(i).Bounds = bornes(i)
+            Next
+        End Sub
+
         Private Sub ApplyButtonSize()
             If buttonSize.IsEmpty Then Return
             ' Tabs on a side are measured along the side: their width is the button's height.

@@ -36,6 +36,35 @@ Public Class FenetreTests
     End Sub
 
     <Fact>
+    Public Sub J07_les_pages_des_parametres_et_de_la_configuration_tiennent_dans_leur_page()
+        ' Each control of the Paramètres and Configuration pages, as far as its containers show it,
+        ' lies within the menu's page that holds them (the frame those pages sit in is the page's one
+        ' control: the designer runs Guna2GradientPanel2 a pixel past its page's bottom).
+        Dim dehors = Ui(Function()
+                            Dim noms As New List(Of String)
+                            For Each page As TabPage In {Fenetre.T_Parametres, Fenetre.T_Configuration}
+                                Dim pile As New Stack(Of Control)(page.Controls(0).Controls.Cast(Of Control)())
+                                While pile.Count > 0
+                                    Dim c = pile.Pop()
+                                    For Each enfant As Control In c.Controls
+                                        pile.Push(enfant)
+                                    Next
+                                    Dim r = c.Bounds
+                                    Dim parent = c.Parent
+                                    While parent IsNot page
+                                        r.Intersect(parent.ClientRectangle)
+                                        r.Offset(parent.Location)
+                                        parent = parent.Parent
+                                    End While
+                                    If r.Width > 0 AndAlso r.Height > 0 AndAlso Not page.ClientRectangle.Contains(r) Then noms.Add(c.Name)
+                                End While
+                            Next
+                            Return noms
+                        End Function)
+        Assert.Empty(dehors)
+    End Sub
+
+    <Fact>
     Public Sub J44_le_tableau_de_bord_compte_les_avocats_et_les_utilisateurs_puis_se_rafraichit()
         Barreau("B44", "j44@barreau.example", "secret")
         Barreau("B44x", "j44x@barreau.example", "secret")
