@@ -98,7 +98,7 @@ Partial Public Class Form1
 
             ' The dates are stored as yyyy-MM-dd; the logo and signature paths stay Nothing when
             ' no image is set.
-            cc.Save_Barreau(id_bar, txtnom_barreau.Text, txtnom_batonnier.Text, txtcontact_Bar.Text, txtemail_Bar.Text, txtProvince_Bar.Text, txtVille_Bar.Text, txtCommune_Bar.Text, txtadresse_Bar.Text, Now.ToString("yyyy-MM-dd"), logoRelativePath, signRelativePath, lab_idutilisateur.Text, "actif")
+            cc.Save_Barreau(id_bar, txtnom_barreau.Text, txtnom_batonnier.Text, txtcontact_Bar.Text, txtemail_Bar.Text, txtProvince_Bar.Text, txtVille_Bar.Text, txtCommune_Bar.Text, txtadresse_Bar.Text, Now.ToString("yyyy-MM-dd"), logoRelativePath, signRelativePath, Lab_idUtilisateur_inno.Text, "actif")
             logo.Image = My.Resources.sign__1_
             Signature.Image = My.Resources.image__2_
             afficher_Barreau_configure(dtgv_Bar)

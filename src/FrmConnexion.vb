@@ -17,10 +17,10 @@ Public Class FrmConnexion
         End If
 
         Dim idutilisateur As String = Nothing
-        Dim nom As String = "", profil As String = "", idbar As String = "", etat As String = ""
+        Dim nom As String = "", profil As String = "", idbar As String = "", etat As String = "", etatBar As String = ""
         Try
             cc.Connect()
-            Using cmd As New SQLiteCommand("SELECT idutilisateur, Prenom, Nom, Profil, idbar, Etat FROM utilisateur
+            Using cmd As New SQLiteCommand("SELECT idutilisateur, Prenom, Nom, Profil, idbar, Etat, (SELECT etat FROM barreau b WHERE b.idbar=utilisateur.idbar) AS etat_bar FROM utilisateur
                                             WHERE email_=@email AND password_=@pw AND is_deleted=0", CommandClass_.con)
                 cmd.Parameters.AddWithValue("@email", txtEmail.Text.Trim())
                 cmd.Parameters.AddWithValue("@pw", txtPassword.Text)
@@ -31,6 +31,7 @@ Public Class FrmConnexion
                         profil = r("Profil").ToString()
                         idbar = r("idbar").ToString()
                         etat = r("Etat").ToString()
+                        etatBar = r("etat_bar").ToString()
                     End If
                 End Using
             End Using
@@ -48,6 +49,11 @@ Public Class FrmConnexion
         ' Change_statut_user writes "inactif" when the user is blocked.
         If etat = "inactif" Then
             MsgBox("Votre compte est bloqué.", MsgBoxStyle.Critical, "Erreur de connexion")
+            Exit Sub
+        End If
+        ' Guna2GradientButton4 writes "inactif" when the bar is blocked.
+        If etatBar = "inactif" Then
+            MsgBox("Votre barreau est bloqué.", MsgBoxStyle.Critical, "Erreur de connexion")
             Exit Sub
         End If
         ' The subscription check shows its own message when it refuses.

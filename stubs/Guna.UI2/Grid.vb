@@ -12,6 +12,11 @@ Namespace Guna.UI2.WinForms
     Public Class Guna2DataGridView
         Inherits DataGridView
 
+        ''' <summary>A click on a cell selects its whole row, as the control's callers read SelectedRows.</summary>
+        Public Sub New()
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        End Sub
+
         Public ReadOnly Property ThemeStyle As New ThemeStyleSettings()
 
         ''' <summary>The colours and fonts of the grid's theme.</summary>

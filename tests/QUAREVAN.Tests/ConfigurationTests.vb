@@ -42,7 +42,8 @@ Public Class ConfigurationTests
                Fenetre.txtnom_barreau.Text = "Barreau du Kasaï-Central"
                Fenetre.btnValide_Bar.PerformClick()
            End Sub)
-        Assert.Equal({"Barreau du Kasaï-Central"}, Lire("SELECT Nom_bar FROM barreau WHERE idbar=@p0", id).Select(Function(l) l(0)))
+        ' The vendor's user who recorded it is kept with it.
+        Assert.Equal({"Barreau du Kasaï-Central", "AD50"}, Lire("SELECT Nom_bar, IdUtilisateur FROM barreau WHERE idbar=@p0", id).Single())
         DeconnecterAdmin()
     End Sub
 
@@ -127,6 +128,10 @@ Public Class ConfigurationTests
         Assert.Contains("Opération effectuée", Lus())
         Assert.Equal({"inactif"}, Lire("SELECT etat FROM barreau WHERE idbar='B52'").Select(Function(l) l(0)))
         DeconnecterAdmin()
+        ' The blocked bar's users no longer log in.
+        Connecter("j52@barreau.example", "secret")
+        Assert.Contains("Votre barreau est bloqué", Lus())
+        Assert.NotNull(Connexion())
     End Sub
 
     <Fact>
