@@ -22,6 +22,10 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Guna2GradientButton9_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton9.Click
+        Imprimer_rapport_Tout_finance_(lab_idbar.Text, ReportViewer2)
+    End Sub
+
     Private Sub TabPage26_Click(sender As Object, e As EventArgs) Handles TabPage26.Click
 
     End Sub

@@ -85,6 +85,13 @@ Partial Public Class Form1
         BtnValider_Sortie_fin.Enabled = False
     End Sub
 
+    Private Sub Guna2GradientButton47_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton47.Click
+        cc.Reset_ReportViewer(TabPage28)
+        cc.annuler(TabPage28)
+        cc.Annuler_checked(TabPage28)
+        BtnValider_Enrt_Fin.Enabled = False
+    End Sub
+
     Private Sub txtRef_Sort_Fin_Click(sender As Object, e As EventArgs) Handles txtRef_Sort_Fin.Click
 
     End Sub

@@ -134,6 +134,16 @@ Public Class RapportsTests
         Assert.Equal("Cotisation annuelle", recu("motif"))
         Assert.Equal("Barreau B20", recu("nom_bar"))
         Assert.StartsWith("file://", recu("qr").ToString())
+
+        ' "Annuler" clears the page and its receipt.
+        Ui(Sub()
+               Fenetre.Guna2TextBox30.Text = "Ngoy Kalala Jean"
+               Touche(Fenetre.Guna2TextBox30, Keys.Enter)
+               Cliquer(Fenetre.Guna2GradientButton47)
+               Assert.Equal("", Fenetre.txtnomcomplet_Av_F.Text)
+               Assert.False(Fenetre.BtnValider_Enrt_Fin.Enabled)
+               Assert.Empty(Descendants(Fenetre.ReportViewer4).OfType(Of DataGridView)())
+           End Sub)
     End Sub
 
     <Fact>
@@ -200,6 +210,8 @@ Public Class RapportsTests
         Assert.Equal("S1", finance(Fenetre.RB_journalier_F, Fenetre.Rb_Sortie_F, "2024-03-05"))
         Assert.Equal("E1,E2", finance(Fenetre.Rb_Mensuel_F, Fenetre.Rb_Entree_F, "2024-03-10"))
         Assert.Equal("S2", finance(Fenetre.Rb_Mensuel_F, Fenetre.Rb_Sortie_F, "2024-04-10"))
+        Ui(Sub() Cliquer(Fenetre.Guna2GradientButton9))
+        Assert.Equal("E1,E2,S1,S2", vus(Fenetre.ReportViewer2))
 
         ' Rapport tab: the side (income, expenses, all), then the frequency, then the dates.
         Dim rapport = Function(choix As Action) As String
