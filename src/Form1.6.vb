@@ -355,13 +355,13 @@ Partial Public Class Form1
                     MessageBox.Show("E-mail envoyé avec succès !", "Succès", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
 
-                If RB_Individuel.Checked Then
+                If Tg_notification_mob.Checked = True And RB_Individuel.Checked Then
                     For Each row As DataGridViewRow In dtgv_comm.Rows
                         ' In individual mode each grid row gets its own push, keyed by the value
                         ' in its first cell.
                         cc.PushNotificationDirect(lab_idbar.Text, row.Cells(0).Value.ToString, txtObjet_.Text, message)
                     Next
-                ElseIf RB_Tous.Checked Then
+                ElseIf Tg_notification_mob.Checked = True And RB_Tous.Checked Then
                     ' For all lawyers one push goes out with an empty recipient ID.
                     cc.PushNotificationDirect(lab_idbar.Text, "", txtObjet_.Text, message)
                 End If

@@ -47,8 +47,9 @@ Public Class EchangesTests
         Executer("INSERT INTO avocat (idavocat, Nom, Postnom, Prenom, Email, Idbar, is_deleted) VALUES
                   ('AQ60A', 'Kabongo', 'Mwamba', 'Luc', 'q60aa@avocat.example', 'BQ60', 0), ('AQ60B', 'Ngoy', 'Kalala', 'Anne', 'q60ba@avocat.example', 'BQ60', 0)")
         Connecter("q60@barreau.example", "secret")
-        Dim envoyer = Sub(objet As String, texte As String)
+        Dim envoyer = Sub(objet As String, texte As String, notifier As Boolean)
                           Fenetre.Tg_Email.Checked = True
+                          Fenetre.Tg_notification_mob.Checked = notifier
                           Fenetre.txtObjet_.Text = objet
                           Fenetre.txtMessage.Text = texte
                           Fenetre.btnenvoyer_msg.PerformClick()
@@ -60,7 +61,7 @@ Public Class EchangesTests
                Fenetre.RB_Individuel.Checked = True
                Fenetre.txtrecherche_Comm.Text = "Kabongo Mwamba Luc"
                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetre.txtrecherche_Comm, {New KeyEventArgs(Keys.Enter)})
-               envoyer("Convocation BQ60", "Assemblee generale lundi a 9 heures")
+               envoyer("Convocation BQ60", "Assemblee generale lundi a 9 heures", True)
            End Sub)
         Dim vus = Lus()
         Assert.Contains("E-mail envoyé avec succès", vus)
@@ -72,7 +73,7 @@ Public Class EchangesTests
 
         Ui(Sub()
                Fenetre.RB_Tous.Checked = True
-               envoyer("Cotisation BQ60", "Rappel de la cotisation annuelle")
+               envoyer("Cotisation BQ60", "Rappel de la cotisation annuelle", True)
            End Sub)
         vus = Lus()
         Assert.Contains("E-mail envoyé avec succès", vus)
@@ -82,6 +83,16 @@ Public Class EchangesTests
         Assert.Contains(mails, Function(m) m.Contains("q60aa@avocat.example"))
         Assert.Contains(mails, Function(m) m.Contains("q60ba@avocat.example"))
         Assert.Contains("""idavocat"":"""",""titre"":""Cotisation BQ60""", Distant("notification"))
+
+        ' With "Notification mobile" off only the e-mails go.
+        Ui(Sub()
+               Fenetre.RB_Individuel.Checked = True
+               Fenetre.RB_Tous.Checked = True
+               envoyer("Formation BQ60", "Formation continue jeudi", False)
+           End Sub)
+        Assert.DoesNotContain("notification envoyé", Lus())
+        Assert.Equal(2, a("Formation continue jeudi").Count)
+        Assert.DoesNotContain("Formation BQ60", Distant("notification"))
     End Sub
 
     <Fact>
