@@ -6,7 +6,7 @@ Imports System.Net
 
 
 ''' <summary>
-''' Wraps every call to the sync server. Failures are logged and returned as False or an empty list,
+''' Wraps every call to the sync server. Failures are logged and returned as False or Nothing,
 ''' never thrown to the caller.
 ''' </summary>
 Public Class ApiHelper
@@ -60,9 +60,8 @@ Public Class ApiHelper
             ' On log l'erreur mais on ne bloque pas la synchro générale si possible
             SynchronisationManager.LogToFile($"❌ GetUpdatedRows Exception: {ex.Message}")
         End Try
-        ' Reached on a failed status or an exception, so callers cannot tell a failure from "no
-        ' changes".
-        Return New List(Of Dictionary(Of String, Object))()
+        ' Reached on a failed status or an exception: Nothing tells the caller the pull failed.
+        Return Nothing
     End Function
 
     ' 📎 Upload d’un fichier binaire

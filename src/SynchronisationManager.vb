@@ -12,6 +12,7 @@ Public Class SynchronisationManager
     Private Shared ReadOnly LastSyncFile As String = Path.Combine(AppDir, "last_sync.txt")
     Private Shared lignesTraitees As Integer = 0
     Private Shared totalLignes As Integer = 0
+    Private Shared pullEchoue As Boolean = False
     Private Shared api As New ApiHelper()
     Private Shared ReadOnly cc As New CommandClass_()
 
@@ -30,6 +31,7 @@ Public Class SynchronisationManager
 
 
             lignesTraitees = 0
+            pullEchoue = False
             totalLignes = CalculerTotalElements(sqliteConn)
 
             LogToFile($"📊 Éléments estimés : {totalLignes}")
@@ -46,9 +48,10 @@ Public Class SynchronisationManager
             SyncFichiersUpload(progressBar)
             SyncFichiersDownload(sqliteConn, progressBar)
 
-            SauvegarderDerniereSync(DateTime.UtcNow)
+            ' A failed pull keeps the last sync date, so that its rows are asked for again next time.
+            If Not pullEchoue Then SauvegarderDerniereSync(DateTime.UtcNow)
             UpdateProgressBar(progressBar, 100)
-            LogToFile("✅ SYNCHRONISATION TERMINÉE AVEC SUCCÈS")
+            LogToFile(If(pullEchoue, "⚠️ SYNCHRONISATION TERMINÉE, RÉCEPTION EN ÉCHEC (date de dernière synchro inchangée)", "✅ SYNCHRONISATION TERMINÉE AVEC SUCCÈS"))
 
         Catch ex As Exception
             LogToFile("❌ ERREUR CRITIQUE : " & ex.Message)
@@ -93,6 +96,7 @@ Public Class SynchronisationManager
         ' --- PHASE 2 : RÉCEPTION (Pull) ---
         Try
             Dim updates = api.GetUpdatedRows(tableName, lastSync, 0)
+            If updates Is Nothing Then pullEchoue = True
             If updates IsNot Nothing AndAlso updates.Count > 0 Then
                 totalLignes += updates.Count
                 Using trans = sqliteConn.BeginTransaction()

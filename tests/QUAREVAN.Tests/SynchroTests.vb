@@ -5,8 +5,9 @@ Imports System.Threading
 Imports System.Xml.Linq
 
 ''' <summary>
-''' J01/J72 startup sync and image cleanup, J06/J72 quit with the final sync, J70 manual sync into a
-''' second installation, J71 automatic sync: all against the server stand-in.
+''' J01/J72 startup sync and image cleanup, J06/J72 quit with the final sync, J72 a startup whose
+''' sync server is unreachable, J70 manual sync into a second installation, J71 automatic sync: all
+''' against the server stand-in.
 ''' </summary>
 Public Class SynchroTests
     Inherits AvecServeur
@@ -111,6 +112,32 @@ Public Class SynchroTests
                    Fenetre.Acces_Dictionnaires()
                End Sub)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub J72_un_demarrage_sans_serveur_de_synchro_garde_la_date_de_la_derniere()
+        ' A second installation with a date of last sync, whose sync server does not answer (the
+        ' connectivity check does): the 23 pulls fail, the date stays.
+        Dim autre = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "poste3-" & Guid.NewGuid().ToString("N"))
+        Dim dossier2 = Path.Combine(autre, ".config", "QUAREVAN")
+        Directory.CreateDirectory(dossier2)
+        File.WriteAllText(Path.Combine(dossier2, "last_sync.txt"), "2026-01-01 00:00:00")
+        Dim serveur = QUAREVAN.My.Settings.SyncServerUrl
+        QUAREVAN.My.MySettings.Default("SyncServerUrl") = "http://127.0.0.1:1/barreau/"
+        Try
+            Using p = SecondeInstallation(autre)
+                Try
+                    Assert.True(AttendreQue(Function() Journal(dossier2).Contains("SYNCHRONISATION TERMINÉE"), 120), Journal(dossier2))
+                Finally
+                    p.Kill()
+                End Try
+            End Using
+        Finally
+            QUAREVAN.My.MySettings.Default("SyncServerUrl") = serveur
+        End Try
+        Assert.Contains("GetUpdatedRows Exception", Journal(dossier2))
+        Assert.DoesNotContain("AVEC SUCCÈS", Journal(dossier2))
+        Assert.Equal("2026-01-01 00:00:00", File.ReadAllText(Path.Combine(dossier2, "last_sync.txt")))
     End Sub
 End Class
 
