@@ -99,7 +99,7 @@ Partial Public Class Form1
 
             ' The dates are stored as yyyy-MM-dd; the logo and signature paths stay Nothing when
             ' no image is set.
-            cc.Save_Barreau(id_bar, txtnom_barreau.Text, txtnom_batonnier.Text, txtcontact_Bar.Text, txtemail_Bar.Text, txtProvince_Bar.Text, txtVille_Bar.Text, txtCommune_Bar.Text, txtadresse_Bar.Text, Now.ToString("yyyy-MM-dd"), logoRelativePath, signRelativePath, lab_idutilisateur.Text, "actif")
+            cc.Save_Barreau(id_bar, txtnom_barreau.Text, txtnom_batonnier.Text, txtcontact_Bar.Text, txtemail_Bar.Text, txtProvince_Bar.Text, txtVille_Bar.Text, txtCommune_Bar.Text, txtadresse_Bar.Text, Now.ToString("yyyy-MM-dd"), logoRelativePath, signRelativePath, Lab_idUtilisateur_inno.Text, "actif")
             logo.Image = My.Resources.sign__1_
             Signature.Image = My.Resources.image__2_
             afficher_Barreau_configure(dtgv_Bar)
@@ -356,13 +356,13 @@ Partial Public Class Form1
                     MessageBox.Show("E-mail envoyé avec succès !", "Succès", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
 
-                If RB_Individuel.Checked Then
+                If Tg_notification_mob.Checked = True And RB_Individuel.Checked Then
                     For Each row As DataGridViewRow In dtgv_comm.Rows
                         ' In individual mode each grid row gets its own push, keyed by the value
                         ' in its first cell.
                         cc.PushNotificationDirect(lab_idbar.Text, row.Cells(0).Value.ToString, txtObjet_.Text, message)
                     Next
-                ElseIf RB_Tous.Checked Then
+                ElseIf Tg_notification_mob.Checked = True And RB_Tous.Checked Then
                     ' For all lawyers one push goes out with an empty recipient ID.
                     cc.PushNotificationDirect(lab_idbar.Text, "", txtObjet_.Text, message)
                 End If
