@@ -55,14 +55,23 @@ Namespace Guna.UI2.WinForms
 
     End Class
 
-    ''' <summary>A progress bar filled with FillColor, meant to be drawn as a ring.</summary>
+    ''' <summary>
+    ''' A progress bar drawn as a ring: the ring in FillColor at FillThickness, the arc for Value
+    ''' (from Minimum to Maximum) in ProgressColor2 at ProgressThickness and, with ShowText, the
+    ''' value as a percentage at the centre in the control's Font and ForeColor.
+    ''' </summary>
     Public Class Guna2CircleProgressBar
-        Inherits ProgressBar
+        Inherits Control
 
-        Private fill As Color = Color.Empty
+        Private valueField As Integer
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or
+                     ControlStyles.ResizeRedraw, True)
+        End Sub
 
         Public ReadOnly Property ShadowDecoration As New ShadowSettings()
-        Public Property FillThickness As Integer
+        Public Property FillThickness As Integer = 10
         Public Property GradientMode As LinearGradientMode
         Public Property ImageSize As Size
         Public Property ProgressColor2 As Color
@@ -74,24 +83,48 @@ Namespace Guna.UI2.WinForms
         Public Property TextRenderingHint As TextRenderingHint
 
         Public Property FillColor As Color
+
+        Public Property Minimum As Integer
+        Public Property Maximum As Integer = 100
+
+        ''' <summary>The value; a change redraws the ring.</summary>
+        Public Property Value As Integer
             Get
-                Return fill
+                Return valueField
             End Get
-            Set(value As Color)
-                fill = value
-                If IsOpaque(value) Then MyBase.BackColor = value
+            Set(value As Integer)
+                valueField = value
+                Invalidate()
             End Set
         End Property
 
-        ''' <summary>The back colour; a progress bar cannot show a transparent one, so such colours are ignored.</summary>
-        Public Overrides Property BackColor As Color
-            Get
-                Return MyBase.BackColor
-            End Get
-            Set(value As Color)
-                If IsOpaque(value) Then MyBase.BackColor = value
-            End Set
-        End Property
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim g = e.Graphics
+            g.SmoothingMode = SmoothingMode.AntiAlias
+            ' The ring and the arc share one centre line, inside the wider of the two.
+            Dim band = Math.Max(FillThickness, ProgressThickness)
+            Dim side = Math.Min(ClientSize.Width, ClientSize.Height) - band
+            If side <= 0 Then Return
+            Dim circle As New RectangleF((ClientSize.Width - side) / 2.0F, (ClientSize.Height - side) / 2.0F, side, side)
+            If FillThickness > 0 Then
+                Using pen As New Pen(FillColor, FillThickness)
+                    g.DrawEllipse(pen, circle)
+                End Using
+            End If
+            Dim share = If(Maximum > Minimum, Math.Min(Math.Max((valueField - Minimum) / CDbl(Maximum - Minimum), 0), 1), 0)
+            If share > 0 AndAlso ProgressThickness > 0 Then
+                Using pen As New Pen(ProgressColor2, ProgressThickness) With {.StartCap = ProgressStartCap, .EndCap = ProgressEndCap}
+                    g.DrawArc(pen, circle, -90, CSng(360 * share))
+                End Using
+            End If
+            If ShowText Then
+                g.TextRenderingHint = TextRenderingHint
+                Dim format As New StringFormat() With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+                Using brush As New SolidBrush(ForeColor)
+                    g.DrawString(CInt(share * 100) & "%", Font, brush, New RectangleF(0, 0, ClientSize.Width, ClientSize.Height), format)
+                End Using
+            End If
+        End Sub
 
         ''' <summary>The shadow drawn under the ring.</summary>
         Public NotInheritable Class ShadowSettings
