@@ -21,8 +21,13 @@ Public Module Donnees
     End Function
 
     Public Function Lire(sql As String, ParamArray valeurs() As Object) As List(Of Object())
+        Return LireAilleurs(Dossier, sql, valeurs)
+    End Function
+
+    ''' <summary>The rows read from the database kept in `dossier` (another station's, say).</summary>
+    Public Function LireAilleurs(dossier As String, sql As String, ParamArray valeurs() As Object) As List(Of Object())
         Dim lignes As New List(Of Object())
-        Using c As New SQLiteConnection("Data Source=" & Path.Combine(Dossier, "bd_barreau.db"))
+        Using c As New SQLiteConnection("Data Source=" & Path.Combine(dossier, "bd_barreau.db"))
             c.Open()
             Using cmd As New SQLiteCommand(sql, c)
                 For i = 0 To valeurs.Length - 1

@@ -356,11 +356,7 @@ Public Class PeripheriquesTests
 
     ''' <summary>Shows the tab pages that hold the control, as a person would, then clicks it.</summary>
     Private Shared Sub Cliquer(c As Control)
-        Dim p = c.Parent
-        While p IsNot Nothing
-            If TypeOf p Is TabPage AndAlso TypeOf p.Parent Is TabControl Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
-            p = p.Parent
-        End While
+        Montrer(c)
         If TypeOf c Is CheckBox Then
             CType(c, CheckBox).Checked = False
             CType(c, CheckBox).Checked = True

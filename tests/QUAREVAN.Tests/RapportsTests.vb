@@ -29,7 +29,7 @@ Public Class RapportsTests
                ' As another lawyer's enrolment with a picked photo leaves them.
                Fenetre.OpenFileDialog1.FileName = autre
                Fenetre.check_photo_.Checked = True
-               Ouvrir(Fenetre.T_Cartes)
+               Montrer(Fenetre.T_Cartes)
                Fenetre.importerAvocat_Pour_carte("Mukendi Wa Paul")
                Cliquer(Fenetre.Guna2ImageButton3)
                Fenetre.txtnum_Carte.Text = "C14-0001"
@@ -86,7 +86,7 @@ Public Class RapportsTests
             Dim statut As ComboBox = onglet(4), tous As RadioButton = onglet(5), rechercher As Button = onglet(6), viewer As Control = onglet(7)
             Dim avocats = Function() Vue(viewer, "Rapport_avocat").Rows.Cast(Of DataRow)().Select(Function(r) r("idavocat").ToString()).OrderBy(Function(x) x).ToArray()
             Ui(Sub()
-                   Ouvrir(onglet(0))
+                   Montrer(onglet(0))
                    Cocher(parSerment)
                    Choisir(dateSerment, New Date(2001, 1, 1))
                    Cliquer(rechercher)
@@ -127,7 +127,7 @@ Public Class RapportsTests
         Lus()
         Connecter("j20@barreau.example", "secret")
         Ui(Sub()
-               Ouvrir(Fenetre.TabPage28)
+               Montrer(Fenetre.TabPage28)
                Fenetre.Guna2TextBox30.Text = "Ngoy Kalala Jean"
                Touche(Fenetre.Guna2TextBox30, Keys.Enter)
                Choisir(Fenetre.coEcheance_Entr_fin, "Cotisation 2025")
@@ -174,7 +174,7 @@ Public Class RapportsTests
         Lus()
         Connecter("j21@barreau.example", "secret")
         Ui(Sub()
-               Ouvrir(Fenetre.TabPage22)
+               Montrer(Fenetre.TabPage22)
                Cliquer(Fenetre.Guna2GradientButton13)
                Fenetre.txtLivrer_C.Text = "Jean Livreur"
                Fenetre.txtMontantS_C.Text = "80"
@@ -225,7 +225,7 @@ Public Class RapportsTests
                              End Sub)
                           Return vus(Fenetre.ReportViewer2)
                       End Function
-        Ui(Sub() Ouvrir(Fenetre.TabPage23))
+        Ui(Sub() Montrer(Fenetre.TabPage23))
         Assert.Equal("E1", finance(Fenetre.RB_journalier_F, Fenetre.Rb_Entree_F, "2024-03-05"))
         Assert.Equal("S1", finance(Fenetre.RB_journalier_F, Fenetre.Rb_Sortie_F, "2024-03-05"))
         Assert.Equal("E1,E2", finance(Fenetre.Rb_Mensuel_F, Fenetre.Rb_Entree_F, "2024-03-10"))
@@ -241,7 +241,7 @@ Public Class RapportsTests
                              End Sub)
                           Return vus(Fenetre.ReportViewer5)
                       End Function
-        Ui(Sub() Ouvrir(Fenetre.TabPage27))
+        Ui(Sub() Montrer(Fenetre.TabPage27))
         Assert.Equal("E1,E2,S1,S2", rapport(Sub() Cocher(Fenetre.Check_Tout)))
         Assert.Equal("E1", rapport(Sub()
                                        Cocher(Fenetre.RB_Entree)
@@ -345,15 +345,6 @@ Public Class RapportsTests
                  "IMG" & entite & id & type, entite, id, idbar, type, chemin.Replace("/", "\"))
     End Sub
 
-    ''' <summary>Brings the page forward, selecting it in each tab control that holds it, as a user does.</summary>
-    Private Shared Sub Ouvrir(page As Control)
-        Dim c = page
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-    End Sub
-
     ''' <summary>A click that a user could make: the control must be shown and enabled.</summary>
     Private Shared Sub Cliquer(b As Button)
         Assert.True(b.CanSelect, b.Name & " ne peut pas être cliqué")
@@ -389,9 +380,5 @@ Public Class RapportsTests
                       Assert.True(grilles.Count = 1, String.Join(" | ", tous.OfType(Of Label)().Select(Function(l) l.Text)))
                       Return CType(grilles(0).DataSource, DataTable)
                   End Function)
-    End Function
-
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 End Class

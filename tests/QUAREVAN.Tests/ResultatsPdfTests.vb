@@ -59,10 +59,6 @@ Public Class ResultatsPdfTests
                                    "; messages : " & Lus())
     End Function
 
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
-    End Function
-
     Private Shared Function Sortie(programme As String, arguments As String) As String
         Using p = Process.Start(New ProcessStartInfo(programme, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Sortie = p.StandardOutput.ReadToEnd()

@@ -55,6 +55,11 @@ Friend Module ScrutinOutils
         Return CLng(Lire("SELECT COUNT(*) FROM vote WHERE is_deleted=0 AND " & sql, valeurs)(0)(0))
     End Function
 
+    ''' <summary>Every control inside `c`, at any depth.</summary>
+    Public Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
     ''' <summary>Brings forward every tab page that holds the control, as a person clicking through the menus.</summary>
     Public Sub Montrer(c As Control)
         Dim x = c

@@ -43,13 +43,7 @@ Public Class SynchroTests
         File.WriteAllBytes(orphelin, octets)
         Dim autre = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "poste2-" & Guid.NewGuid().ToString("N"))
         Dim dossier2 = Path.Combine(autre, ".config", "QUAREVAN")
-        Using p = SecondeInstallation(autre)
-            Try
-                Assert.True(AttendreQue(Function() Journal(dossier2).Contains("Nettoyage du serveur lancé avec succès"), 120), Journal(dossier2))
-            Finally
-                p.Kill()
-            End Try
-        End Using
+        SecondeInstallation(autre, "Nettoyage du serveur lancé avec succès")
         Assert.Single(LireAilleurs(dossier2, "SELECT 1 FROM avocat WHERE idavocat='AQ70' AND Nom='Mbala' AND synced=1"))
         Assert.Single(LireAilleurs(dossier2, "SELECT 1 FROM images_ WHERE idimage='IMQ70' AND image_url=@p0", photo))
         Assert.Single(LireAilleurs(dossier2, "SELECT 1 FROM session WHERE idsession='SQ70'"))
@@ -125,13 +119,7 @@ Public Class SynchroTests
         Dim serveur = QUAREVAN.My.Settings.SyncServerUrl
         QUAREVAN.My.MySettings.Default("SyncServerUrl") = "http://127.0.0.1:1/barreau/"
         Try
-            Using p = SecondeInstallation(autre)
-                Try
-                    Assert.True(AttendreQue(Function() Journal(dossier2).Contains("SYNCHRONISATION TERMINÉE"), 120), Journal(dossier2))
-                Finally
-                    p.Kill()
-                End Try
-            End Using
+            SecondeInstallation(autre, "SYNCHRONISATION TERMINÉE")
         Finally
             QUAREVAN.My.MySettings.Default("SyncServerUrl") = serveur
         End Try
@@ -209,9 +197,10 @@ Public MustInherit Class AvecServeur
 
     ''' <summary>
     ''' The program started as a process of its own, with another HOME (so another database and
-    ''' images folder) and the settings of this run written into its configuration file.
+    ''' images folder) and the settings of this run written into its configuration file, until
+    ''' its journal shows `attendu`.
     ''' </summary>
-    Protected Shared Function SecondeInstallation(home As String) As Process
+    Protected Shared Sub SecondeInstallation(home As String, attendu As String)
         Dim exe = GetType(QUAREVAN.Form1).Assembly.Location
         Dim config = XDocument.Load(exe & ".config")
         For Each s In config.Descendants("setting")
@@ -222,26 +211,13 @@ Public MustInherit Class AvecServeur
         Dim psi As New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .WorkingDirectory = Path.GetDirectoryName(exe)}
         psi.EnvironmentVariables("HOME") = home
         psi.EnvironmentVariables.Remove("XDG_CONFIG_HOME")
-        Return Process.Start(psi)
-    End Function
-
-    Protected Shared Function LireAilleurs(dossier As String, sql As String, ParamArray valeurs() As Object) As List(Of Object())
-        Dim lignes As New List(Of Object())
-        Using c As New SQLiteConnection("Data Source=" & Path.Combine(dossier, "bd_barreau.db"))
-            c.Open()
-            Using cmd As New SQLiteCommand(sql, c)
-                For i = 0 To valeurs.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valeurs(i))
-                Next
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        Dim ligne(r.FieldCount - 1) As Object
-                        r.GetValues(ligne)
-                        lignes.Add(ligne)
-                    End While
-                End Using
-            End Using
+        Dim dossier = Path.Combine(home, ".config", "QUAREVAN")
+        Using p = Process.Start(psi)
+            Try
+                Assert.True(AttendreQue(Function() Journal(dossier).Contains(attendu), 120), Journal(dossier))
+            Finally
+                p.Kill()
+            End Try
         End Using
-        Return lignes
-    End Function
+    End Sub
 End Class
