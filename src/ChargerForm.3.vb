@@ -141,7 +141,7 @@ Partial Module ChargerForm
                 End With
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -175,7 +175,7 @@ Partial Module ChargerForm
                 End With
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub

@@ -118,7 +118,9 @@ Partial Module ChargerForm
                                                   End If
                                               End Sub
 
+        RemoveHandler c.TextChanged, AddressOf txt_TextChanged
         AddHandler c.TextChanged, AddressOf txt_TextChanged
+        RemoveHandler c.KeyDown, AddressOf txt_KeyDown
         AddHandler c.KeyDown, AddressOf txt_KeyDown
         AddHandler suggestionsBox.KeyDown, AddressOf sugg_KeyDown
         AddHandler suggestionsBox.Click, AddressOf Sugg_Click
@@ -226,7 +228,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -245,7 +247,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -268,7 +270,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -296,7 +298,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -324,7 +326,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -345,15 +347,16 @@ Partial Module ChargerForm
             sql.Parameters.AddWithValue("@Nom_bar", "%" & Nombar & "%")
 
             Using reader As SQLiteDataReader = sql.ExecuteReader()
-                ' Only the first row returned by LIKE is tested. A second association that would
-                ' pass the StartsWith check is never looked at.
+                ' Rows returned by LIKE are tested in turn until one passes the StartsWith check.
                 If reader.Read() Then
                     ' IMPORTANT : vérifie la correspondance avec ce qu'a tapé l'utilisateur
-                    If Not Nombar.Trim().ToLower().StartsWith(reader("Nom_bar").ToString().Trim().ToLower()) Then
-                        Form1.Check_bar.Checked = False
+                    Do While Not Nombar.Trim().ToLower().StartsWith(reader("Nom_bar").ToString().Trim().ToLower())
+                        If Not reader.Read() Then
+                            Form1.Check_bar.Checked = False
 
-                        Exit Sub
-                    End If
+                            Exit Sub
+                        End If
+                    Loop
                     id = reader("idbar").ToString()
 
                     tb.Text = id
@@ -409,7 +412,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -433,7 +436,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -581,7 +584,7 @@ Partial Module ChargerForm
                     d = data_table.Rows(i)(column_Pic)
                     Dim mem As New IO.MemoryStream()
                     mem.Write(d, 0, d.Length)
-                    Image.FromStream(mem, True)
+                    mem.Position = 0
                     image_list.Images.Add(Image.FromStream(mem, True))
                 Catch ex As Exception
                     image_list.Images.Add(imagzError_)
@@ -635,7 +638,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 

@@ -49,6 +49,8 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub J51_le_premier_utilisateur_d_un_barreau_se_connecte_avec_le_mot_de_passe_recu()
+        ' A bar whose name holds this one's comes first in the table.
+        Barreau("B51g", "j51g@barreau.example", "secret")
         Barreau("B51", "j51@barreau.example", "secret")
         Administrateur("AD51", "admin51", "pw", "F_User")
         ConnecterAdmin("admin51", "pw")
