@@ -664,7 +664,9 @@ Partial Module ChargerForm
                     If Not IsDBNull(reader("photo")) Then
                         Dim buffer() As Byte = DirectCast(reader("photo"), Byte())
                         Using ms As New MemoryStream(buffer)
-                            img = Image.FromStream(ms)
+                            Using photo As Image = Image.FromStream(ms)
+                                img = New Bitmap(photo)
+                            End Using
                         End Using
                     Else
                         ' A blank 64 by 64 bitmap stands in for a missing photo so image indexes

@@ -46,7 +46,9 @@ Partial Module ChargerForm
         If bytes Is Nothing OrElse bytes.Length = 0 Then Return Nothing
 
         Using ms As New MemoryStream(bytes)
-            Return Image.FromStream(ms)
+            Using img As Image = Image.FromStream(ms)
+                Return New Bitmap(img)
+            End Using
         End Using
     End Function
 
@@ -401,7 +403,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_trace_users_inno_byname(ByVal nom As String, ByVal dt As DataGridView)
@@ -432,7 +434,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_trace_users_inno_By_Month(ByVal targetDate As Date, ByVal dt As DataGridView)
@@ -473,7 +475,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_trace_users_inno_By_date(targetDate As Date, dt As DataGridView)
@@ -504,7 +506,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     '*******************Tracer*********************
@@ -536,7 +538,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_trace_Par_Mois(idbar As String, targetDate As Date, dt As DataGridView)
@@ -573,7 +575,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_tracer(idbar As String, dt As DataGridView)
@@ -599,7 +601,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub afficher_trace_Par_nom(idbar As String, nom As String, dt As DataGridView)
@@ -630,7 +632,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     '********************Utilisateur configuration************************
@@ -661,7 +663,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Public Sub rechecher_Userconfig(ByVal Filtre As String, ByVal dt As DataGridView)
@@ -689,7 +691,7 @@ Partial Module ChargerForm
             End Using
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
