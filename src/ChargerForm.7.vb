@@ -67,12 +67,15 @@ WHERE IFNULL(a.is_deleted,0) = 0
             ' still load from this column set.
             ds.EnforceConstraints = False
 
-            Using da As New SQLiteDataAdapter(cmd)
-                da.Fill(ds.Tables("Avocat"))
-            End Using
-            ' The connection is closed before the empty-result check so the early Exit Sub does
-            ' not leave it open.
-            CommandClass_.con.Close()
+            Try
+                Using da As New SQLiteDataAdapter(cmd)
+                    da.Fill(ds.Tables("Avocat"))
+                End Using
+            Finally
+                ' The connection is closed before the empty-result check so the early Exit Sub does
+                ' not leave it open.
+                CommandClass_.con.Close()
+            End Try
 
 
             ' Vérifier si la table est vide
@@ -153,10 +156,13 @@ WHERE IFNULL(a.is_deleted,0) = 0
             Dim ds As New DataSet1()
             ds.EnforceConstraints = False
 
-            Using da As New SQLiteDataAdapter(cmd)
-                da.Fill(ds.Tables("Avocat"))
-            End Using
-            CommandClass_.con.Close()
+            Try
+                Using da As New SQLiteDataAdapter(cmd)
+                    da.Fill(ds.Tables("Avocat"))
+                End Using
+            Finally
+                CommandClass_.con.Close()
+            End Try
 
 
             ' Vérifier si la table est vide
@@ -231,10 +237,13 @@ WHERE IFNULL(a.is_deleted,0) = 0
             Dim ds As New DataSet1()
             ds.EnforceConstraints = False
 
-            Using da As New SQLiteDataAdapter(cmd)
-                da.Fill(ds.Tables("Avocat"))
-            End Using
-            CommandClass_.con.Close()
+            Try
+                Using da As New SQLiteDataAdapter(cmd)
+                    da.Fill(ds.Tables("Avocat"))
+                End Using
+            Finally
+                CommandClass_.con.Close()
+            End Try
 
 
             ' Vérifier si la table est vide
@@ -340,12 +349,15 @@ WHERE IFNULL(a.is_deleted,0)=0
                 Dim ds As New DataSet1() With {
                 .EnforceConstraints = False
             }
-                Using da As New SQLiteDataAdapter(cmd)
-                    da.Fill(ds.Tables("Vote"))
-                End Using
-                ' Closed before the empty-result check so the early Exit Sub does not leave the
-                ' connection open.
-                CommandClass_.con.Close()
+                Try
+                    Using da As New SQLiteDataAdapter(cmd)
+                        da.Fill(ds.Tables("Vote"))
+                    End Using
+                Finally
+                    ' Closed before the empty-result check so the early Exit Sub does not leave the
+                    ' connection open.
+                    CommandClass_.con.Close()
+                End Try
 
                 If ds.Tables("Vote").Rows.Count = 0 Then
                     MsgBox("Aucun bulletin de vote n'est disponible.", MsgBoxStyle.Critical, "Avertissement")
@@ -383,10 +395,13 @@ WHERE IFNULL(a.is_deleted,0)=0
                 Rep.RefreshReport()
 
                 ' IMPRESSION SILENCIEUSE
+                ' A previous ballot still printing shares m_streams and the page index, so it
+                ' must finish before Export replaces them.
+                If m_printTask IsNot Nothing Then m_printTask.Wait()
                 Export(Rep.LocalReport)
                 ' Print reads the pages that Export left in m_streams, so Export must finish
                 ' first. Printing runs off the UI thread so the preview stays responsive.
-                Task.Run(Sub() Print())
+                m_printTask = Task.Run(Sub() Print())
             End Using
 
         Catch ex As Exception
@@ -395,6 +410,9 @@ WHERE IFNULL(a.is_deleted,0)=0
     End Sub
 
 
+
+    ' Tâche d'impression en cours en arrière-plan
+    Private m_printTask As Task
 
     ' Exporte le rapport en fichiers EMF mémoire pour pouvoir y accéder plus tard
     Private Sub Export(ByVal report As LocalReport)
@@ -492,10 +510,11 @@ WHERE IFNULL(a.is_deleted,0)=0
     ''' </summary>
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         ' Convertit le flux suivant en Metafile
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
 
-        ' Dessine cette page dans la zone des marges
-        ev.Graphics.DrawImage(pageImage, ev.MarginBounds)
+            ' Dessine cette page dans la zone des marges
+            ev.Graphics.DrawImage(pageImage, ev.MarginBounds)
+        End Using
 
         ' Passe à la page suivante
         m_currentPageIndex += 1
