@@ -7,10 +7,10 @@ Imports Guna.UI2.WinForms
 Partial Module ChargerForm
     Public Async Sub Verifier_id_Electeur_valider(code_vote As String, labidavocat As Control, idbar As String)
         Try
-            cc.Connect()
             ' Cleared first so a refused or failed check never leaves the previous voter's id
             ' showing.
             labidavocat.Text = ""
+            cc.Connect()
 
             Dim query As String = "SELECT a.idavocat
              FROM avocat a
