@@ -48,8 +48,10 @@ Partial Module ChargerForm
         If suggestionsBox IsNot Nothing AndAlso c.Parent.Controls.Contains(suggestionsBox) Then
             c.Parent.Controls.Remove(suggestionsBox)
         End If
+        If suggestionsBox IsNot Nothing Then suggestionsBox.Dispose()
 
         suggestionsBox = New ListBox()
+        suggestionsBox.Location = New Point(c.Left, c.Bottom)
 
 
         ' allNames is not created here and must already be non-null. It is emptied so the list
@@ -143,7 +145,8 @@ Partial Module ChargerForm
         Dim itemText = suggestionsBox.Items(e.Index).ToString()
         Dim inputText = ecoleTextBox.Text
         Using f As New Font(ecoleTextBox.Font.FontFamily, ecoleTextBox.Font.Size, FontStyle.Regular),
-              brushWhite As New SolidBrush(Color.White), brushRed As New SolidBrush(Color.Red)
+              brushWhite As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.White)),
+              brushRed As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.Red))
             e.Graphics.DrawString(itemText, f, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
             Dim startIndex = RemoveDiacritics(itemText).IndexOf(RemoveDiacritics(inputText), StringComparison.OrdinalIgnoreCase)
             If startIndex >= 0 AndAlso inputText.Length > 0 Then

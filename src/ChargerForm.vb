@@ -75,14 +75,16 @@ Partial Module ChargerForm
 
             ' Supprime ancien suggestionsBox du parent si deja existant
             If suggestionsBox IsNot Nothing AndAlso c.Parent.Controls.Contains(suggestionsBox) Then
-                ' The old list is removed only if it sits under this text box's parent. A list
-                ' placed under another parent stays there.
+                ' The old list is removed here only if it sits under this text box's parent. A list
+                ' placed under another parent is released by the Dispose below.
                 c.Parent.Controls.Remove(suggestionsBox)
             End If
+            If suggestionsBox IsNot Nothing Then suggestionsBox.Dispose()
 
 
             ' Recharge a chaque appel
             suggestionsBox = New ListBox()
+            suggestionsBox.Location = New Point(c.Left, c.Bottom)
 
             ' Charge les noms depuis la base
             Dim remove_accent = Function(input As String) As String
@@ -169,14 +171,14 @@ Partial Module ChargerForm
 
                     ' Text en blanc standard
                     Using fontNormal As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular)
-                        Using brushWhite As New SolidBrush(Color.White)
+                        Using brushWhite As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.White))
                             e.Graphics.DrawString(itemText, fontNormal, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
                         End Using
                     End Using
 
                     ' Superposer texte tape en rouge
                     Using fontHighlight As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular),
-                          brushRed As New SolidBrush(Color.Red)
+                          brushRed As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.Red))
 
                         Dim normalizedItem = remove_accent(itemText)
                         Dim normalizedInput = remove_accent(inputText)
@@ -329,10 +331,12 @@ Partial Module ChargerForm
             If suggestionsBox IsNot Nothing AndAlso c.Parent.Controls.Contains(suggestionsBox) Then
                 c.Parent.Controls.Remove(suggestionsBox)
             End If
+            If suggestionsBox IsNot Nothing Then suggestionsBox.Dispose()
 
 
             ' Recharge a chaque appel
             suggestionsBox = New ListBox()
+            suggestionsBox.Location = New Point(c.Left, c.Bottom)
 
             ' Charge les noms depuis la base
             Dim remove_accent = Function(input As String) As String
@@ -405,14 +409,14 @@ Partial Module ChargerForm
 
                     ' Text en blanc standard
                     Using fontNormal As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular)
-                        Using brushWhite As New SolidBrush(Color.White)
+                        Using brushWhite As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.White))
                             e.Graphics.DrawString(itemText, fontNormal, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
                         End Using
                     End Using
 
                     ' Superposer texte tape en rouge
                     Using fontHighlight As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular),
-                          brushRed As New SolidBrush(Color.Red)
+                          brushRed As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.Red))
 
                         Dim normalizedItem = remove_accent(itemText)
                         Dim normalizedInput = remove_accent(inputText)
@@ -548,10 +552,12 @@ Partial Module ChargerForm
             If suggestionsBox IsNot Nothing AndAlso c.Parent.Controls.Contains(suggestionsBox) Then
                 c.Parent.Controls.Remove(suggestionsBox)
             End If
+            If suggestionsBox IsNot Nothing Then suggestionsBox.Dispose()
 
 
             ' Recharge a chaque appel
             suggestionsBox = New ListBox()
+            suggestionsBox.Location = New Point(c.Left, c.Bottom)
 
             ' Charge les noms depuis la base
             Dim remove_accent = Function(input As String) As String
@@ -624,14 +630,14 @@ Partial Module ChargerForm
 
                     ' Text en blanc standard
                     Using fontNormal As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular)
-                        Using brushWhite As New SolidBrush(Color.White)
+                        Using brushWhite As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.White))
                             e.Graphics.DrawString(itemText, fontNormal, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
                         End Using
                     End Using
 
                     ' Superposer texte tape en rouge
                     Using fontHighlight As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular),
-                          brushRed As New SolidBrush(Color.Red)
+                          brushRed As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.Red))
 
                         Dim normalizedItem = remove_accent(itemText)
                         Dim normalizedInput = remove_accent(inputText)
@@ -766,9 +772,11 @@ Partial Module ChargerForm
             If suggestionsBox IsNot Nothing AndAlso c.Parent.Controls.Contains(suggestionsBox) Then
                 c.Parent.Controls.Remove(suggestionsBox)
             End If
+            If suggestionsBox IsNot Nothing Then suggestionsBox.Dispose()
 
             ' Recharge a chaque appel
             suggestionsBox = New ListBox()
+            suggestionsBox.Location = New Point(c.Left, c.Bottom)
 
             ' Charge les noms depuis la base
             Dim remove_accent = Function(input As String) As String
@@ -840,14 +848,14 @@ Partial Module ChargerForm
 
                     ' Text en blanc standard
                     Using fontNormal As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular)
-                        Using brushWhite As New SolidBrush(Color.White)
+                        Using brushWhite As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.White))
                             e.Graphics.DrawString(itemText, fontNormal, brushWhite, e.Bounds.X + 4, e.Bounds.Y + 2)
                         End Using
                     End Using
 
                     ' Superposer texte tape en rouge
                     Using fontHighlight As New Font(c.Font.FontFamily, c.Font.Size, FontStyle.Regular),
-                          brushRed As New SolidBrush(Color.Red)
+                          brushRed As New SolidBrush(Color.FromArgb(CInt(255 * fadeOpacity), Color.Red))
 
                         Dim normalizedItem = remove_accent(itemText)
                         Dim normalizedInput = remove_accent(inputText)
