@@ -28,10 +28,10 @@ Partial Public Class Form1
         If Not File.Exists(path) Then Return Nothing
 
         Using fs As New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-            ' The bitmap and stream are disposed on return, so the caller gets a clone of the
-            ' bitmap rather than bmp itself.
+            ' The bitmap and stream are disposed on return, so the caller gets a new bitmap
+            ' copied from bmp, which does not depend on the stream.
             Using bmp As New Bitmap(fs)
-                Return DirectCast(bmp.Clone(), Image)
+                Return New Bitmap(bmp)
             End Using
         End Using
     End Function
@@ -75,13 +75,17 @@ Partial Public Class Form1
                         txtEtat_Av_Enr.Text = .Item("etat").ToString()
                         txtTelephone_Av_Enr.Text = .Item("telephone").ToString()
 
-                        ' A NULL date leaves the picker at whatever value it already had, possibly
-                        ' from the previously loaded lawyer.
+                        ' A NULL date resets the picker to today, so no value from the previously
+                        ' loaded lawyer remains.
                         If Not IsDBNull(.Item("date_serment1")) Then
                             Date_serment_Av_Enr.Value = CDate(.Item("date_serment1"))
+                        Else
+                            Date_serment_Av_Enr.Value = Date.Today
                         End If
                         If Not IsDBNull(.Item("date_serment2")) Then
                             date_ren_Serment.Value = CDate(.Item("date_serment2"))
+                        Else
+                            date_ren_Serment.Value = Date.Today
                         End If
                     End With
 
@@ -144,6 +148,7 @@ WHERE entity_type='avocat'
             Lab_PV.Text = $"{idavocat}_pv.pdf"
             Lab_Diplome.Text = $"{idavocat}_dipl.pdf"
         Catch ex As Exception
+            MsgBox("Erreur chargement avocat : " & ex.Message, MsgBoxStyle.Critical)
         Finally
             CommandClass_.con.Close()
         End Try
@@ -181,7 +186,7 @@ WHERE entity_type='avocat'
             End Using
 
         Catch ex As Exception
-
+            MsgBox("Erreur recherche avocat : " & ex.Message, MsgBoxStyle.Critical)
         Finally
             CommandClass_.con.Close()
         End Try
@@ -274,6 +279,7 @@ WHERE entity_type='avocat'
             chargement()
 
         Catch ex As Exception
+            MsgBox("Erreur enregistrement avocat : " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Public Function SaveImageCompressedSafe(sourceImage As Image,
@@ -349,9 +355,11 @@ WHERE entity_type='avocat'
 
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 Try
-                    ' Image.FromFile keeps the chosen file locked while this image is shown. The
+                    ' LoadImageSafe copies the pixels, so the chosen file is not kept locked. The
                     ' save writes to a separate path under the bar folder.
-                    photo.Image = Image.FromFile(OpenFileDialog1.FileName)
+                    Dim oldPhoto As Image = photo.Image
+                    photo.Image = LoadImageSafe(OpenFileDialog1.FileName)
+                    If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
                     photo.SizeMode = PictureBoxSizeMode.Zoom
                     check_photo_.Checked = True
 
@@ -482,6 +490,7 @@ WHERE entity_type='avocat'
             RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
             RemoveHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
             RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
+            RemoveHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete
             AddHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete
             resetTimer.Stop()
             ' The timer is stopped before the interval is set, so a pending reset restarts with
@@ -504,16 +513,16 @@ WHERE entity_type='avocat'
 
             Dim verific As New DPFP.Verification.Verification
             Dim result As New DPFP.Verification.Verification.Result()
-            ' Templates from every bar are loaded, but the lawyer query below filters on idbar. A
-            ' match from another bar still reports Success and leaves the card fields empty.
+            ' Templates from every bar are loaded, so a match counts only when the lawyer belongs
+            ' to this bar, as the lawyer query below requires.
             Dim templates As List(Of Tuple(Of String, DPFP.Template)) = GetAllTemplates()
             Dim foundId As String = Nothing
 
-            ' Linear scan in row order; the first template that verifies wins, even if a later one
-            ' would also match.
+            ' Linear scan in row order; the first template of this bar that verifies wins, even if
+            ' a later one would also match.
             For Each tpl In templates
                 verific.Verify(FeatureSet, tpl.Item2, result)
-                If result.Verified Then
+                If result.Verified AndAlso AvocatDansBarreau(tpl.Item1) Then
                     foundId = tpl.Item1
                     Exit For
                 End If
@@ -623,6 +632,15 @@ WHERE entity_type='avocat'
         ' On error this is the partial list read so far, possibly empty, and verification then
         ' finds no match.
         Return templates
+    End Function
+
+    Private Function AvocatDansBarreau(idavocat As String) As Boolean
+        cc.Connect()
+        Using cmd As New SQLiteCommand("SELECT COUNT(*) FROM avocat WHERE idavocat=@id AND is_deleted=0 AND idbar=@idbar", CommandClass_.con)
+            cmd.Parameters.AddWithValue("@id", idavocat)
+            cmd.Parameters.AddWithValue("@idbar", lab_idbar.Text)
+            Return Convert.ToInt64(cmd.ExecuteScalar()) > 0
+        End Using
     End Function
 
 End Class

@@ -413,9 +413,8 @@ Partial Public Class Form1
             End If
             ' Libérer le tout à la fin
             If photo_A_carte.Image IsNot Nothing Then
-                ' Image.FromFile keeps the source file locked until the image is disposed. The
-                ' image is detached from the control before being disposed, so it is never drawn
-                ' after disposal.
+                ' The image is detached from the control before being disposed, so it is never
+                ' drawn after disposal.
                 Dim oldImage As Image = photo_A_carte.Image
                 photo_A_carte.Image = Nothing
                 oldImage.Dispose()
@@ -444,9 +443,10 @@ Partial Public Class Form1
             OpenFileDialog1.Title = "Choisir une image"
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 Try
-                    ' The file stays locked until this image is disposed in
-                    ' BtnValider_Carte_Click.
-                    photo_A_carte.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    ' LoadImageSafe copies the pixels, so the chosen file is not kept locked.
+                    Dim oldPhoto As Image = photo_A_carte.Image
+                    photo_A_carte.Image = LoadImageSafe(OpenFileDialog1.FileName)
+                    If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
                     photo_A_carte.SizeMode = PictureBoxSizeMode.Zoom
                     check_photo_.Checked = True
                 Catch ex As Exception

@@ -31,7 +31,9 @@ Partial Public Class Form1
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 Try
                     ' Charger l'image
-                    photo_candidat.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    Dim oldPhoto As System.Drawing.Image = photo_candidat.Image
+                    photo_candidat.Image = LoadImageSafe(OpenFileDialog1.FileName)
+                    If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
                     photo_candidat.SizeMode = PictureBoxSizeMode.Zoom
                     check_photo_.Checked = True
                 Catch ex As Exception
