@@ -166,8 +166,8 @@ Partial Public Class Form1
                             txtnomcomplet_Av_F.Text = nomComplet
                             txtStatut_Av_Fin.Text = reader("statut").ToString()
                             BtnValider_Enrt_Fin.Enabled = True
+                            myToolTip.Show("✅ " & reader("Nom") & " " & reader("Prenom") & " reconnu", VerificationControl3, 0, VerificationControl3.Height + 5, 3000)
                         End If
-                        myToolTip.Show("✅ " & reader("Nom") & " " & reader("Prenom") & " reconnu", VerificationControl3, 0, VerificationControl3.Height + 5, 3000)
                     End Using
                 End Using
             Else
@@ -312,6 +312,7 @@ Partial Public Class Form1
             RemoveHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
             RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
             ' Activer uniquement celui-ci
+            RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
             AddHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
             resetTimer.Stop()
             resetTimer.Interval = 2000
@@ -429,7 +430,7 @@ Partial Public Class Form1
             ' The button stays disabled until a card number is typed again.
             BtnValider_Carte.Enabled = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Avertissement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -500,6 +501,7 @@ Partial Public Class Form1
             RemoveHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
             RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
             ' Activer uniquement celui-ci
+            RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
             AddHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
             resetTimer.Stop()
             resetTimer.Interval = 2000
@@ -520,6 +522,7 @@ Partial Public Class Form1
             RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
             RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
             ' Activer uniquement celui-ci
+            RemoveHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
             AddHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
             resetTimer.Stop()
             resetTimer.Interval = 2000
@@ -599,8 +602,8 @@ Partial Public Class Form1
                             txtstatut_candidat.Text = reader("statut").ToString()
                             txtEtat_Candidat.Text = reader("Etat").ToString()
 
+                            myToolTip.Show("✅ " & reader("Nom") & " " & reader("Prenom") & " reconnu", VerificationControl4, 0, VerificationControl4.Height + 5, 3000)
                         End If
-                        myToolTip.Show("✅ " & reader("Nom") & " " & reader("Prenom") & " reconnu", VerificationControl4, 0, VerificationControl4.Height + 5, 3000)
                     End Using
 
                 End Using
