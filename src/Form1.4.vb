@@ -94,6 +94,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Critical, "Erreur")
         End Try
     End Sub
 
@@ -182,6 +183,9 @@ Partial Public Class Form1
 
             End With
             ListView_Resultat.OwnerDraw = True
+            RemoveHandler ListView_Resultat.DrawColumnHeader, AddressOf LV_DrawColumnHeader
+            RemoveHandler ListView_Resultat.DrawItem, AddressOf LV_DrawItem
+            RemoveHandler ListView_Resultat.DrawSubItem, AddressOf LV_DrawSubItem
             AddHandler ListView_Resultat.DrawColumnHeader, AddressOf LV_DrawColumnHeader
             AddHandler ListView_Resultat.DrawItem, AddressOf LV_DrawItem
             AddHandler ListView_Resultat.DrawSubItem, AddressOf LV_DrawSubItem
@@ -191,7 +195,7 @@ Partial Public Class Form1
             RemplirGraphiqueTransparent(ListView_Resultat, Chart_Resultats)
 
         Catch ex As Exception
-
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Critical, "Erreur")
         End Try
     End Sub
     Private Sub LV_DrawColumnHeader(sender As Object, e As DrawListViewColumnHeaderEventArgs)
@@ -202,9 +206,10 @@ Partial Public Class Form1
             e.Graphics.FillRectangle(headerBackBrush, e.Bounds)
         End Using
 
-        Dim headerfont = New System.Drawing.Font("Segoe UI", 13, FontStyle.Bold)
-        TextRenderer.DrawText(e.Graphics, e.Header.Text, headerfont, e.Bounds, ForeColor,
-                              TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        Using headerfont As New System.Drawing.Font("Segoe UI", 13, FontStyle.Bold)
+            TextRenderer.DrawText(e.Graphics, e.Header.Text, headerfont, e.Bounds, ForeColor,
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Using
         ' DrawDefault = False stops the standard header from painting over the dark background and
         ' white bold text drawn above.
         e.DrawDefault = False
@@ -289,6 +294,9 @@ Partial Public Class Form1
                 .OwnerDraw = True
             End With
             ListView_Resultat.OwnerDraw = True
+            RemoveHandler ListView_Resultat.DrawColumnHeader, AddressOf LV_DrawColumnHeader
+            RemoveHandler ListView_Resultat.DrawItem, AddressOf LV_DrawItem
+            RemoveHandler ListView_Resultat.DrawSubItem, AddressOf LV_DrawSubItem
             AddHandler ListView_Resultat.DrawColumnHeader, AddressOf LV_DrawColumnHeader
             AddHandler ListView_Resultat.DrawItem, AddressOf LV_DrawItem
             AddHandler ListView_Resultat.DrawSubItem, AddressOf LV_DrawSubItem
@@ -410,6 +418,7 @@ Partial Public Class Form1
                 MessageBox.Show("PDF généré avec succès !", "Succès", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Critical, "Erreur")
         End Try
     End Sub
 
@@ -446,15 +455,14 @@ Partial Public Class Form1
                     ' counts. Any other statut, including an empty one from NULL, adds to no label
                     ' and no total.
                     If statut = "liste" OrElse statut = "à la liste" OrElse statut = "a la liste" Then
-                        ' Each matching row replaces these counts rather than adding to them. If
-                        ' both "liste" and "à la liste" occur as separate groups, only the row
-                        ' read last is kept.
-                        liste_hommes_a_liste = CInt(reader("total_hommes"))
-                        liste_femmes_a_liste = CInt(reader("total_femmes"))
+                        ' Each matching row adds to these counts. If both "liste" and
+                        ' "à la liste" occur as separate groups, all of them are counted.
+                        liste_hommes_a_liste += CInt(reader("total_hommes"))
+                        liste_femmes_a_liste += CInt(reader("total_femmes"))
 
                     ElseIf statut = "tableau" OrElse statut = "au tableau" Then
-                        tableau_hommes_au_tableau = CInt(reader("total_hommes"))
-                        tableau_femmes_au_tableau = CInt(reader("total_femmes"))
+                        tableau_hommes_au_tableau += CInt(reader("total_hommes"))
+                        tableau_femmes_au_tableau += CInt(reader("total_femmes"))
 
                     End If
                 End While
@@ -538,10 +546,11 @@ Partial Public Class Form1
             ' format. Otherwise the image shown in p is encoded as PNG, which throws if p.Image is
             ' Nothing.
             If check_photo_user.Checked = True Then
-                Dim img As FileStream
-                img = New FileStream(OpenFileDialog2.FileName, FileMode.Open, FileAccess.Read)
-                Dim r As New BinaryReader(img)
-                imgs_user = r.ReadBytes(Int(img.Length))
+                Using img As New FileStream(OpenFileDialog2.FileName, FileMode.Open, FileAccess.Read)
+                    Using r As New BinaryReader(img)
+                        imgs_user = r.ReadBytes(Int(img.Length))
+                    End Using
+                End Using
             Else
                 Dim ms As New MemoryStream
                 p.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png) ' Sauvegarder l'image dans le flux
@@ -549,7 +558,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 End Class
