@@ -310,7 +310,7 @@ Partial Public Class Form1
             Me.btnValider_Acces.Enabled = True
 
         Catch ex As Exception
-
+            MsgBox("Erreur  : " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
