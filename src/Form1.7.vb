@@ -371,6 +371,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MsgBox("Une erreur inattendue est survenue : " & ex.Message, vbCritical)
+            Exit Sub
         Finally
             Me.Cursor = Cursors.Default
             BtnValider_abonnement.Enabled = True
