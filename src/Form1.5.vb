@@ -125,6 +125,7 @@ Partial Public Class Form1
 
     Private Sub btnNew_user_Click(sender As Object, e As EventArgs) Handles btnNew_user.Click
         cc.annuler(T_Parametres)
+        txtLogin_user.Tag = Nothing
         ' Clear Id_ first so txtid_user shows only what create_ID leaves in it.
         cc.Id_ = ""
         cc.create_ID("U", "utilisateur", 10, lab_idbar.Text)

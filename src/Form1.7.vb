@@ -461,6 +461,7 @@ Partial Public Class Form1
 
         Dim id = "US" & Guid.NewGuid().ToString("N").Substring(0, 14).ToUpper()
         txtid_f_User.Text = id.ToString
+        txtEmail_f_User.Tag = Nothing
         Btnvalider_F_User.Enabled = True
     End Sub
 
@@ -519,6 +520,7 @@ Partial Public Class Form1
                         Cosexe_F_user.Text = reader!sexe.ToString
                         txtcontact_F_User.Text = reader!contact.ToString
                         txtEmail_f_User.Text = reader!email_.ToString
+                        txtEmail_f_User.Tag = txtEmail_f_User.Text
                         txtPW_F_User.Text = reader!password_.ToString
                         txtConfrim_PW_F_USer.Text = reader!password_.ToString
                         coProfil_F_User.Text = reader!profil.ToString

@@ -202,7 +202,7 @@ Partial Public Class Form1
                "Veuillez cocher les critères pour un résultat optimisé", vbCritical, "Avertissement")
             End If
         Catch ex As Exception
-
+            MsgBox("Erreur génération du rapport : " & ex.Message, MsgBoxStyle.Critical, "Erreur")
         End Try
     End Sub
 
@@ -312,6 +312,7 @@ Partial Public Class Form1
                         coSexe_user.Text = rs("sexe").ToString()
                         txtContact_user.Text = rs("contact").ToString()
                         txtLogin_user.Text = rs("email_").ToString()
+                        txtLogin_user.Tag = txtLogin_user.Text
                         txtpasswod_user.Text = rs("password_").ToString()
                         txtconfirmPW_user.Text = rs("password_").ToString()
                         coProfil_User.Text = rs("profil").ToString()
@@ -360,7 +361,7 @@ Partial Public Class Form1
             FrmConnexion.trouverPrevileger(lab_idutilisateur.Text, lab_idbar.Text)
             chargement()
         Catch ex As Exception
-
+            MsgBox("Erreur actualisation : " & ex.Message, MsgBoxStyle.Critical, "Erreur")
         End Try
     End Sub
 
@@ -378,6 +379,7 @@ Partial Public Class Form1
     Private Sub Guna2GradientButton37_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton37.Click
         Photo_user.Image = My.Resources.man
         Call cc.annuler(T_Parametres)
+        txtLogin_user.Tag = Nothing
         ' annuler is limited to the settings tab, while Annuler_checked resets check states across
         ' the whole form.
         Call cc.Annuler_checked(Me)
@@ -407,8 +409,9 @@ Partial Public Class Form1
 
     Private Sub BtnEnvoyer_PW_F_user_Click(sender As Object, e As EventArgs) Handles BtnEnvoyer_PW_F_user.Click
         ' The duplicate-address check runs before the empty check, so an empty field still goes
-        ' through check_Email, and nothing is sent when the address already belongs to an account.
-        If cc.check_Email(txtEmail_f_User.Text, "utilisateur", "email_") Then
+        ' through check_Email, and nothing is sent when the address already belongs to another
+        ' account than the one loaded.
+        If cc.check_Email(txtEmail_f_User.Text, "utilisateur", "email_") AndAlso Not txtEmail_f_User.Text.Equals(txtEmail_f_User.Tag) Then
             MsgBox("cette adresse e-mail a été deja utilisé pour un autre compte", vbCritical, "Avernissement")
 
         ElseIf txtEmail_f_User.Text <> "" Then
@@ -433,7 +436,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnEnvoyer_mail_user_Click(sender As Object, e As EventArgs) Handles btnEnvoyer_mail_user.Click
-        If cc.check_Email(txtLogin_user.Text, "utilisateur", "email_") Then
+        If cc.check_Email(txtLogin_user.Text, "utilisateur", "email_") AndAlso Not txtLogin_user.Text.Equals(txtLogin_user.Tag) Then
             MsgBox("cette adresse e-mail a été deja utilisé pour un autre compte", vbCritical, "Avernissement")
 
         ElseIf txtLogin_user.Text <> "" Then
@@ -457,7 +460,7 @@ Partial Public Class Form1
     Private Sub btnEnvoyer_mail_user_inno_Click(sender As Object, e As EventArgs) Handles btnEnvoyer_mail_user_inno.Click
         ' Unlike the other two send buttons, this check looks in the "users" table on "login_",
         ' not in "utilisateur" on "email_".
-        If cc.check_Email(txtemial_user_inno.Text, "users", "login_") Then
+        If cc.check_Email(txtemial_user_inno.Text, "users", "login_") AndAlso Not txtemial_user_inno.Text.Equals(txtemial_user_inno.Tag) Then
             MsgBox("cette adresse e-mail a été deja utilisé pour un autre compte", vbCritical, "Avernissement")
 
         ElseIf txtemial_user_inno.Text <> "" Then

@@ -133,6 +133,7 @@ Partial Public Class Form1
 
         btnValider_user_inno.Enabled = False
         txtId_user_inno.Text = "US" + Guid.NewGuid().ToString("N").Substring(0, 20).ToUpper()
+        txtemial_user_inno.Tag = Nothing
         btnAjouter_fp_user_inno.Enabled = True
     End Sub
 
@@ -169,6 +170,7 @@ Partial Public Class Form1
                         cosexe_user_inno.Text = reader("sexe").ToString()
                         txtcontact_user_inno.Text = reader("contact").ToString()
                         txtemial_user_inno.Text = reader("login_").ToString()
+                        txtemial_user_inno.Tag = txtemial_user_inno.Text
                         txtPW_user_inno.Text = reader("Password_").ToString()
                         txtConfirlPW_user_inno.Text = reader("Password_").ToString()
                         coprofil_user_inno.Text = reader("profil").ToString()
