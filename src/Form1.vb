@@ -100,8 +100,7 @@ Partial Public Class Form1
     Dim menuReduced As Boolean = False
 
     Public Sub Openchildreform(childrenform As Form)
-        ' Any exception while swapping the hosted form is swallowed, so a failed child form leaves
-        ' the panel without any message.
+        ' Any exception while swapping the hosted form is shown in a message box.
         Try
             ' Fermer le formulaire actuel s'il existe
             If currentForm IsNot Nothing Then
@@ -122,7 +121,9 @@ Partial Public Class Form1
             PanelchildreenForm.Tag = childrenform
             childrenform.BringToFront()
             childrenform.Show()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Impossible d'ouvrir le formulaire : " & ex.Message,
+                            "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
