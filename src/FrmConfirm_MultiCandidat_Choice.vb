@@ -52,6 +52,7 @@ Public Class FrmConfirm_MultiCandidat_Choice
         ' Rebuilds the selection from Form1's checks as they are at click time, not as they were
         ' when this form loaded.
         Select_multiple_candidat(Form1.ListView_candidat)
+        If candidatsSelectionnes.Count = 0 Then Exit Sub
         ' The candidate tab is swapped for the election-type tab before the card-scanning form
         ' opens.
         Form1.Menu_vote.TabPages.Remove(Form1.T_Candidat)

@@ -240,7 +240,17 @@ Public Class ElectionsTests
                       VALUES (@p0, 'A34m', @p1, '01', 'X', @p2, '2026-01-01', 'EL34m', CURRENT_TIMESTAMP, 0)", Guid.NewGuid().ToString("N"), autre.Split("|"c)(0), autre.Split("|"c)(1))
         Next
         Entrer("EL34m")
-        Dim sc = VersLeScanner("Session EL34m", "Membre du conseil de l'ordre", True, {"CK134m", "CK334m"})
+        ' Candidates selected but not ticked are refused and the choice stays open.
+        Lus()
+        Assert.Null(VersLeScanner("Session EL34m", "Membre du conseil de l'ordre", True, {"CK134m", "CK334m"}, cocher:=False))
+        Assert.Contains("Veuillez sélectionner au moins un candidat", Lus())
+        Ui(Sub()
+               For Each item As ListViewItem In Fenetre.ListView_candidat.Items
+                   item.Checked = {"CK134m", "CK334m"}.Contains(item.Tag.ToString())
+               Next
+               Cliquer(Enfant(Of QUAREVAN.FrmConfirm_MultiCandidat_Choice)().Guna2GradientButton22)
+           End Sub)
+        Dim sc = Enfant(Of QUAREVAN.FrmScanner_card)()
         Taper(sc.txtrechercher, "C-A34m")
         PoserLeDoigt("doigt-a34m")
         Assert.Equal({"CK134m|01", "CK334m|03"}, Lire("SELECT idcandidature, Numero_candidat FROM vote WHERE idavocat='A34m' AND Type_elec='Membre du conseil de l''ordre' AND Session='Session EL34m' ORDER BY 1").Select(Function(l) String.Join("|", l)))

@@ -108,7 +108,7 @@ Friend Module ScrutinOutils
     ''' From the election page (or the election types page once a vote is done) to the card reader:
     ''' session, type, self or proxy, candidate(s), confirmation. Gives the scanner form.
     ''' </summary>
-    Public Function VersLeScanner(session As String, type As String, moi As Boolean, candidatures As String()) As QUAREVAN.FrmScanner_card
+    Public Function VersLeScanner(session As String, type As String, moi As Boolean, candidatures As String(), Optional cocher As Boolean = True) As QUAREVAN.FrmScanner_card
         Ui(Sub()
                If Fenetre.Menu_vote.TabPages.Contains(Fenetre.T_Election) Then
                    Choisir(Fenetre.cosession_Acc, session)
@@ -120,7 +120,7 @@ Friend Module ScrutinOutils
                Montrer(Fenetre.ListView_candidat)
                For Each item As ListViewItem In Fenetre.ListView_candidat.Items
                    If Not candidatures.Contains(item.Tag.ToString()) Then Continue For
-                   If Fenetre.ListView_candidat.CheckBoxes Then item.Checked = True
+                   If cocher AndAlso Fenetre.ListView_candidat.CheckBoxes Then item.Checked = True
                    item.Selected = True
                Next
                Cliquer(Fenetre.Guna2GradientButton22)
