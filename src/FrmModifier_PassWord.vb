@@ -8,27 +8,17 @@ Public Class FrmModifier_PassWord
     Public Sub Valider()
 
         If txtNauveau_passwod_user.Text = "" Or txtconfirm_Nouveau_PW_user.Text = "" Then
-            MsgBox("Veuillez remplir le(s) champ(s) vide(s)", MsgBoxStyle.Information + vbAbortRetryIgnore + vbYesNo, "Warning")
+            MsgBox("Veuillez remplir le(s) champ(s) vide(s)", MsgBoxStyle.Information, "Warning")
             Exit Sub
         End If
 
         If txtNauveau_passwod_user.Text <> txtconfirm_Nouveau_PW_user.Text Then
-            MsgBox("Mot de passe non conforme", MsgBoxStyle.Information + vbAbortRetryIgnore + vbYesNo, "Warning")
+            MsgBox("Mot de passe non conforme", MsgBoxStyle.Information, "Warning")
             Exit Sub
         End If
 
         ' Chemin vers l'image déjà sauvegardée
         Dim imageDestRel As String = Nothing
-
-        If Photo_user_edit.Image IsNot Nothing Then
-            Dim userFolder As String = IO.Path.Combine(CommandClass_.imagesFolder, "barreau_" & Form1.lab_idbar.Text, "utilisateurs")
-            Dim fileName As String = "user_" & lab_idutilisateur.Text & "_photo.png"
-            Dim imageDestPath As String = IO.Path.Combine(userFolder, fileName)
-            If Form1.SaveImageSafe(Photo_user_edit.Image, imageDestPath) = True Then
-                imageDestRel = IO.Path.Combine("barreau_" & Form1.lab_idbar.Text, "utilisateurs", fileName)
-            End If
-
-        End If
 
         CC.Connect()
         With cmd
@@ -54,6 +44,16 @@ Etês-vous sûr de vouloir continuer ", vbQuestion + vbYesNo, "Closing") = vbYes
                     cmdingrdt.Parameters.AddWithValue("@password_", txtconfirm_Nouveau_PW_user.Text)
                     cmdingrdt.Parameters.AddWithValue("@idbar", Form1.lab_idbar.Text)
                     cmdingrdt.ExecuteNonQuery()
+
+                    If check_photo_user.Checked AndAlso Photo_user_edit.Image IsNot Nothing Then
+                        Dim userFolder As String = IO.Path.Combine(CommandClass_.imagesFolder, "barreau_" & Form1.lab_idbar.Text, "utilisateurs")
+                        Dim fileName As String = "user_" & lab_idutilisateur.Text & "_photo.png"
+                        Dim imageDestPath As String = IO.Path.Combine(userFolder, fileName)
+                        If Form1.SaveImageSafe(Photo_user_edit.Image, imageDestPath) = True Then
+                            imageDestRel = IO.Path.Combine("barreau_" & Form1.lab_idbar.Text, "utilisateurs", fileName)
+                        End If
+
+                    End If
 
                     If Not String.IsNullOrEmpty(imageDestRel) Then
                         CC.Save_Image("utilisateur", Form1.lab_idutilisateur.Text, "photo", imageDestRel, Form1.lab_idbar.Text)
@@ -123,7 +123,7 @@ Etês-vous sûr de vouloir continuer ", vbQuestion + vbYesNo, "Closing") = vbYes
             End With
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information + vbAbortRetryIgnore + vbYesNo, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 

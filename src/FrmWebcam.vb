@@ -145,6 +145,7 @@ Public Class FrmWebcam
                 targetPhoto = Form1.photo_user_inno
             Case "User_edit"
                 targetPhoto = FrmModifier_PassWord.Photo_user_edit
+                FrmModifier_PassWord.check_photo_user.Checked = True
 
         End Select
 
