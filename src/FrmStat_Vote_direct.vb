@@ -8,17 +8,18 @@ Public Class FrmStat_Vote_direct
     Public Property Type_elec As String
     Private ReadOnly photoCache As New Dictionary(Of Integer, Image)
     Private WithEvents RefreshTimer As New Timer With {.Interval = 20000}
+    Private chargementEnCours As Boolean
     Private Sub DessinerOmbreEtBord(g As Graphics, rect As Rectangle)
         g.SmoothingMode = SmoothingMode.AntiAlias
 
         ' Ombre douce (premier plan, derrière le panel)
         Using shadowBrush As New SolidBrush(Color.FromArgb(25, 0, 0, 0))
-            g.FillRectangle(shadowBrush, rect.X + 2, rect.Y + 2, rect.Width - 4, rect.Height - 4)
+            g.FillRectangle(shadowBrush, rect.X + 2, rect.Y + 2, rect.Width - 2, rect.Height - 2)
         End Using
 
         ' Fond blanc par-dessus l’ombre
         Using bgBrush As New SolidBrush(Color.White)
-            g.FillRectangle(bgBrush, rect)
+            g.FillRectangle(bgBrush, rect.X, rect.Y, rect.Width - 2, rect.Height - 2)
         End Using
 
         ' Bord gris clair
@@ -61,14 +62,23 @@ Public Class FrmStat_Vote_direct
                 ' Layout is suspended so the cards are arranged once after all are added, not
                 ' after each one.
                 flpVotes.SuspendLayout()
-                flpVotes.Controls.Clear()
+                Try
+                    Dim anciennes = flpVotes.Controls.Cast(Of Control)().ToList()
+                    flpVotes.Controls.Clear()
+                    For Each ancienne In anciennes
+                        For Each lbl In ancienne.Controls.OfType(Of Label)()
+                            lbl.Font.Dispose()
+                        Next
+                        ancienne.Dispose()
+                    Next
 
-                For Each c As JToken In resp("data")
-                    flpVotes.Controls.Add(
-                    Await CreerCardCandidat(client, c))
-                Next
-
-                flpVotes.ResumeLayout()
+                    For Each c As JToken In resp("data")
+                        flpVotes.Controls.Add(
+                        Await CreerCardCandidat(client, c))
+                    Next
+                Finally
+                    flpVotes.ResumeLayout()
+                End Try
             End Using
         Catch ex As Exception
             SynchronisationManager.LogToFile("Erreur ChargerVotes : " & ex.Message)
@@ -111,7 +121,9 @@ Public Class FrmStat_Vote_direct
             Try
                 Dim bytes = Await client.GetByteArrayAsync(c("photo").ToString())
                 Using ms As New IO.MemoryStream(bytes)
-                    pic.Image = Image.FromStream(ms)
+                    Using img = Image.FromStream(ms)
+                        pic.Image = New Bitmap(img)
+                    End Using
                 End Using
             Catch
                 pic.Image = My.Resources.man
@@ -152,6 +164,17 @@ Public Class FrmStat_Vote_direct
     End Function
 
     Private Async Sub RefreshTimer_Tick(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
+        If chargementEnCours Then Return
+        chargementEnCours = True
         Await ChargerVotes()
+        chargementEnCours = False
+    End Sub
+
+    Private Sub FrmStat_Vote_direct_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RefreshTimer.Stop()
+    End Sub
+
+    Private Sub FrmStat_Vote_direct_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        RefreshTimer.Dispose()
     End Sub
 End Class
