@@ -57,6 +57,11 @@ Public Class FrmWebcam
             End If
 
             ' The last device in the list is used.
+            If videoSource IsNot Nothing Then
+                RemoveHandler videoSource.NewFrame, AddressOf Video_NewFrame
+                videoSource.SignalToStop()
+                videoSource.WaitForStop()
+            End If
             videoSource = New VideoCaptureDevice(videoDevices(videoDevices.Count - 1).MonikerString)
             AddHandler videoSource.NewFrame, AddressOf Video_NewFrame
             videoSource.Start()
@@ -186,9 +191,9 @@ Public Class FrmWebcam
                 End Using
             End SyncLock
 
-            ' Invoke runs on the UI thread and disposes the previous live image. ResizeAndCrop
-            ' disposes liveBmp.
-            photo.Invoke(Sub()
+            ' BeginInvoke runs later on the UI thread and disposes the previous live image.
+            ' ResizeAndCrop disposes liveBmp.
+            photo.BeginInvoke(Sub()
                              Dim resizedBmp As Bitmap = ResizeAndCrop(liveBmp, photo.Width, photo.Height)
                              If photo.Image IsNot Nothing Then photo.Image.Dispose()
                              photo.Image = resizedBmp
