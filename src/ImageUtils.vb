@@ -9,7 +9,7 @@ Public Module ImageUtils
         If srcImage Is Nothing Then Return
 
         Dim dir As String = Path.GetDirectoryName(destinationPath)
-        If Not Directory.Exists(dir) Then
+        If Not String.IsNullOrEmpty(dir) AndAlso Not Directory.Exists(dir) Then
             Directory.CreateDirectory(dir)
         End If
 
