@@ -22,6 +22,7 @@ Public Class SyncHelper
                 cmd.ExecuteNonQuery()
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -45,6 +46,7 @@ Public Class SyncHelper
                 End Using
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 End Class
