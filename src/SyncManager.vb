@@ -12,6 +12,7 @@ Public Class SyncManager
     Private Shared progressBar As Guna2ProgressBar
     Private Shared syncTimer As New Timer()
     Private Shared syncEnCours As Boolean = False
+    Private Shared ReadOnly syncVerrou As New Object()
 
     ' ================================
     ' 🟢 INITIALISATION DE LA SYNCHRO
@@ -44,12 +45,9 @@ Public Class SyncManager
     ' 🔄 SYNCHRONISATION MANUELLE ET FERMER LE FORM APRÈS
     ' ================================
     Public Shared Sub SyncManuelle_close_form()
-        ' With the flag cleared, InitSync_close_form starts its own sync instead of waiting for a
-        ' running one to finish.
-        syncEnCours = False
-        Task.Run(Async Function()
-                     Await SyncManager.InitSync_close_form(True)
-                 End Function)
+        ' InitSync_close_form waits for a running sync to finish instead of starting its own.
+        ' It runs on the calling thread so the wait form lives on the UI thread.
+        Dim tacheFermeture As Task = SyncManager.InitSync_close_form(True)
     End Sub
 
     ''' <summary>
@@ -89,11 +87,12 @@ Public Class SyncManager
         If Not ChargerForm.CheckInternet_() Then Exit Function
 
         ' Empêche les collisions de sync
-        If syncEnCours Then Exit Function
+        SyncLock syncVerrou
+            If syncEnCours Then Exit Function
+            syncEnCours = True
+        End SyncLock
         ' The upper bound is exclusive, so the wait is 1000 to 9999 ms.
         Await Task.Delay(New Random().Next(1000, 10000))
-
-        syncEnCours = True
 
         Try
             ' 1. Lancer la synchronisation
@@ -172,13 +171,14 @@ Public Class SyncManager
     ' ================================
     Public Shared Async Function InitSync_load_form(Optional afficherMessage As Boolean = True) As Task
         ' Si une synchro est déjà en cours, on arrête pour éviter conflit
-        If syncEnCours Then Exit Function
+        SyncLock syncVerrou
+            If syncEnCours Then Exit Function
+            syncEnCours = True
+        End SyncLock
 
         ' 1. Attente aléatoire (entre 1s et 8s)
         ' Indispensable pour éviter les collisions de sync entre postes
         Await Task.Delay(New Random().Next(1000, 8000))
-
-        syncEnCours = True
 
         ' 2. Déclaration de formWait ici avant le Try pour qu'il
         '    soit accessible dans le Catch
