@@ -66,8 +66,11 @@ Public Class Previlege
                 .AddWithValue("@Quorum", Quorum)
             End With
 
-            cmd.ExecuteNonQuery()
-            MsgBox("Mise à jour effectuée", vbInformation + vbOKOnly, "Mise à jour")
+            If cmd.ExecuteNonQuery() > 0 Then
+                MsgBox("Mise à jour effectuée", vbInformation + vbOKOnly, "Mise à jour")
+            Else
+                MsgBox("Aucune ligne mise à jour", vbExclamation + vbOKOnly, "Mise à jour")
+            End If
         End Using
     End Sub
 End Class
