@@ -262,7 +262,7 @@ Partial Class Form1
         Me.Guna2TextBox13.IconLeft = My.Resources.Resources.Rech
         Me.Guna2TextBox13.IconLeftOffset = New System.Drawing.Point(10, 0)
         Me.Guna2TextBox13.IconLeftSize = New System.Drawing.Size(15, 15)
-        Me.Guna2TextBox13.Location = New System.Drawing.Point(WM_SETREDRAW, 17)
+        Me.Guna2TextBox13.Location = New System.Drawing.Point(11, 17)
         Me.Guna2TextBox13.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.Guna2TextBox13.Name = "Guna2TextBox13"
         Me.Guna2TextBox13.PlaceholderForeColor = System.Drawing.Color.DimGray
@@ -279,7 +279,7 @@ Partial Class Form1
         Me.Guna2ImageButton11.ImageOffset = New System.Drawing.Point(0, 0)
         Me.Guna2ImageButton11.ImageRotate = 0!
         Me.Guna2ImageButton11.ImageSize = New System.Drawing.Size(25, 25)
-        Me.Guna2ImageButton11.Location = New System.Drawing.Point(454, WM_SETREDRAW)
+        Me.Guna2ImageButton11.Location = New System.Drawing.Point(454, 11)
         Me.Guna2ImageButton11.Margin = New System.Windows.Forms.Padding(2)
         Me.Guna2ImageButton11.Name = "Guna2ImageButton11"
         Me.Guna2ImageButton11.PressedState.ImageSize = New System.Drawing.Size(30, 30)

@@ -797,7 +797,7 @@ Partial Public Class Form1
         Me.Guna2ImageButton6.ImageOffset = New Point(0, 0)
         Me.Guna2ImageButton6.ImageRotate = 0!
         Me.Guna2ImageButton6.ImageSize = New Size(25, 25)
-        Me.Guna2ImageButton6.Location = New Point(1145, WM_SETREDRAW)
+        Me.Guna2ImageButton6.Location = New Point(1145, 11)
         Me.Guna2ImageButton6.Margin = New Padding(2)
         Me.Guna2ImageButton6.Name = "Guna2ImageButton6"
         Me.Guna2ImageButton6.PressedState.ImageSize = New Size(30, 30)

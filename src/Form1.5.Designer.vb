@@ -327,7 +327,7 @@ Partial Class Form1
         Me.Menu_Reglage_inno.Controls.Add(Me.T_Programmes_inno)
         Me.Menu_Reglage_inno.ImageList = Me.ImageList3
         Me.Menu_Reglage_inno.ItemSize = New System.Drawing.Size(180, 40)
-        Me.Menu_Reglage_inno.Location = New System.Drawing.Point(WM_SETREDRAW, 2)
+        Me.Menu_Reglage_inno.Location = New System.Drawing.Point(11, 2)
         Me.Menu_Reglage_inno.Margin = New System.Windows.Forms.Padding(2)
         Me.Menu_Reglage_inno.Name = "Menu_Reglage_inno"
         Me.Menu_Reglage_inno.SelectedIndex = 0

@@ -41,7 +41,7 @@ Partial Class Form1
         Me.Guna2ImageButton29.ImageOffset = New System.Drawing.Point(0, 0)
         Me.Guna2ImageButton29.ImageRotate = 0!
         Me.Guna2ImageButton29.ImageSize = New System.Drawing.Size(25, 25)
-        Me.Guna2ImageButton29.Location = New System.Drawing.Point(1014, WM_SETREDRAW)
+        Me.Guna2ImageButton29.Location = New System.Drawing.Point(1014, 11)
         Me.Guna2ImageButton29.Margin = New System.Windows.Forms.Padding(2)
         Me.Guna2ImageButton29.Name = "Guna2ImageButton29"
         Me.Guna2ImageButton29.PressedState.ImageSize = New System.Drawing.Size(30, 30)
@@ -482,7 +482,7 @@ Partial Class Form1
         Me.Guna2Panel6.Controls.Add(Me.Lab_titre_enreg)
         Me.Guna2Panel6.CustomBorderColor = System.Drawing.Color.DimGray
         Me.Guna2Panel6.FillColor = System.Drawing.Color.Transparent
-        Me.Guna2Panel6.Location = New System.Drawing.Point(10, WM_SETREDRAW)
+        Me.Guna2Panel6.Location = New System.Drawing.Point(10, 11)
         Me.Guna2Panel6.Margin = New System.Windows.Forms.Padding(2)
         Me.Guna2Panel6.Name = "Guna2Panel6"
         Me.Guna2Panel6.Size = New System.Drawing.Size(1222, 651)

@@ -44,7 +44,7 @@ Partial Class Form1
         Me.Guna2Separator10.BackColor = System.Drawing.Color.Transparent
         Me.Guna2Separator10.FillColor = System.Drawing.Color.SlateGray
         Me.Guna2Separator10.FillStyle = System.Drawing.Drawing2D.DashStyle.Dot
-        Me.Guna2Separator10.Location = New System.Drawing.Point(WM_SETREDRAW, 75)
+        Me.Guna2Separator10.Location = New System.Drawing.Point(11, 75)
         Me.Guna2Separator10.Margin = New System.Windows.Forms.Padding(2)
         Me.Guna2Separator10.Name = "Guna2Separator10"
         Me.Guna2Separator10.Size = New System.Drawing.Size(1212, 10)
@@ -471,7 +471,7 @@ Partial Class Form1
         Me.txtemail_Bar.Font = New System.Drawing.Font("Segoe UI", 13.0!)
         Me.txtemail_Bar.ForeColor = System.Drawing.Color.Gainsboro
         Me.txtemail_Bar.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtemail_Bar.Location = New System.Drawing.Point(WM_SETREDRAW, 398)
+        Me.txtemail_Bar.Location = New System.Drawing.Point(11, 398)
         Me.txtemail_Bar.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtemail_Bar.Name = "txtemail_Bar"
         Me.txtemail_Bar.PlaceholderText = ""
@@ -525,7 +525,7 @@ Partial Class Form1
         Me.txtcontact_Bar.Font = New System.Drawing.Font("Segoe UI", 13.0!)
         Me.txtcontact_Bar.ForeColor = System.Drawing.Color.Gainsboro
         Me.txtcontact_Bar.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtcontact_Bar.Location = New System.Drawing.Point(WM_SETREDRAW, 313)
+        Me.txtcontact_Bar.Location = New System.Drawing.Point(11, 313)
         Me.txtcontact_Bar.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtcontact_Bar.Name = "txtcontact_Bar"
         Me.txtcontact_Bar.PlaceholderText = ""
@@ -552,7 +552,7 @@ Partial Class Form1
         Me.txtnom_batonnier.Font = New System.Drawing.Font("Segoe UI", 13.0!)
         Me.txtnom_batonnier.ForeColor = System.Drawing.Color.Gainsboro
         Me.txtnom_batonnier.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtnom_batonnier.Location = New System.Drawing.Point(WM_SETREDRAW, 245)
+        Me.txtnom_batonnier.Location = New System.Drawing.Point(11, 245)
         Me.txtnom_batonnier.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtnom_batonnier.Name = "txtnom_batonnier"
         Me.txtnom_batonnier.PlaceholderText = ""
@@ -578,7 +578,7 @@ Partial Class Form1
         Me.txtnom_barreau.Font = New System.Drawing.Font("Segoe UI", 13.0!)
         Me.txtnom_barreau.ForeColor = System.Drawing.Color.Gainsboro
         Me.txtnom_barreau.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtnom_barreau.Location = New System.Drawing.Point(WM_SETREDRAW, 181)
+        Me.txtnom_barreau.Location = New System.Drawing.Point(11, 181)
         Me.txtnom_barreau.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtnom_barreau.Name = "txtnom_barreau"
         Me.txtnom_barreau.PlaceholderText = ""
@@ -604,7 +604,7 @@ Partial Class Form1
         Me.txtrecherche_barreau_R.IconLeft = My.Resources.Resources.Rech
         Me.txtrecherche_barreau_R.IconLeftOffset = New System.Drawing.Point(10, 0)
         Me.txtrecherche_barreau_R.IconLeftSize = New System.Drawing.Size(15, 15)
-        Me.txtrecherche_barreau_R.Location = New System.Drawing.Point(WM_SETREDRAW, 21)
+        Me.txtrecherche_barreau_R.Location = New System.Drawing.Point(11, 21)
         Me.txtrecherche_barreau_R.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtrecherche_barreau_R.Name = "txtrecherche_barreau_R"
         Me.txtrecherche_barreau_R.PlaceholderForeColor = System.Drawing.Color.DimGray
@@ -631,7 +631,7 @@ Partial Class Form1
         Me.txtid_barreau_R.Font = New System.Drawing.Font("Segoe UI", 13.0!)
         Me.txtid_barreau_R.ForeColor = System.Drawing.Color.Gainsboro
         Me.txtid_barreau_R.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.txtid_barreau_R.Location = New System.Drawing.Point(WM_SETREDRAW, 115)
+        Me.txtid_barreau_R.Location = New System.Drawing.Point(11, 115)
         Me.txtid_barreau_R.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
         Me.txtid_barreau_R.Name = "txtid_barreau_R"
         Me.txtid_barreau_R.PlaceholderText = ""
