@@ -562,7 +562,7 @@ WHERE entity_type='avocat'
                 ' --- Récupérer photo depuis table images_ ---
                 Dim sql2 As String = "SELECT * FROM images_ WHERE entity_type='avocat' AND entity_id=@idavocat AND image_type='photo' AND idbar=@idbar AND is_deleted=0"
                 Using cmdImg As New SQLiteCommand(sql2, CommandClass_.con)
-                    cmdImg.Parameters.AddWithValue("@idavocat", foundId.ToString())
+                    cmdImg.Parameters.AddWithValue("@idavocat", foundId)
                     cmdImg.Parameters.AddWithValue("@idbar", lab_idbar.Text)
                     Using drImg As SQLiteDataReader = cmdImg.ExecuteReader()
                         If drImg.Read() Then

@@ -459,8 +459,7 @@ Partial Public Class Form1
 
     Private Sub Guna2GradientButton41_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton41.Click
 
-        Dim id = "US" & Guid.NewGuid().ToString("N").Substring(0, 14).ToUpper()
-        txtid_f_User.Text = id.ToString
+        txtid_f_User.Text = "US" & Guid.NewGuid().ToString("N").Substring(0, 14).ToUpper()
         txtEmail_f_User.Tag = Nothing
         Btnvalider_F_User.Enabled = True
     End Sub
