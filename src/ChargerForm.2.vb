@@ -663,11 +663,7 @@ Partial Module ChargerForm
                     ' names from images_.
                     If Not IsDBNull(reader("photo")) Then
                         Dim buffer() As Byte = DirectCast(reader("photo"), Byte())
-                        Using ms As New MemoryStream(buffer)
-                            Using photo As Image = Image.FromStream(ms)
-                                img = New Bitmap(photo)
-                            End Using
-                        End Using
+                        img = BytesToImage(buffer)
                     Else
                         ' A blank 64 by 64 bitmap stands in for a missing photo so image indexes
                         ' stay aligned with item indexes.
