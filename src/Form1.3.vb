@@ -128,7 +128,7 @@ Partial Public Class Form1
                 ' Vérifier l'empreinte avec l'empreinte à vérifier
                 verifier.Verify(FeatureSet, t.Item2, resultat)
                 ' Vérifier si l'empreinte est validée
-                If resultat.Verified Then
+                If resultat.Verified AndAlso AvocatDansBarreau(t.Item1) Then
                     foundId = t.Item1 ' Si l'empreinte est trouvée, on récupère l'ID de l'utilisateur
                     Exit For
                 End If
@@ -140,7 +140,7 @@ Partial Public Class Form1
                 resetTimer.Start()
                 myToolTip.Hide(VerificationControl3)
                 ' Because the WHERE clause tests b.idbar, a lawyer with no matching barreau row is
-                ' excluded. A fingerprint of another bar's lawyer verifies but loads no row.
+                ' excluded.
                 cc.Connect()
                 ' Charger les informations de l'utilisateur à partir de la base de données
                 Dim sql As String = "
@@ -563,7 +563,7 @@ Partial Public Class Form1
                 verifier.Verify(FeatureSet, t.Item2, resultat)
 
                 ' Vérifier si l'empreinte est validée
-                If resultat.Verified Then
+                If resultat.Verified AndAlso AvocatDansBarreau(t.Item1) Then
                     foundId = t.Item1 ' Si l'empreinte est trouvée, on récupère l'ID de l'utilisateur
                     Exit For
                 End If

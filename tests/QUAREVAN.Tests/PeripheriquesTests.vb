@@ -108,7 +108,7 @@ Public Class PeripheriquesTests
         Assert.Equal("AVP20", Verifier(Fenetre.VerificationControl3, "anne-majeur", Function() Fenetre.txtidavocat_Av_Fin.Text))
         Assert.Equal("Mutombo Kitenge Anne", Ui(Function() Fenetre.txtnomcomplet_Av_F.Text))
         Assert.True(Ui(Function() Fenetre.BtnValider_Enrt_Fin.Enabled))
-        ' A lawyer of another bar is recognised but not taken as payer.
+        ' A lawyer of another bar is not taken as payer.
         Assert.Equal("", Verifier(Fenetre.VerificationControl3, "eric-pouce", Function() Fenetre.txtnomcomplet_Av_F.Text))
         Assert.False(Ui(Function() Fenetre.BtnValider_Enrt_Fin.Enabled))
     End Sub
