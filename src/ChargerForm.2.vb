@@ -399,10 +399,10 @@ Partial Module ChargerForm
                 ON p.idavocat = a.idavocat
                AND p.is_deleted = 0
                AND p.idbar = @idbar
+               AND p.session=@session
          WHERE a.code_vote = @code_vote
            AND a.is_deleted = 0
-           AND a.idbar = @idbar
-           AND p.session=@session "
+           AND a.idbar = @idbar "
 
             Using commande As New SQLiteCommand(sql, CommandClass_.con)
                 commande.Parameters.AddWithValue("@code_vote", code_vote)
@@ -743,15 +743,15 @@ Partial Module ChargerForm
                     If statut = "à la liste" OrElse statut = "a la liste" Then
                         ' Any sexe other than M, including empty or NULL, is counted as a woman.
                         If sexe = "M" Then
-                            hListe = total
+                            hListe += total
                         Else
-                            fListe = total
+                            fListe += total
                         End If
                     ElseIf statut = "au tableau" OrElse statut = "tableau" Then
                         If sexe = "M" Then
-                            hTableau = total
+                            hTableau += total
                         Else
-                            fTableau = total
+                            fTableau += total
                         End If
                     End If
                 End While

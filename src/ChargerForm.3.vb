@@ -76,7 +76,9 @@ Partial Module ChargerForm
 
                         If IO.File.Exists(imgPath) Then
                             Using fs As New IO.FileStream(imgPath, IO.FileMode.Open, IO.FileAccess.Read)
-                                UserImage = Image.FromStream(fs)
+                                Using img As Image = Image.FromStream(fs)
+                                    UserImage = New Bitmap(img)
+                                End Using
                             End Using
                         End If
                     End If

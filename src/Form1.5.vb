@@ -42,10 +42,10 @@ Partial Public Class Form1
             End If
 
 
-            ' PhotoPath stays Nothing when no image is set or the file write fails, and the user
-            ' is still saved with that Nothing path.
+            ' PhotoPath stays Nothing when no photo is chosen or taken (the placeholder is not
+            ' written) or the file write fails, and the user is still saved with that Nothing path.
             Dim PhotoPath As String = Nothing
-            If Photo_user.Image IsNot Nothing Then
+            If check_photo_user.Checked AndAlso Photo_user.Image IsNot Nothing Then
                 Dim dossierBarreau = Path.Combine(CommandClass_.imagesFolder, "barreau_" & lab_idbar.Text, "utilisateurs")
                 Dim nomFichier = "user_" & txtid_user.Text & "_photo.jpg"
                 Dim fullPath = Path.Combine(dossierBarreau, nomFichier)
@@ -72,6 +72,7 @@ Partial Public Class Form1
             Photo_user.Image = My.Resources.man
             cc.annuler(T_Parametres)
             cc.Annuler_checked(Me)
+            check_photo_user.Checked = False
             Me.btnValider_user.Enabled = False
 
 

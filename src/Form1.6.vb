@@ -71,7 +71,9 @@ Partial Public Class Form1
 
             Dim logo_path As String = Nothing
             Dim logoRelativePath As String = Nothing
-            If logo.Image IsNot Nothing Then
+            ' Only a logo or signature chosen with its dialog is written; the boxes otherwise show
+            ' placeholders or the images already stored.
+            If Check_Barreau.Checked AndAlso logo.Image IsNot Nothing Then
                 Dim logoFileName = $"{id_bar}_barreau_logo.png"
                 logo_path = Path.Combine(CommandClass_.imagesFolder, logoFileName)
                 ' Only the file name is stored, so it is relative to the images folder.
@@ -86,7 +88,7 @@ Partial Public Class Form1
 
             Dim sign_path As String = Nothing
             Dim signRelativePath As String = Nothing
-            If Signature.Image IsNot Nothing Then
+            If Check_signature.Checked AndAlso Signature.Image IsNot Nothing Then
                 Dim signFileName = $"{id_bar}_barreau_signature.png"
                 sign_path = Path.Combine(CommandClass_.imagesFolder, signFileName)
                 signRelativePath = signFileName
@@ -98,7 +100,7 @@ Partial Public Class Form1
             End If
 
             ' The dates are stored as yyyy-MM-dd; the logo and signature paths stay Nothing when
-            ' no image is set.
+            ' no image is chosen.
             cc.Save_Barreau(id_bar, txtnom_barreau.Text, txtnom_batonnier.Text, txtcontact_Bar.Text, txtemail_Bar.Text, txtProvince_Bar.Text, txtVille_Bar.Text, txtCommune_Bar.Text, txtadresse_Bar.Text, Now.ToString("yyyy-MM-dd"), logoRelativePath, signRelativePath, Lab_idUtilisateur_inno.Text, "actif")
             logo.Image = My.Resources.sign__1_
             Signature.Image = My.Resources.image__2_
@@ -238,7 +240,8 @@ Partial Public Class Form1
             Dim relativePath As String = Nothing
             Dim fileName As String = Nothing
 
-            If Photo_first_user.Image IsNot Nothing Then
+            ' Only a photo chosen or taken with the webcam is written, not the placeholder shown.
+            If check_photo_user.Checked AndAlso Photo_first_user.Image IsNot Nothing Then
                 fileName = $"user_{txtid_f_User.Text}_photo.jpg"
                 relativePath = $"barreau_{txt_idbarreau.Text}\utilisateurs"
                 Dim userFolder As String = Path.Combine(CommandClass_.imagesFolder, relativePath)
@@ -251,9 +254,8 @@ Partial Public Class Form1
                 SaveImageCompressedSafe(Photo_first_user.Image, fullPath, 70L)
             End If
 
-            ' With no photo, relativePath and fileName are both Nothing, so the stored photo path
-            ' is the single character "\".
-            cc.Save_First_User(txtid_f_User.Text, txtprenom_F_User.Text, txtnom_F_Useer.Text, Cosexe_F_user.Text, txtcontact_F_User.Text, txtEmail_f_User.Text, txtPW_F_User.Text, coProfil_F_User.Text, relativePath & "\" & fileName, txt_idbarreau.Text, Now.ToString("yyyy-MM-dd"), "actif")
+            ' With no photo the path is Nothing, and the user's stored photo is kept.
+            cc.Save_First_User(txtid_f_User.Text, txtprenom_F_User.Text, txtnom_F_Useer.Text, Cosexe_F_user.Text, txtcontact_F_User.Text, txtEmail_f_User.Text, txtPW_F_User.Text, coProfil_F_User.Text, If(fileName Is Nothing, Nothing, relativePath & "\" & fileName), txt_idbarreau.Text, Now.ToString("yyyy-MM-dd"), "actif")
 
             ' The image is detached before it is disposed, so the picture box never paints a
             ' disposed image.
@@ -266,6 +268,7 @@ Partial Public Class Form1
             cc.annuler(Me.T_First_User)
             cc.Annuler_checked(Me)
             Check_bar.Checked = False
+            check_photo_user.Checked = False
             Btnvalider_F_User.Enabled = False
 
             MsgBox("✅ Premier utilisateur créé avec succès !", MsgBoxStyle.Information)
@@ -310,7 +313,10 @@ Partial Public Class Form1
             Exit Sub
         Else
             If CheckInternet_() Then
+                ' Disabled while the messages go, so that a second click sends nothing twice.
+                btnenvoyer_msg.Enabled = False
                 Communiquer()
+                btnenvoyer_msg.Enabled = txtMessage.Text <> ""
 
             Else
                 MsgBox("Impossible d'envoyer un message, vous n'étès pas connecté à Internet " & vbCrLf & "Veuillez ressayer plus tard", MsgBoxStyle.Critical, "Avertissement")

@@ -277,7 +277,8 @@ Partial Public Class Form1
                 cc.Save_User_galrotia(txtId_user_inno.Text, txtprenom_user_inno.Text, txtnom_user_inno.Text, cosexe_user_inno.Text, txtcontact_user_inno.Text, txtemial_user_inno.Text, txtPW_user_inno.Text, coprofil_user_inno.Text, imgs_user, Now.ToString("yyyy-MM-dd"), "actif", trans)
 
                 ' ===== Sauvegarde image si photo présente =====
-                If photo_user_inno.Image IsNot Nothing Then
+                ' (choisie ou prise à la webcam, pas l'image par défaut)
+                If check_photo_user.Checked AndAlso photo_user_inno.Image IsNot Nothing Then
                     Dim imgName As String = String.Format("user_{0}_photo.jpg", txtId_user_inno.Text)
                     Dim relativePath As String = System.IO.Path.Combine("inno", "users", imgName)
                     Dim fullPath As String = System.IO.Path.Combine(CommandClass_.imagesFolder, relativePath)
@@ -295,6 +296,7 @@ Partial Public Class Form1
             ChargerForm.afficher_User_inno_listview(ListView2)
             cc.annuler(T_Utilisateur_inno)
             cc.Annuler_checked(T_Utilisateur_inno)
+            check_photo_user.Checked = False
             photo_user_inno.Image = My.Resources.Resources.man
             btnValider_user_inno.Enabled = False
 

@@ -64,7 +64,9 @@ Public Class FrmVerifier_Electeur
         TraitementVoteAsync(FeatureSet)
     End Sub
 
-    Private Sub PerformDatabaseInsert()
+    Private Function PerformDatabaseInsert() As Boolean
+        ' True once a vote or a proxy vote is written.
+        Dim enregistre As Boolean = False
         With Form1
             Dim type_election As String = .Lab_type_election.Text
             Dim Session As String = .lab_Session.Text
@@ -82,6 +84,7 @@ Public Class FrmVerifier_Electeur
                     If .Check_vote_moi.Checked Then
                         '##################enregistrement###########################
                         ChargerForm.cc.Voter(idavocat_electeur, type_election, .Lab_numero_candidat.Text, .Lab_idcandidature.Text, Session, date_vote, idbar)
+                        enregistre = True
                         '###########verification_procuration######################################
                     Else
                         '#######Verification procuration_count#########
@@ -90,6 +93,7 @@ Public Class FrmVerifier_Electeur
                         Else
                             '#############enregistrement##################################
                             Save_Procuration_Count_Vote_batonnier(.Lab_idavocat_procurant.Text, idavocat_electeur, Session, type_election, idbar)
+                            enregistre = True
 
                         End If
 
@@ -104,6 +108,7 @@ Public Class FrmVerifier_Electeur
 
                             ' ✅ 1er cas : Vote normal - Insertion dans table d'enregistrement des votes
                             ChargerForm.cc.Voter(idavocat_electeur, type_election, candidat.Numero, candidat.Id, Session, date_vote, idbar)
+                            enregistre = True
 
                         Next
 
@@ -117,6 +122,7 @@ Public Class FrmVerifier_Electeur
 
                             ' ✅ Procuration autorisée : Enregistrez dans la table !
                             Save_Procuration_Count_Vote_Membre_conseil(.Lab_idavocat_procurant.Text, idavocat_electeur, Session, type_election, idbar)
+                            enregistre = True
 
                         End If
 
@@ -131,7 +137,8 @@ Public Class FrmVerifier_Electeur
             .ToggleSidebar_vote()
 
         End With
-    End Sub
+        Return enregistre
+    End Function
     Private Sub ResetVerification()
         ' The flag is cleared before the reader is re-armed, so the next scan is accepted.
         isProcessing = False
@@ -546,13 +553,17 @@ Public Class FrmVerifier_Electeur
             If result.Verified Then
                 FrmWaitWarning.Close()
                 FrmWaitWarning.Dispose()
-                VoiceSpeak("Vous avez voté")
-                ' Disabling the form blocks input while the animation plays and the votes are
-                ' written.
+                ' Disabling the form blocks input while the votes are written and the animation
+                ' plays.
                 Me.Enabled = False
-                Await AnimateTransition(PictureBox2, My.Resources.mark)
-                ' Runs only after the check-mark animation has finished.
-                PerformDatabaseInsert()
+                ' The voter is told of the vote only once it is written; a refused proxy vote
+                ' (its reason spoken by PerformDatabaseInsert) ends on the warning.
+                If PerformDatabaseInsert() Then
+                    VoiceSpeak("Vous avez voté")
+                    Await AnimateTransition(PictureBox2, My.Resources.mark)
+                Else
+                    Await AnimateTransition(PictureBox2, My.Resources.warning)
+                End If
                 SafeCloseVerificationForm()
             Else
                 FrmWaitWarning.Close()

@@ -144,10 +144,13 @@ Public Class FrmWebcam
                 targetPhoto = Form1.photo_candidat
             Case "User"
                 targetPhoto = Form1.Photo_user
+                Form1.check_photo_user.Checked = True
             Case "First_User"
                 targetPhoto = Form1.Photo_first_user
+                Form1.check_photo_user.Checked = True
             Case "User_inno"
                 targetPhoto = Form1.photo_user_inno
+                Form1.check_photo_user.Checked = True
             Case "User_edit"
                 targetPhoto = FrmModifier_PassWord.Photo_user_edit
                 FrmModifier_PassWord.check_photo_user.Checked = True

@@ -109,6 +109,7 @@ Public Class SynchronisationManager
                         trans.Commit()
                     Catch ex As Exception
                         trans.Rollback()
+                        pullEchoue = True
                         LogToFile($"❌ Erreur transaction Pull {tableName} : {ex.Message}")
                     End Try
                 End Using

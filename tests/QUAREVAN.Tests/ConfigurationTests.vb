@@ -21,8 +21,8 @@ Public Class ConfigurationTests
                         Return Fenetre.txtid_barreau_R.Text
                     End Function)
         Assert.Contains("Veuillez remplir le(s) champ(s) vide(s)", Lus())
-        Choisir(Function() Fenetre.logo, FichierImage("j50-logo", Color.Navy))
-        Choisir(Function() Fenetre.Signature, FichierImage("j50-signature", Color.Black))
+        Choisir(Function() Fenetre.logo, Fenetre.Check_Barreau, FichierImage("j50-logo", Color.Navy))
+        Choisir(Function() Fenetre.Signature, Fenetre.Check_signature, FichierImage("j50-signature", Color.Black))
         Ui(Sub()
                Fenetre.txtnom_barreau.Text = "Barreau de Kananga"
                Fenetre.txtemail_Bar.Text = "kananga@barreau.example"
@@ -44,6 +44,20 @@ Public Class ConfigurationTests
            End Sub)
         ' The vendor's user who recorded it is kept with it.
         Assert.Equal({"Barreau du Kasaï-Central", "AD50"}, Lire("SELECT Nom_bar, IdUtilisateur FROM barreau WHERE idbar=@p0", id).Single())
+
+        ' A bar saved without choosing them gets none of the pictures that the boxes show.
+        Dim id2 = Ui(Function()
+                         Fenetre.Guna2ImageButton26.PerformClick()
+                         Dim nouveau = Fenetre.txtid_barreau_R.Text
+                         Fenetre.txtnom_barreau.Text = "Barreau de Mbuji-Mayi"
+                         Fenetre.txtnom_batonnier.Text = "Me Kabeya"
+                         Fenetre.txtProvince_Bar.Text = "Kasaï-Oriental"
+                         Fenetre.txtVille_Bar.Text = "Mbuji-Mayi"
+                         Fenetre.btnValide_Bar.PerformClick()
+                         Return nouveau
+                     End Function)
+        Assert.Contains("Barreau enregistré avec succès", Lus())
+        Assert.Empty(Lire("SELECT 1 FROM images_ WHERE entity_id=@p0", id2))
         DeconnecterAdmin()
     End Sub
 
@@ -78,6 +92,8 @@ Public Class ConfigurationTests
                Fenetre.Btnvalider_F_User.PerformClick()
            End Sub)
         Assert.Contains("Premier utilisateur créé avec succès", Lus())
+        ' No photo was chosen: the placeholder shown is not recorded as his.
+        Assert.Empty(Lire("SELECT 1 FROM images_ WHERE entity_id=@p0", id))
         Assert.Equal({"B51"}, Lire("SELECT idbar FROM utilisateur WHERE idutilisateur=@p0", id).Select(Function(l) l(0)))
         DeconnecterAdmin()
 
@@ -158,7 +174,7 @@ Public Class ConfigurationTests
                         Return Fenetre.txtId_user_inno.Text
                     End Function)
         Dim pw = MotDePasseRecu("luc53@vendeur.example")
-        Choisir(Function() Fenetre.photo_user_inno, FichierImage("j53", Color.Gold))
+        Choisir(Function() Fenetre.photo_user_inno, Fenetre.check_photo_user, FichierImage("j53", Color.Gold))
         Ui(Sub()
                Fenetre.txtPW_user_inno.Text = pw
                Fenetre.txtConfirlPW_user_inno.Text = pw & "x"

@@ -55,8 +55,16 @@ Public Class EchangesTests
                           Fenetre.btnenvoyer_msg.PerformClick()
                       End Sub
         Dim a = Function(texte As String) Courriers().Where(Function(m) m.Contains(texte)).ToList()
+        ' The send button is clicked again once the first e-mail is gone: it is sent once.
+        Dim encore As EventHandler = Nothing
+        encore = Sub(s, e)
+                     If Fenetre.Lab_repoort_mail.Text <> "" Then Return
+                     RemoveHandler Fenetre.Lab_repoort_mail.TextChanged, encore
+                     Fenetre.btnenvoyer_msg.PerformClick()
+                 End Sub
         Lus()
         Ui(Sub()
+               AddHandler Fenetre.Lab_repoort_mail.TextChanged, encore
                Fenetre.Menu_.SelectedTab = Fenetre.T_Communication
                Fenetre.RB_Individuel.Checked = True
                Fenetre.txtrecherche_Comm.Text = "Kabongo Mwamba Luc"

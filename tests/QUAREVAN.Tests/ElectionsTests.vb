@@ -200,6 +200,10 @@ Public Class ElectionsTests
            End Sub)
         Assert.Contains("Veuillez choisir un candidat dans la liste", Lus())
         Ui(Sub() Cliquer(Fenetre.Guna2GradientButton21))
+        ' ChargerForm's own check of a voter's code knows a lawyer who holds no proxy.
+        Dim connu As New Label()
+        Ui(Sub() QUAREVAN.ChargerForm.Verifier_id_Electeur("C-A34", connu, "EL34"))
+        Assert.Equal("A34", connu.Text)
 
         ' An unknown card closes the reader without a vote.
         Dim sc = VersLeScanner("Session EL34", "Batonnier", True, {"CB34"})
@@ -264,10 +268,12 @@ Public Class ElectionsTests
         Avocat("EL34p", "N34p", "SANS", "C-N34p", "doigt-n34p")
         Avocat("EL34p", "G134p", "PROCURANT", "C-G134p", "doigt-g134p")
         Avocat("EL34p", "G234p", "PROCURANT", "C-G234p", "doigt-g234p")
+        Avocat("EL34p", "G334p", "PROCURANT", "C-G334p", "doigt-g334p")
         Avocat("EL34p", "K34p", "CANDIDAT", "C-K34p")
         Candidature("EL34p", "CB34p", "K34p", "Session EL34p", "Batonnier", "01")
         Procuration("EL34p", "G134p", "H34p", "Session EL34p")
         Procuration("EL34p", "G234p", "H34p", "Session EL34p")
+        Procuration("EL34p", "G334p", "H34p", "Session EL34p")
         Entrer("EL34p")
 
         ' A holder without proxy, then an unknown grantor's card: each time the reader is ready again.
@@ -285,6 +291,18 @@ Public Class ElectionsTests
         Assert.Equal(1L, Votes("idavocat='G134p'"))
         Assert.Equal(1L, Votes("idavocat='G234p'"))
         Assert.Equal(0L, Votes("idavocat='H34p'"))
+
+        ' A third grantor's vote is refused at the threshold, and the holder is not told he voted.
+        Dim voix = Path.Combine(Path.GetTempPath(), "voice.log")
+        Dim dits = Function() File.ReadAllText(voix).Split({"Vous avez voté"}, StringSplitOptions.None).Length
+        Dim avant = dits()
+        sc = VersLeScanner("Session EL34p", "Batonnier", False, {"CB34p"})
+        Scanner(sc, "C-H34p", "Veuillez scanner la carte du procurant")
+        Taper(sc.txtrechercher, "C-G334p")
+        PoserLeDoigt("doigt-h34p")
+        Assert.Equal(0L, Votes("idavocat='G334p'"))
+        Assert.Equal(avant, dits())
+        Assert.Contains("seuil de vos procurations", File.ReadAllText(voix))
 
         ' The holder's own vote is his first; a grantor's own vote would be his second.
         sc = VersLeScanner("Session EL34p", "Batonnier", True, {"CB34p"})

@@ -96,5 +96,11 @@ Public Class FenetreTests
            End Sub)
         Assert.Equal("2 1 3 0 1 1 2 2 4 1 1 2", chiffres())
         Assert.False(Ui(Function() Fenetre.Menu_.TabPages.Contains(Fenetre.T_Finance)))
+
+        ' ChargerForm's own count of the lawyers adds the women and those of no stated sex.
+        AvocatsTests.Avocat("AV44E", "MWAMBA", "KAPINGA", "Ruth", "", "à la liste", "B44")
+        Dim c = Enumerable.Range(0, 12).Select(Function(i) New Label()).ToArray()
+        Ui(Sub() QUAREVAN.ChargerForm.ChargerStatsAvocats(c(0), c(1), c(2), c(3), c(4), c(5), c(6), c(7), c(8), c(9), c(10), c(11)))
+        Assert.Equal({"2", "2", "4", "0", "1", "1", "", "", "", "2", "3", "5"}, c.Select(Function(x) x.Text))
     End Sub
 End Class

@@ -168,10 +168,14 @@ Public Class PeripheriquesTests
         Attendu(Function() Lire("SELECT 1 FROM vote WHERE idavocat='AVP34'").Any(), 30)
         Dim v = Lire("SELECT Type_elec, Numero_candidat, idcandidature, Session, Idbar FROM vote WHERE idavocat='AVP34'").Single()
         Assert.Equal(New Object() {"Batonnier", "01", "CAND34", "2026-2027", "P34"}, v)
-        Using f As New FileStream(voix, FileMode.Open, FileAccess.Read, FileShare.ReadWrite), r As New StreamReader(f)
-            f.Seek(dit, SeekOrigin.Begin)
-            Assert.Contains("[voix] Vous avez voté", r.ReadToEnd())
-        End Using
+        ' She is told once the vote is written.
+        Attendu(Function()
+                    Using f As New FileStream(voix, FileMode.Open, FileAccess.Read, FileShare.ReadWrite), r As New StreamReader(f)
+                        f.Seek(dit, SeekOrigin.Begin)
+                        Return r.ReadToEnd().Contains("[voix] Vous avez voté")
+                    End Using
+                End Function, 10)
+        Attendu(Function() Ui(Function() verif.IsDisposed), 10)
     End Sub
 
     <Fact>
@@ -248,7 +252,13 @@ Public Class PeripheriquesTests
         Administrateur("ADP11", "adminp11")
         Photographier(Fenetre.Guna2ImageButton9, Function() Fenetre.Photo_first_user)
         Photographier(Fenetre.Guna2ImageButton27, Function() Fenetre.photo_user_inno)
-        Ui(Sub() Lever(Fenetre.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+        ' A capture counts as a chosen photo, which the user's saving writes.
+        Assert.True(Ui(Function() Fenetre.check_photo_user.Checked))
+        ' The users' captures are not saved: the next test starts with no photo taken.
+        Ui(Sub()
+               Fenetre.check_photo_user.Checked = False
+               Lever(Fenetre.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+           End Sub)
     End Sub
 
     ' ---- helpers ----

@@ -6,7 +6,7 @@ Imports System.Xml.Linq
 
 ''' <summary>
 ''' J01/J72 startup sync and image cleanup, J06/J72 quit with the final sync, J72 a startup whose
-''' sync server is unreachable, J70 manual sync into a second installation, J71 automatic sync: all
+''' sync server is unreachable or sends a row that does not fit, J70 manual sync into a second installation, J71 automatic sync: all
 ''' against the server stand-in.
 ''' </summary>
 Public Class SynchroTests
@@ -125,6 +125,18 @@ Public Class SynchroTests
         End Try
         Assert.Contains("GetUpdatedRows Exception", Journal(dossier2))
         Assert.DoesNotContain("AVEC SUCCÈS", Journal(dossier2))
+        Assert.Equal("2026-01-01 00:00:00", File.ReadAllText(Path.Combine(dossier2, "last_sync.txt")))
+
+        ' The server answers, but a row another station sent does not fit here: that table's pull
+        ' is rolled back, and the date stays for its rows to be asked for again.
+        Pousser("echeance", "[{""idecheance"":""EQ72"",""colonne_inconnue"":1,""is_deleted"":0}]")
+        File.Delete(Path.Combine(dossier2, "sync_log.txt"))
+        Try
+            SecondeInstallation(autre, "SYNCHRONISATION TERMINÉE")
+        Finally
+            Pousser("echeance", "[{""idecheance"":""EQ72"",""is_deleted"":1}]")
+        End Try
+        Assert.Contains("Erreur transaction Pull echeance", Journal(dossier2))
         Assert.Equal("2026-01-01 00:00:00", File.ReadAllText(Path.Combine(dossier2, "last_sync.txt")))
     End Sub
 End Class
