@@ -190,6 +190,27 @@ Public Class ConfigurationTests
         Assert.Contains("Utilisateur Galrotia enregistré avec succès", Lus())
         Assert.True(File.Exists(Path.Combine(Dossier, "Data", "images", "inno", "users", $"user_{id}_photo.jpg")))
 
+        ' A second user saved without choosing a photo gets none: the placeholder shown is not his.
+        Dim id2 = Ui(Function()
+                         Fenetre.Guna2GradientButton17.PerformClick()
+                         Fenetre.txtprenom_user_inno.Text = "Anne"
+                         Fenetre.txtnom_user_inno.Text = "Kalala"
+                         Fenetre.coprofil_user_inno.SelectedItem = "Vendeur(se)"
+                         Fenetre.txtemial_user_inno.Text = "anne53@vendeur.example"
+                         Fenetre.btnEnvoyer_mail_user_inno.PerformClick()
+                         Fenetre.btnAjouter_fp_user_inno.PerformClick()
+                         Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmFp_User)().Single(Function(f) f.Visible).BtnCloseForm.PerformClick()
+                         Return Fenetre.txtId_user_inno.Text
+                     End Function)
+        Dim pw2 = MotDePasseRecu("anne53@vendeur.example")
+        Ui(Sub()
+               Fenetre.txtPW_user_inno.Text = pw2
+               Fenetre.txtConfirlPW_user_inno.Text = pw2
+               Fenetre.btnValider_user_inno.PerformClick()
+           End Sub)
+        Assert.Contains("Utilisateur Galrotia enregistré avec succès", Lus())
+        Assert.Empty(Lire("SELECT 1 FROM images_ WHERE entity_id=@p0", id2))
+
         ' The right to register bars, given on the rights page.
         Ui(Sub()
                Fenetre.Menu_Reglage_inno.SelectedTab = Fenetre.T_Acces_inno
