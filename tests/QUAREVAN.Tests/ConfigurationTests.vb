@@ -157,22 +157,28 @@ Public Class ConfigurationTests
         Administrateur("AD53", "admin53", "pw", "Reglage, Utilisateur, Acces")
         ConnecterAdmin("admin53", "pw")
         Lus()
-        Dim id = Ui(Function()
-                        Fenetre.Menu_.SelectedTab = Fenetre.T_Configuration
-                        Fenetre.Menu_Config_inno.SelectedTab = Fenetre.T_Reglages_Inno
-                        Fenetre.Menu_Reglage_inno.SelectedTab = Fenetre.T_Utilisateur_inno
-                        Fenetre.Guna2GradientButton17.PerformClick()
-                        Fenetre.txtprenom_user_inno.Text = "Luc"
-                        Fenetre.txtnom_user_inno.Text = "Tshala"
-                        Fenetre.cosexe_user_inno.SelectedItem = "M"
-                        Fenetre.coprofil_user_inno.SelectedItem = "Vendeur(se)"
-                        Fenetre.txtemial_user_inno.Text = "luc53@vendeur.example"
-                        Fenetre.btnEnvoyer_mail_user_inno.PerformClick()
-                        ' The fingerprint page opens and lets the user be saved; it is closed here.
-                        Fenetre.btnAjouter_fp_user_inno.PerformClick()
-                        Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmFp_User)().Single(Function(f) f.Visible).BtnCloseForm.PerformClick()
-                        Return Fenetre.txtId_user_inno.Text
-                    End Function)
+        ' A new user, his password sent; the fingerprint page opens and lets the user be saved, and
+        ' is closed here. Gives his id.
+        Dim nouveau = Function(prenom As String, nom As String, sexe As String, mail As String)
+                          Return Ui(Function()
+                                        Fenetre.Guna2GradientButton17.PerformClick()
+                                        Fenetre.txtprenom_user_inno.Text = prenom
+                                        Fenetre.txtnom_user_inno.Text = nom
+                                        Fenetre.cosexe_user_inno.SelectedItem = sexe
+                                        Fenetre.coprofil_user_inno.SelectedItem = "Vendeur(se)"
+                                        Fenetre.txtemial_user_inno.Text = mail
+                                        Fenetre.btnEnvoyer_mail_user_inno.PerformClick()
+                                        Fenetre.btnAjouter_fp_user_inno.PerformClick()
+                                        Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmFp_User)().Single(Function(f) f.Visible).BtnCloseForm.PerformClick()
+                                        Return Fenetre.txtId_user_inno.Text
+                                    End Function)
+                      End Function
+        Ui(Sub()
+               Fenetre.Menu_.SelectedTab = Fenetre.T_Configuration
+               Fenetre.Menu_Config_inno.SelectedTab = Fenetre.T_Reglages_Inno
+               Fenetre.Menu_Reglage_inno.SelectedTab = Fenetre.T_Utilisateur_inno
+           End Sub)
+        Dim id = nouveau("Luc", "Tshala", "M", "luc53@vendeur.example")
         Dim pw = MotDePasseRecu("luc53@vendeur.example")
         Choisir(Function() Fenetre.photo_user_inno, Fenetre.check_photo_user, FichierImage("j53", Color.Gold))
         Ui(Sub()
@@ -191,17 +197,7 @@ Public Class ConfigurationTests
         Assert.True(File.Exists(Path.Combine(Dossier, "Data", "images", "inno", "users", $"user_{id}_photo.jpg")))
 
         ' A second user saved without choosing a photo gets none: the placeholder shown is not his.
-        Dim id2 = Ui(Function()
-                         Fenetre.Guna2GradientButton17.PerformClick()
-                         Fenetre.txtprenom_user_inno.Text = "Anne"
-                         Fenetre.txtnom_user_inno.Text = "Kalala"
-                         Fenetre.coprofil_user_inno.SelectedItem = "Vendeur(se)"
-                         Fenetre.txtemial_user_inno.Text = "anne53@vendeur.example"
-                         Fenetre.btnEnvoyer_mail_user_inno.PerformClick()
-                         Fenetre.btnAjouter_fp_user_inno.PerformClick()
-                         Fenetre.PanelchildreenForm.Controls.OfType(Of QUAREVAN.FrmFp_User)().Single(Function(f) f.Visible).BtnCloseForm.PerformClick()
-                         Return Fenetre.txtId_user_inno.Text
-                     End Function)
+        Dim id2 = nouveau("Anne", "Kalala", "F", "anne53@vendeur.example")
         Dim pw2 = MotDePasseRecu("anne53@vendeur.example")
         Ui(Sub()
                Fenetre.txtPW_user_inno.Text = pw2
